@@ -1,0 +1,475 @@
+Imports System.IO
+
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+
+    Private Sub OpenPreview01(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub OpenPreview02(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub OpenPreview03(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub OpenPreview04(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub OpenPreview05(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub OpenPreview06(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub OpenPreview07(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub OpenPreview08(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub OpenPreview09(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub OpenPreview10(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub OpenPreview11(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub OpenPreview12(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub OpenPreview13(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub OpenPreview14(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub OpenPreview15(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox79.Click
+        Try
+            Form19.Show()
+            Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Lesen der Postfix-Log-Datei")
+        End Try
+    End Sub
+
+    Private Sub ConfirmOverwrite(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If CheckBox1.Checked = True Then
+            Dim result As MsgBoxResult = MsgBox("Diese Einstellung im Beispiel unbedingt beibehalten! Wenn gelöscht wird, dann sollten die übrigen WebFTP-Einstellungen geleert werden. Neue Einstellungspaare können hinzugefügt werden, fest in der Düte bleibt dabei das Kennwort als Key-File [Ziffern und Buchstaben eintragen]! Dadurch gibt es keine Fremdorganisation unter den Namen der Einstellungen. Anmeldedaten gehören in ein Kennwort-Safe auch wenn es nur eine Datei ist. Möglicherweise kommen andere noch an diese Datei ran, deshalb das Safe-Programm für diese Datei verwenden [KeePass,Password Safe oder ähnliches]. FALSCHE LOGIN-Daten notieren. Quasi ein Verwirrspiel betrieben. Nicht immer alles kompicierter als nötig anstellen. Bitte seien Sie gewiss. Style und Profil, Acronis Profiles und Acronis Images auch! [GIT blabla halt]", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, "")
+
+            If result = MsgBoxResult.Yes Then
+                CheckBox1.Checked = True
+                RichTextBox1.Focus()
+            Else
+                CheckBox1.Checked = False
+            End If
+        End If
+    End Sub
+
+    Private Sub SelectColor00(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 0
+    End Sub
+
+    Private Sub SelectColor01(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 1
+    End Sub
+
+    Private Sub SelectColor02(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 2
+    End Sub
+
+    Private Sub SelectColor03(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 3
+    End Sub
+
+    Private Sub SelectColor04(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 4
+    End Sub
+
+    Private Sub SelectColor05(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 5
+    End Sub
+
+    Private Sub SelectColor06(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 6
+    End Sub
+
+    Private Sub SelectColor07(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 7
+    End Sub
+
+    Private Sub SelectColor08(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 8
+    End Sub
+
+    Private Sub SelectColor09(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 9
+    End Sub
+
+    Private Sub SelectColor10(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 10
+    End Sub
+
+    Private Sub SelectColor11(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 11
+    End Sub
+
+    Private Sub SelectColor12(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 12
+    End Sub
+
+    Private Sub SelectColor13(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 13
+    End Sub
+
+    Private Sub SelectColor14(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 14
+    End Sub
+
+    Private Sub SelectColor15(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 15
+    End Sub
+
+    Private Sub SelectColor16(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 16
+    End Sub
+
+    Private Sub SelectColor17(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 17
+    End Sub
+
+    Private Sub SelectColor18(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 18
+    End Sub
+
+    Private Sub SelectColor19(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 19
+    End Sub
+
+    Private Sub SelectColor20(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 20
+    End Sub
+
+    Private Sub SelectColor21(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 21
+    End Sub
+
+    Private Sub SelectColor22(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 22
+    End Sub
+
+    Private Sub SelectColor23(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 23
+    End Sub
+
+    Private Sub SelectColor24(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 24
+    End Sub
+
+    Private Sub SelectColor25(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComboBox7.SelectedIndex = 25
+    End Sub
+
+    Private Sub SelectColor26(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox29.Click
+        ComboBox7.SelectedIndex = 26
+    End Sub
+
+    Private Sub SelectColor27(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox30.Click
+        ComboBox7.SelectedIndex = 27
+    End Sub
+
+    Private Sub SelectColor28(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox31.Click
+        ComboBox7.SelectedIndex = 28
+    End Sub
+
+    Private Sub SelectColor29(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox32.Click
+        ComboBox7.SelectedIndex = 29
+    End Sub
+
+    Private Sub SelectColor30(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox33.Click
+        ComboBox7.SelectedIndex = 30
+    End Sub
+
+    Private Sub SelectColor31(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox34.Click
+        ComboBox7.SelectedIndex = 31
+    End Sub
+
+    Private Sub SelectSize00(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox67.Click
+        ComboBox9.SelectedIndex = 0
+    End Sub
+
+    Private Sub SelectSize01(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox66.Click
+        ComboBox9.SelectedIndex = 1
+    End Sub
+
+    Private Sub SelectSize02(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox65.Click
+        ComboBox9.SelectedIndex = 2
+    End Sub
+
+    Private Sub SelectSize03(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox64.Click
+        ComboBox9.SelectedIndex = 3
+    End Sub
+
+    Private Sub SelectSize04(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox63.Click
+        ComboBox9.SelectedIndex = 4
+    End Sub
+
+    Private Sub SelectSize05(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox62.Click
+        ComboBox9.SelectedIndex = 5
+    End Sub
+
+    Private Sub SelectSize06(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox61.Click
+        ComboBox9.SelectedIndex = 6
+    End Sub
+
+    Private Sub SelectSize07(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox60.Click
+        ComboBox9.SelectedIndex = 7
+    End Sub
+
+    Private Sub SelectSize08(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox59.Click
+        ComboBox9.SelectedIndex = 8
+    End Sub
+
+    Private Sub SelectSize09(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox58.Click
+        ComboBox9.SelectedIndex = 9
+    End Sub
+
+    Private Sub SelectSize10(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox57.Click
+        ComboBox9.SelectedIndex = 10
+    End Sub
+
+    Private Sub SelectSize11(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox56.Click
+        ComboBox9.SelectedIndex = 11
+    End Sub
+
+    Private Sub SelectSize12(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox55.Click
+        ComboBox9.SelectedIndex = 12
+    End Sub
+
+    Private Sub SelectSize13(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox54.Click
+        ComboBox9.SelectedIndex = 13
+    End Sub
+
+    Private Sub SelectSize14(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox53.Click
+        ComboBox9.SelectedIndex = 14
+    End Sub
+
+    Private Sub SelectSize15(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox52.Click
+        ComboBox9.SelectedIndex = 15
+    End Sub
+
+    Private Sub SelectSize16(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox51.Click
+        ComboBox9.SelectedIndex = 16
+    End Sub
+
+    Private Sub SelectSize17(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox50.Click
+        ComboBox9.SelectedIndex = 17
+    End Sub
+
+    Private Sub SelectSize18(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox49.Click
+        ComboBox9.SelectedIndex = 18
+    End Sub
+
+    Private Sub SelectSize19(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox48.Click
+        ComboBox9.SelectedIndex = 19
+    End Sub
+
+    Private Sub SelectSize20(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox47.Click
+        ComboBox9.SelectedIndex = 20
+    End Sub
+
+    Private Sub SelectSize21(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox46.Click
+        ComboBox9.SelectedIndex = 21
+    End Sub
+
+    Private Sub SelectSize22(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox45.Click
+        ComboBox9.SelectedIndex = 22
+    End Sub
+
+    Private Sub SelectSize23(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox44.Click
+        ComboBox9.SelectedIndex = 23
+    End Sub
+
+    Private Sub SelectSize24(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox43.Click
+        ComboBox9.SelectedIndex = 24
+    End Sub
+
+    Private Sub SelectSize25(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox42.Click
+        ComboBox9.SelectedIndex = 25
+    End Sub
+
+    Private Sub SelectSize26(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox41.Click
+        ComboBox9.SelectedIndex = 26
+    End Sub
+
+    Private Sub SelectSize27(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox40.Click
+        ComboBox9.SelectedIndex = 27
+    End Sub
+
+    Private Sub SelectSize28(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox39.Click
+        ComboBox9.SelectedIndex = 28
+    End Sub
+
+    Private Sub SelectSize29(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox38.Click
+        ComboBox9.SelectedIndex = 29
+    End Sub
+
+    Private Sub SelectSize30(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox37.Click
+        ComboBox9.SelectedIndex = 30
+    End Sub
+
+    Private Sub SelectSize31(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox36.Click
+        ComboBox9.SelectedIndex = 31
+    End Sub
+
+    Private Sub RefreshInterface(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.SaveSettings()
+    End Sub
+
+    Private Sub ReplaceInFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+
+            Dim result As MsgBoxResult = MsgBox("Sind Sie sicher? Derzeitige Einstellungen überschreiben?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "Einstellungen überschreiben")
+
+            If result = MsgBoxResult.Yes Then
+
+                Dim Conf As New IniFile
+
+                Conf.Pfad = UserPath + "\conf\shs_virtuellhost.xrfp"
+                Dim XMLBlatt As String = "Einstellung" + ComboBox11.Text
+
+                TextBox48.Clear()
+                TextBox49.Clear()
+                ComboBox5.SelectedIndex = 0
+                CheckBox7.Checked = False
+                CheckBox8.Checked = False
+                CheckBox9.Checked = False
+
+                Conf.DeleteIniKey(XMLBlatt, "Webftp_Server")
+                Conf.DeleteIniKey(XMLBlatt, "Passwort")
+                Conf.DeleteIniKey(XMLBlatt, "Benutzername")
+                Conf.DeleteIniKey(XMLBlatt, "Port")
+                Conf.DeleteIniKey(XMLBlatt, "Verzeichnis")
+                Conf.DeleteIniKey(XMLBlatt, "Passiv_Active_Mode")
+                Conf.DeleteIniKey(XMLBlatt, "Akzeptiere_SSL-Zertifikate")
+                Conf.DeleteIniKey(XMLBlatt, "Upload-Deny_Komma_oder_Leerzeichen_getr")
+
+                Dim doc As String = XMLBlatt
+                Dim doc1 As String = "<Einstellung" + ComboBox11.Text + ">"
+                Dim readText As StreamReader = New StreamReader((UserPath + "\conf\shs_virtuellhost.xrfp"), System.Text.Encoding.GetEncoding(1252))
+                Dim all As String
+                Try
+                    all = readText.ReadToEnd()
+                Finally
+                    If (Not (readText) Is Nothing) Then
+                        readText.Dispose()
+                    End If
+                End Try
+                all = all.Replace(doc, doc1)
+                Dim writeText As StreamWriter = New StreamWriter((UserPath + "\conf\shs_virtuellhost.xrfp"), False, System.Text.Encoding.GetEncoding(1252))
+                Try
+                    writeText.Write(all)
+                Finally
+                    If (Not (writeText) Is Nothing) Then
+                        writeText.Dispose()
+                    End If
+                End Try
+
+                Button25.Enabled = True
+                Button26.Enabled = False
+
+            End If
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+End Class

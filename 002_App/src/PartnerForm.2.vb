@@ -1,0 +1,4 @@
+Partial Public Class PartnerForm
+    Inherits System.Windows.Forms.Form
+
+End Class

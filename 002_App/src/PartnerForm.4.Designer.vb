@@ -1,0 +1,4 @@
+Partial Class PartnerForm
+    Inherits System.Windows.Forms.Form
+
+End Class
