@@ -1,18 +1,9 @@
-Public Class IniFile
+Partial Public Class IniFile
 
     '''<summary>
     '''  Speicherort der INI-Datei
     '''</summary>
     Public Pfad As String
-
-    Private Declare Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" ( _
-            ByVal lpAppName$, ByVal lpKeyName$, ByVal lpDefault$, ByVal lpReturnedString As String, ByVal nSize%, ByVal lpFileName$) As Integer
-
-    Private Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" ( _
-            ByVal lpAppName$, ByVal lpKeyName$, ByVal lpString$, ByVal lpFileName$) As Integer
-
-    Private Declare Function WritePrivateProfileIntvalue Lib "kernel32" Alias "WritePrivateProfileStringA" ( _
-            ByVal lpAppName$, ByVal lpKeyName As Int32, ByVal lpString As Int32, ByVal lpFileName$) As Int32
 
     '''<summary>
     '''  Einen String von einer INI-Datei aus dem Windowssystem holen

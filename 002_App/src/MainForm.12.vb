@@ -43,258 +43,258 @@ Partial Public Class MainForm
 
             If R1 = "1" Then
                 PictureBox67.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox49.Enabled = False
+                PartnerForm.CheckBox49.Enabled = False
             ElseIf R1 <> "1" Then
                 PictureBox67.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox49.Enabled = True
+                PartnerForm.CheckBox49.Enabled = True
             End If
 
             If R2 = "1" Then
                 PictureBox66.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox48.Enabled = False
+                PartnerForm.CheckBox48.Enabled = False
             ElseIf R2 <> "1" Then
                 PictureBox66.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox48.Enabled = True
+                PartnerForm.CheckBox48.Enabled = True
             End If
 
             If R3 = "1" Then
                 PictureBox65.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox47.Enabled = False
+                PartnerForm.CheckBox47.Enabled = False
             ElseIf R3 <> "1" Then
                 PictureBox65.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox47.Enabled = True
+                PartnerForm.CheckBox47.Enabled = True
             End If
 
             If R4 = "1" Then
                 PictureBox64.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox46.Enabled = False
+                PartnerForm.CheckBox46.Enabled = False
             ElseIf R4 <> "1" Then
                 PictureBox64.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox46.Enabled = True
+                PartnerForm.CheckBox46.Enabled = True
             End If
 
             If R5 = "1" Then
                 PictureBox63.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox45.Enabled = False
+                PartnerForm.CheckBox45.Enabled = False
             ElseIf R5 <> "1" Then
                 PictureBox63.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox45.Enabled = True
+                PartnerForm.CheckBox45.Enabled = True
             End If
 
             If R6 = "1" Then
                 PictureBox62.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox44.Enabled = False
+                PartnerForm.CheckBox44.Enabled = False
             ElseIf R6 <> "1" Then
                 PictureBox62.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox44.Enabled = True
+                PartnerForm.CheckBox44.Enabled = True
             End If
 
             If R7 = "1" Then
                 PictureBox61.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox43.Enabled = False
+                PartnerForm.CheckBox43.Enabled = False
             ElseIf R7 <> "1" Then
                 PictureBox61.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox43.Enabled = True
+                PartnerForm.CheckBox43.Enabled = True
             End If
 
             If R8 = "1" Then
                 PictureBox60.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox42.Enabled = False
+                PartnerForm.CheckBox42.Enabled = False
             ElseIf R8 <> "1" Then
                 PictureBox60.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox42.Enabled = True
+                PartnerForm.CheckBox42.Enabled = True
             End If
 
             If R9 = "1" Then
                 PictureBox59.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox41.Enabled = False
+                PartnerForm.CheckBox41.Enabled = False
             ElseIf R9 <> "1" Then
                 PictureBox59.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox41.Enabled = True
+                PartnerForm.CheckBox41.Enabled = True
             End If
 
             If R10 = "1" Then
                 PictureBox58.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox40.Enabled = False
+                PartnerForm.CheckBox40.Enabled = False
             ElseIf R10 <> "1" Then
                 PictureBox58.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox40.Enabled = True
+                PartnerForm.CheckBox40.Enabled = True
             End If
 
             If R11 = "1" Then
                 PictureBox57.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox39.Enabled = False
+                PartnerForm.CheckBox39.Enabled = False
             ElseIf R11 <> "1" Then
                 PictureBox57.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox39.Enabled = True
+                PartnerForm.CheckBox39.Enabled = True
             End If
 
             If R12 = "1" Then
                 PictureBox56.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox38.Enabled = False
+                PartnerForm.CheckBox38.Enabled = False
             ElseIf R12 <> "1" Then
                 PictureBox56.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox38.Enabled = True
+                PartnerForm.CheckBox38.Enabled = True
             End If
 
             If R13 = "1" Then
                 PictureBox55.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox37.Enabled = False
+                PartnerForm.CheckBox37.Enabled = False
             ElseIf R13 <> "1" Then
                 PictureBox55.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox37.Enabled = True
+                PartnerForm.CheckBox37.Enabled = True
             End If
 
             If R14 = "1" Then
                 PictureBox54.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox36.Enabled = False
+                PartnerForm.CheckBox36.Enabled = False
             ElseIf R14 <> "1" Then
                 PictureBox54.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox36.Enabled = True
+                PartnerForm.CheckBox36.Enabled = True
             End If
 
             If R15 = "1" Then
                 PictureBox53.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox35.Enabled = False
+                PartnerForm.CheckBox35.Enabled = False
             ElseIf R15 <> "1" Then
                 PictureBox53.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox35.Enabled = True
+                PartnerForm.CheckBox35.Enabled = True
             End If
 
             If R16 = "1" Then
                 PictureBox52.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox34.Enabled = False
+                PartnerForm.CheckBox34.Enabled = False
             ElseIf R16 <> "1" Then
                 PictureBox52.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox34.Enabled = True
+                PartnerForm.CheckBox34.Enabled = True
             End If
 
             If R17 = "1" Then
                 PictureBox51.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox33.Enabled = False
+                PartnerForm.CheckBox33.Enabled = False
             ElseIf R17 <> "1" Then
                 PictureBox51.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox33.Enabled = True
+                PartnerForm.CheckBox33.Enabled = True
             End If
 
             If R18 = "1" Then
                 PictureBox50.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox32.Enabled = False
+                PartnerForm.CheckBox32.Enabled = False
             ElseIf R18 <> "1" Then
                 PictureBox50.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox32.Enabled = True
+                PartnerForm.CheckBox32.Enabled = True
             End If
 
             If R19 = "1" Then
                 PictureBox49.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox31.Enabled = False
+                PartnerForm.CheckBox31.Enabled = False
             ElseIf R19 <> "1" Then
                 PictureBox49.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox31.Enabled = True
+                PartnerForm.CheckBox31.Enabled = True
             End If
 
             If R20 = "1" Then
                 PictureBox48.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox30.Enabled = False
+                PartnerForm.CheckBox30.Enabled = False
             ElseIf R20 <> "1" Then
                 PictureBox48.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox30.Enabled = True
+                PartnerForm.CheckBox30.Enabled = True
             End If
 
             If R21 = "1" Then
                 PictureBox47.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox29.Enabled = False
+                PartnerForm.CheckBox29.Enabled = False
             ElseIf R21 <> "1" Then
                 PictureBox47.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox29.Enabled = True
+                PartnerForm.CheckBox29.Enabled = True
             End If
 
             If R22 = "1" Then
                 PictureBox46.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox28.Enabled = False
+                PartnerForm.CheckBox28.Enabled = False
             ElseIf R22 <> "1" Then
                 PictureBox46.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox28.Enabled = True
+                PartnerForm.CheckBox28.Enabled = True
             End If
 
             If R23 = "1" Then
                 PictureBox45.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox27.Enabled = False
+                PartnerForm.CheckBox27.Enabled = False
             ElseIf R23 <> "1" Then
                 PictureBox45.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox27.Enabled = True
+                PartnerForm.CheckBox27.Enabled = True
             End If
 
             If R24 = "1" Then
                 PictureBox44.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox26.Enabled = False
+                PartnerForm.CheckBox26.Enabled = False
             ElseIf R24 <> "1" Then
                 PictureBox44.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox26.Enabled = True
+                PartnerForm.CheckBox26.Enabled = True
             End If
 
             If R25 = "1" Then
                 PictureBox43.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox25.Enabled = False
+                PartnerForm.CheckBox25.Enabled = False
             ElseIf R25 <> "1" Then
                 PictureBox43.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox25.Enabled = True
+                PartnerForm.CheckBox25.Enabled = True
             End If
 
             If R26 = "1" Then
                 PictureBox42.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox24.Enabled = False
+                PartnerForm.CheckBox24.Enabled = False
             ElseIf R26 <> "1" Then
                 PictureBox42.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox24.Enabled = True
+                PartnerForm.CheckBox24.Enabled = True
             End If
 
             If R27 = "1" Then
                 PictureBox41.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox23.Enabled = False
+                PartnerForm.CheckBox23.Enabled = False
             ElseIf R27 <> "1" Then
                 PictureBox41.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox23.Enabled = True
+                PartnerForm.CheckBox23.Enabled = True
             End If
 
             If R28 = "1" Then
                 PictureBox40.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox22.Enabled = False
+                PartnerForm.CheckBox22.Enabled = False
             ElseIf R28 <> "1" Then
                 PictureBox40.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox22.Enabled = True
+                PartnerForm.CheckBox22.Enabled = True
             End If
 
             If R29 = "1" Then
                 PictureBox39.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox21.Enabled = False
+                PartnerForm.CheckBox21.Enabled = False
             ElseIf R29 <> "1" Then
                 PictureBox39.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox21.Enabled = True
+                PartnerForm.CheckBox21.Enabled = True
             End If
 
             If R30 = "1" Then
                 PictureBox38.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox20.Enabled = False
+                PartnerForm.CheckBox20.Enabled = False
             ElseIf R30 <> "1" Then
                 PictureBox38.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox20.Enabled = True
+                PartnerForm.CheckBox20.Enabled = True
             End If
 
             If R31 = "1" Then
                 PictureBox37.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox19.Enabled = False
+                PartnerForm.CheckBox19.Enabled = False
             ElseIf R31 <> "1" Then
                 PictureBox37.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox19.Enabled = True
+                PartnerForm.CheckBox19.Enabled = True
             End If
 
             If R32 = "1" Then
                 PictureBox36.Image = App.Properties.ImageResources.LED_rot
-                Form16.CheckBox18.Enabled = False
+                PartnerForm.CheckBox18.Enabled = False
             ElseIf R32 <> "1" Then
                 PictureBox36.Image = App.Properties.ImageResources.LED_grün
-                Form16.CheckBox18.Enabled = True
+                PartnerForm.CheckBox18.Enabled = True
             End If
         Catch exception As Exception
             Timer4.Stop()

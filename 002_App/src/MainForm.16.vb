@@ -16,7 +16,7 @@ Partial Public Class MainForm
             End If
 
             Dim ACCDB As New IniFile
-            ACCDB.Pfad = UserPath & frm_start.UserName
+            ACCDB.Pfad = UserPath & MainForm.UserName
 
             Select Case True
 
@@ -34,12 +34,12 @@ Partial Public Class MainForm
                     ACCDB.DeleteIniKey("EW_Netto", "Ausgezaehlt")
 
                     Dim Lha As String
-                    Using dateiR As New IO.StreamReader(UserPath & frm_start.UserName, System.Text.Encoding.GetEncoding(1252))
+                    Using dateiR As New IO.StreamReader(UserPath & MainForm.UserName, System.Text.Encoding.GetEncoding(1252))
                         Lha = dateiR.ReadToEnd()
                     End Using
                     Lha = Lha.Replace("@ö47", "#")
 
-                    Dim dateiW As New IO.StreamWriter(UserPath & frm_start.UserName, False, System.Text.Encoding.GetEncoding(1252))
+                    Dim dateiW As New IO.StreamWriter(UserPath & MainForm.UserName, False, System.Text.Encoding.GetEncoding(1252))
                     Using dateiW
                         dateiW.Write(Lha)
                     End Using
@@ -51,12 +51,12 @@ Partial Public Class MainForm
                 Case ComboBox10.SelectedIndex = 1
 
                     Dim ha As String
-                    Using dateiR As New IO.StreamReader(UserPath & frm_start.UserName, System.Text.Encoding.GetEncoding(1252))
+                    Using dateiR As New IO.StreamReader(UserPath & MainForm.UserName, System.Text.Encoding.GetEncoding(1252))
                         ha = dateiR.ReadToEnd()
                     End Using
                     ha = ha.Replace("@ö47", "#")
 
-                    Dim datei As New IO.StreamWriter(UserPath & frm_start.UserName, False, System.Text.Encoding.GetEncoding(1252))
+                    Dim datei As New IO.StreamWriter(UserPath & MainForm.UserName, False, System.Text.Encoding.GetEncoding(1252))
                     Using datei
                         datei.Write(ha)
                     End Using
@@ -106,12 +106,12 @@ Partial Public Class MainForm
                 Case ComboBox10.SelectedIndex = 2
 
                     Dim Lha As String
-                    Using dateiR As New IO.StreamReader(UserPath & frm_start.UserName, System.Text.Encoding.GetEncoding(1252))
+                    Using dateiR As New IO.StreamReader(UserPath & MainForm.UserName, System.Text.Encoding.GetEncoding(1252))
                         Lha = dateiR.ReadToEnd()
                     End Using
                     Lha = Lha.Replace("@ö47", "#")
 
-                    Dim dateiW As New IO.StreamWriter(UserPath & frm_start.UserName, False, System.Text.Encoding.GetEncoding(1252))
+                    Dim dateiW As New IO.StreamWriter(UserPath & MainForm.UserName, False, System.Text.Encoding.GetEncoding(1252))
                     Using dateiW
                         dateiW.Write(Lha)
                     End Using
@@ -161,12 +161,12 @@ Partial Public Class MainForm
                 Case ComboBox10.SelectedIndex = 3
 
                     Dim ha As String
-                    Using dateiR As New IO.StreamReader(UserPath & frm_start.UserName, System.Text.Encoding.GetEncoding(1252))
+                    Using dateiR As New IO.StreamReader(UserPath & MainForm.UserName, System.Text.Encoding.GetEncoding(1252))
                         ha = dateiR.ReadToEnd()
                     End Using
                     ha = ha.Replace("@ö47", "#")
 
-                    Dim datei As New IO.StreamWriter(UserPath & frm_start.UserName, False, System.Text.Encoding.GetEncoding(1252))
+                    Dim datei As New IO.StreamWriter(UserPath & MainForm.UserName, False, System.Text.Encoding.GetEncoding(1252))
                     Using datei
                         datei.Write(ha)
                     End Using
@@ -216,12 +216,12 @@ Partial Public Class MainForm
                 Case ComboBox10.SelectedIndex = 4
 
                     Dim Lha As String
-                    Using dateiR As New IO.StreamReader(UserPath & frm_start.UserName, System.Text.Encoding.GetEncoding(1252))
+                    Using dateiR As New IO.StreamReader(UserPath & MainForm.UserName, System.Text.Encoding.GetEncoding(1252))
                         Lha = dateiR.ReadToEnd()
                     End Using
                     Lha = Lha.Replace("@ö47", "#")
 
-                    Dim dateiW As New IO.StreamWriter(UserPath & frm_start.UserName, False, System.Text.Encoding.GetEncoding(1252))
+                    Dim dateiW As New IO.StreamWriter(UserPath & MainForm.UserName, False, System.Text.Encoding.GetEncoding(1252))
                     Using dateiW
                         dateiW.Write(Lha)
                     End Using
@@ -271,13 +271,13 @@ Partial Public Class MainForm
                 Case ComboBox10.SelectedIndex = 5
 
                     Dim Lha As String
-                    Using dateiR As New IO.StreamReader(UserPath & frm_start.UserName, System.Text.Encoding.GetEncoding(1252))
+                    Using dateiR As New IO.StreamReader(UserPath & MainForm.UserName, System.Text.Encoding.GetEncoding(1252))
                         Lha = dateiR.ReadToEnd()
                     End Using
                     Lha = Lha.Replace("@ö47", "#")
 
 
-                    Dim dateiW As New IO.StreamWriter(UserPath & frm_start.UserName, False, System.Text.Encoding.GetEncoding(1252))
+                    Dim dateiW As New IO.StreamWriter(UserPath & MainForm.UserName, False, System.Text.Encoding.GetEncoding(1252))
                     Using dateiW
                         dateiW.Write(Lha)
                     End Using
@@ -344,12 +344,12 @@ Partial Public Class MainForm
             Dim Valueeee As String
             If TextBox1.TextLength > 0 Then
                 ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & frm_start.UserName
+                ACCDB.Pfad = UserPath & MainForm.UserName
                 Valueeee = "#" & TextBox1.Text & "#"
                 ACCDB.WriteIniValue("EW_Netto", "Ortnr", Valueeee)
             Else
                 ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & frm_start.UserName
+                ACCDB.Pfad = UserPath & MainForm.UserName
                 ACCDB.DeleteIniKey("EW_Netto", "Ortnr")
             End If
 
@@ -399,12 +399,12 @@ Partial Public Class MainForm
             Dim Valueeee As String
             If TextBox10.TextLength > 0 Then
                 ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & frm_start.UserName
+                ACCDB.Pfad = UserPath & MainForm.UserName
                 Valueeee = "#" & TextBox10.Text & "#"
                 ACCDB.WriteIniValue("EW_Netto", "Ortnr", Valueeee)
             Else
                 ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & frm_start.UserName
+                ACCDB.Pfad = UserPath & MainForm.UserName
                 ACCDB.DeleteIniKey("EW_Netto", "Ortnr")
             End If
 
@@ -454,12 +454,12 @@ Partial Public Class MainForm
             Dim Valueeee As String
             If TextBox15.TextLength > 0 Then
                 ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & frm_start.UserName
+                ACCDB.Pfad = UserPath & MainForm.UserName
                 Valueeee = "#" & TextBox15.Text & "#"
                 ACCDB.WriteIniValue("EW_Netto", "Ortnr", Valueeee)
             Else
                 ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & frm_start.UserName
+                ACCDB.Pfad = UserPath & MainForm.UserName
                 ACCDB.DeleteIniKey("EW_Netto", "Ortnr")
             End If
 
@@ -508,12 +508,12 @@ Partial Public Class MainForm
             Dim Valueeee As String
             If TextBox20.TextLength > 0 Then
                 ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & frm_start.UserName
+                ACCDB.Pfad = UserPath & MainForm.UserName
                 Valueeee = "#" & TextBox20.Text & "#"
                 ACCDB.WriteIniValue("EW_Netto", "Ortnr", Valueeee)
             Else
                 ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & frm_start.UserName
+                ACCDB.Pfad = UserPath & MainForm.UserName
                 ACCDB.DeleteIniKey("EW_Netto", "Ortnr")
             End If
 

@@ -47,7 +47,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ShowHelpForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
-        Form16.Show()
+        PartnerForm.Show()
     End Sub
 
     Private Sub SaveCodeClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox27.TextChanged

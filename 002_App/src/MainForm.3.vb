@@ -2,6 +2,7 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
     Public Shared UserPath As String
+    Public Shared UserName As String = "User.conf"
 
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents Label138 As System.Windows.Forms.Label
@@ -164,7 +165,7 @@ Partial Public Class MainForm
 
             Else
 
-                Form22.Show()
+                MainForm2.Show()
 
             End If
 

@@ -161,7 +161,7 @@ Partial Public Class MainForm
                 End If
                 Label53.Text = UserPath
             Else
-                UserPath = My.Application.Info.DirectoryPath & "\Data"
+                UserPath = My.Application.Info.DirectoryPath & "\Data\"
                 Label53.Text = UserPath
             End If
 

@@ -32,7 +32,7 @@ Partial Public Class MainForm
                         RichTextBox1.Text = File.ReadAllText(Dateiname, Encoding.GetEncoding(1252))
 
                     Case Dateiname.Contains("*.txt")
-                        Form8.Show()
+                        PasswordDialog.Show()
 
                     Case Else
                         Exit Sub

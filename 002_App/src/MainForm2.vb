@@ -60,28 +60,28 @@ Public Class MainForm2
 
             If m = "0" AndAlso Minimum = "0" Then
 
-                My.Forms.Form1.Label158.Visible = True
-                My.Forms.Form1.Label158.Text = AppPfad + apphilfeb
+                My.Forms.MainForm.Label158.Visible = True
+                My.Forms.MainForm.Label158.Text = AppPfad + apphilfeb
 
             ElseIf m = "1" AndAlso Minimum = "0" Then
 
-                My.Forms.Form1.Label158.Visible = True
-                My.Forms.Form1.Label158.Text = AppPfad + apphilfe
+                My.Forms.MainForm.Label158.Visible = True
+                My.Forms.MainForm.Label158.Text = AppPfad + apphilfe
 
             Else
 
-                My.Forms.Form1.Label158.Visible = False
-                My.Forms.Form1.Label158.Text = ""
+                My.Forms.MainForm.Label158.Visible = False
+                My.Forms.MainForm.Label158.Text = ""
             End If
 
             If Tray = "0" = True Then
 
-                My.Forms.Form1.Label54.Visible = True
-                My.Forms.Form1.Label54.Text = System.IO.Directory.GetCurrentDirectory()
+                My.Forms.MainForm.Label54.Visible = True
+                My.Forms.MainForm.Label54.Text = System.IO.Directory.GetCurrentDirectory()
             ElseIf Tray = "1" = True Then
 
-                My.Forms.Form1.Label54.Visible = False
-                My.Forms.Form1.Label54.Text = ""
+                My.Forms.MainForm.Label54.Visible = False
+                My.Forms.MainForm.Label54.Text = ""
 
             End If
 
@@ -90,65 +90,65 @@ Public Class MainForm2
             Else
                 p = System.Diagnostics.Process.Start(AppPfad, apphilfe)
                 p.WaitForExit(1000)
-                My.Forms.Form1.Label138.Text = p.ExitCode
+                My.Forms.MainForm.Label138.Text = p.ExitCode
                 p.Close()
-                If My.Forms.Form1.Label138.Text = "1" = True Then
+                If My.Forms.MainForm.Label138.Text = "1" = True Then
 
                     MsgBox("qck ist ein Programm von einem 16-32 Bit, es führt Betriebssystem Aufrufe durch.Sehen sie sich einfach die eigenschaften an", MsgBoxStyle.Information, "Error")
 
-                ElseIf My.Forms.Form1.Label138.Text = "3" = True Then
+                ElseIf My.Forms.MainForm.Label138.Text = "3" = True Then
 
                     MsgBox("qck Error 3 Es konnte kein internes gerät in den laufenden Prozessl Handle geöffnet werden, vielleicht,weil kein laufender Handel ausgeführt war", MsgBoxStyle.Exclamation, "Error")
 
-                ElseIf My.Forms.Form1.Label138.Text = "2" = True Then
+                ElseIf My.Forms.MainForm.Label138.Text = "2" = True Then
 
                     MsgBox("qck ist nicht kompatibel. Das Datei Format ist nicht vortyiert", MsgBoxStyle.Exclamation, "Error")
 
-                ElseIf My.Forms.Form1.Label138.Text = "5" = True Then
+                ElseIf My.Forms.MainForm.Label138.Text = "5" = True Then
 
                     MsgBox("qck Error 5 Versuch auf zugriff einer verweigerten Methode", MsgBoxStyle.Critical, "Error")
 
-                ElseIf My.Forms.Form1.Label138.Text = "4" = True Then
+                ElseIf My.Forms.MainForm.Label138.Text = "4" = True Then
 
                     MsgBox("qck Error 4 Oft behebt neu installieren der CUI Version von BASIC das Memory Eraser , Zu wenig ressouce Variablen", MsgBoxStyle.Critical, "Error")
 
-                ElseIf My.Forms.Form1.Label138.Text = "7" = True Then
+                ElseIf My.Forms.MainForm.Label138.Text = "7" = True Then
 
                     MsgBox("qck Error 7 Konnte nicht festellen was wiederheregestellt ist als die Datei speicher wiederhergestellt wurde", MsgBoxStyle.Critical, "Error")
 
-                ElseIf My.Forms.Form1.Label138.Text = "6" = True Then
+                ElseIf My.Forms.MainForm.Label138.Text = "6" = True Then
 
                     MsgBox("qck Error 6 Ungüutiges tastenfeld Handle. Konnte das Handle eines Tastuenfeldes nicht schließen,er könnte bereits geschlossen sein", MsgBoxStyle.Critical, "Error")
 
-                ElseIf My.Forms.Form1.Label138.Text = "9" = True Then
+                ElseIf My.Forms.MainForm.Label138.Text = "9" = True Then
 
                     MsgBox("qck Error 9 qck erkennt keinen syntaktischen fehler in der  LOCK -Statement", MsgBoxStyle.Critical, "Error")
 
-                ElseIf My.Forms.Form1.Label138.Text = "8" = True Then
+                ElseIf My.Forms.MainForm.Label138.Text = "8" = True Then
 
                     MsgBox("qck Error 8 Archiv Problem konnte die Datenbank Tabelle nicht in Quick Basic einladen", MsgBoxStyle.Critical, "Error")
 
-                ElseIf My.Forms.Form1.Label138.Text = "3`" = True Then
+                ElseIf My.Forms.MainForm.Label138.Text = "3`" = True Then
 
                     MsgBox("qck Testfehler 3` Ist in der Entwicklung unbekannter Fehler aus dem Speicher gelesen", MsgBoxStyle.Critical, "Error")
 
-                ElseIf My.Forms.Form1.Label138.Text = "3I" = True Then
+                ElseIf My.Forms.MainForm.Label138.Text = "3I" = True Then
 
                     MsgBox("qck Testfehler 3I Ist in der Entwicklung unbekannter Fehler in den Speicher geschrieben wurde", MsgBoxStyle.Critical, "Error")
 
-                ElseIf My.Forms.Form1.Label138.Text = "3j" = True Then
+                ElseIf My.Forms.MainForm.Label138.Text = "3j" = True Then
 
                     MsgBox("qck Testfehler 3j Ist in der Entwicklung unbekannter Fehler zeitlich verweigert", MsgBoxStyle.Critical, "Error")
 
-                ElseIf My.Forms.Form1.Label138.Text = "3J" = True Then
+                ElseIf My.Forms.MainForm.Label138.Text = "3J" = True Then
 
                     MsgBox("qck Testfehler 3J Ist in der Entwicklung unbekannter Fehler Datei Seitenende wurde zufällig aufgerufen soviel auch ist erfüllt", MsgBoxStyle.Critical, "Error")
 
-                ElseIf My.Forms.Form1.Label138.Text = "3e" = True Then
+                ElseIf My.Forms.MainForm.Label138.Text = "3e" = True Then
 
                     MsgBox("qck Testfehler 3e Testfehler 3e = 32 Daten die keine Datei sind sollen gefunden werden. Setzt sich dieser Vorgang fort , so hilft oft Windows neuinstallieren", MsgBoxStyle.Critical, "Error")
 
-                ElseIf My.Forms.Form1.Label138.Text = "3f" = True Then
+                ElseIf My.Forms.MainForm.Label138.Text = "3f" = True Then
 
                     MsgBox("qck Testfehler 3f Schreibmodus unbekannt", MsgBoxStyle.Critical, "Error")
                 Else : MsgBox("qck Letzte Programm Sticht: ausgeführt", MsgBoxStyle.Critical, "Fehler")

@@ -24,7 +24,7 @@ Partial Public Class PartnerForm
         If SearchTextNCS = StringLookup.Decode("") Then TabControl1.TabPages.Remove(TabPage6)
 
         'checkboxen nach den Einstellungen aus OBDAVIO-Conf.exe.config abhaken:
-        Dim OptionsText As String = StringLookup.Decode("-") & My.Forms.Form1.TextBox36.Text & StringLookup.Decode("-")
+        Dim OptionsText As String = StringLookup.Decode("-") & My.Forms.MainForm.TextBox36.Text & StringLookup.Decode("-")
         '-----Alpha-Optionen: 
         '-M/MS: 
         If OptionsText.Contains(StringLookup.Decode("/Ĳȭ")) Then CheckBox49.Checked = True
