@@ -408,7 +408,6 @@ Partial Class MainForm
         Me.Label62.Location = New System.Drawing.Point(404, 380)
         Me.Label62.Size = New System.Drawing.Size(90, 13)
         Me.Label62.Text = "Label62"
-        Me.Label62.AutoSize = True
         Me.Label62.Name = "Label62"
         Me.Label62.TabIndex = 0
         '
@@ -498,7 +497,6 @@ Partial Class MainForm
         Me.Label29.Location = New System.Drawing.Point(6, 23)
         Me.Label29.Size = New System.Drawing.Size(56, 13)
         Me.Label29.Text = "Label29"
-        Me.Label29.AutoSize = True
         Me.Label29.Name = "Label29"
         Me.Label29.TabIndex = 8
         '
@@ -507,7 +505,6 @@ Partial Class MainForm
         Me.Label30.Location = New System.Drawing.Point(6, 49)
         Me.Label30.Size = New System.Drawing.Size(56, 13)
         Me.Label30.Text = "Label30"
-        Me.Label30.AutoSize = True
         Me.Label30.Name = "Label30"
         Me.Label30.TabIndex = 9
         '
@@ -516,7 +513,6 @@ Partial Class MainForm
         Me.Label31.Location = New System.Drawing.Point(6, 75)
         Me.Label31.Size = New System.Drawing.Size(56, 13)
         Me.Label31.Text = "Label31"
-        Me.Label31.AutoSize = True
         Me.Label31.Name = "Label31"
         Me.Label31.TabIndex = 10
         '
@@ -525,7 +521,6 @@ Partial Class MainForm
         Me.Label32.Location = New System.Drawing.Point(6, 101)
         Me.Label32.Size = New System.Drawing.Size(56, 13)
         Me.Label32.Text = "Label32"
-        Me.Label32.AutoSize = True
         Me.Label32.Name = "Label32"
         Me.Label32.TabIndex = 11
         '
@@ -534,7 +529,6 @@ Partial Class MainForm
         Me.Label33.Location = New System.Drawing.Point(6, 127)
         Me.Label33.Size = New System.Drawing.Size(56, 13)
         Me.Label33.Text = "Label33"
-        Me.Label33.AutoSize = True
         Me.Label33.Name = "Label33"
         Me.Label33.TabIndex = 12
         '
@@ -543,7 +537,6 @@ Partial Class MainForm
         Me.Label34.Location = New System.Drawing.Point(6, 153)
         Me.Label34.Size = New System.Drawing.Size(56, 13)
         Me.Label34.Text = "Label34"
-        Me.Label34.AutoSize = True
         Me.Label34.Name = "Label34"
         Me.Label34.TabIndex = 13
         '
@@ -552,7 +545,6 @@ Partial Class MainForm
         Me.Label35.Location = New System.Drawing.Point(6, 179)
         Me.Label35.Size = New System.Drawing.Size(56, 13)
         Me.Label35.Text = "Label35"
-        Me.Label35.AutoSize = True
         Me.Label35.Name = "Label35"
         Me.Label35.TabIndex = 14
         '
@@ -561,7 +553,6 @@ Partial Class MainForm
         Me.Label36.Location = New System.Drawing.Point(6, 205)
         Me.Label36.Size = New System.Drawing.Size(56, 13)
         Me.Label36.Text = "Label36"
-        Me.Label36.AutoSize = True
         Me.Label36.Name = "Label36"
         Me.Label36.TabIndex = 15
         '
@@ -651,7 +642,6 @@ Partial Class MainForm
         Me.Label21.Location = New System.Drawing.Point(6, 23)
         Me.Label21.Size = New System.Drawing.Size(56, 13)
         Me.Label21.Text = "Label21"
-        Me.Label21.AutoSize = True
         Me.Label21.Name = "Label21"
         Me.Label21.TabIndex = 8
         '
@@ -660,7 +650,6 @@ Partial Class MainForm
         Me.Label22.Location = New System.Drawing.Point(6, 49)
         Me.Label22.Size = New System.Drawing.Size(56, 13)
         Me.Label22.Text = "Label22"
-        Me.Label22.AutoSize = True
         Me.Label22.Name = "Label22"
         Me.Label22.TabIndex = 9
         '
@@ -669,7 +658,6 @@ Partial Class MainForm
         Me.Label23.Location = New System.Drawing.Point(6, 75)
         Me.Label23.Size = New System.Drawing.Size(56, 13)
         Me.Label23.Text = "Label23"
-        Me.Label23.AutoSize = True
         Me.Label23.Name = "Label23"
         Me.Label23.TabIndex = 10
         '
@@ -678,7 +666,6 @@ Partial Class MainForm
         Me.Label24.Location = New System.Drawing.Point(6, 101)
         Me.Label24.Size = New System.Drawing.Size(56, 13)
         Me.Label24.Text = "Label24"
-        Me.Label24.AutoSize = True
         Me.Label24.Name = "Label24"
         Me.Label24.TabIndex = 11
         '
@@ -687,7 +674,6 @@ Partial Class MainForm
         Me.Label25.Location = New System.Drawing.Point(6, 127)
         Me.Label25.Size = New System.Drawing.Size(56, 13)
         Me.Label25.Text = "Label25"
-        Me.Label25.AutoSize = True
         Me.Label25.Name = "Label25"
         Me.Label25.TabIndex = 12
         '
@@ -696,7 +682,6 @@ Partial Class MainForm
         Me.Label26.Location = New System.Drawing.Point(6, 153)
         Me.Label26.Size = New System.Drawing.Size(56, 13)
         Me.Label26.Text = "Label26"
-        Me.Label26.AutoSize = True
         Me.Label26.Name = "Label26"
         Me.Label26.TabIndex = 13
         '
@@ -705,7 +690,6 @@ Partial Class MainForm
         Me.Label27.Location = New System.Drawing.Point(6, 179)
         Me.Label27.Size = New System.Drawing.Size(56, 13)
         Me.Label27.Text = "Label27"
-        Me.Label27.AutoSize = True
         Me.Label27.Name = "Label27"
         Me.Label27.TabIndex = 14
         '
@@ -714,7 +698,6 @@ Partial Class MainForm
         Me.Label28.Location = New System.Drawing.Point(6, 205)
         Me.Label28.Size = New System.Drawing.Size(56, 13)
         Me.Label28.Text = "Label28"
-        Me.Label28.AutoSize = True
         Me.Label28.Name = "Label28"
         Me.Label28.TabIndex = 15
         '
@@ -1060,7 +1043,6 @@ Partial Class MainForm
         Me.Label173.Location = New System.Drawing.Point(404, 418)
         Me.Label173.Size = New System.Drawing.Size(90, 13)
         Me.Label173.Text = "Label173"
-        Me.Label173.AutoSize = True
         Me.Label173.Name = "Label173"
         Me.Label173.TabIndex = 38
         '
@@ -1085,7 +1067,6 @@ Partial Class MainForm
         Me.Label172.Location = New System.Drawing.Point(306, 418)
         Me.Label172.Size = New System.Drawing.Size(90, 13)
         Me.Label172.Text = "Label172"
-        Me.Label172.AutoSize = True
         Me.Label172.Name = "Label172"
         Me.Label172.TabIndex = 41
         '
@@ -1094,7 +1075,6 @@ Partial Class MainForm
         Me.Label171.Location = New System.Drawing.Point(208, 418)
         Me.Label171.Size = New System.Drawing.Size(90, 13)
         Me.Label171.Text = "Label171"
-        Me.Label171.AutoSize = True
         Me.Label171.Name = "Label171"
         Me.Label171.TabIndex = 42
         '
@@ -1111,7 +1091,6 @@ Partial Class MainForm
         Me.Label169.Location = New System.Drawing.Point(110, 418)
         Me.Label169.Size = New System.Drawing.Size(90, 13)
         Me.Label169.Text = "Label169"
-        Me.Label169.AutoSize = True
         Me.Label169.Name = "Label169"
         Me.Label169.TabIndex = 44
         '
@@ -1127,7 +1106,6 @@ Partial Class MainForm
         Me.Label168.Location = New System.Drawing.Point(12, 418)
         Me.Label168.Size = New System.Drawing.Size(90, 13)
         Me.Label168.Text = "Label168"
-        Me.Label168.AutoSize = True
         Me.Label168.Name = "Label168"
         Me.Label168.TabIndex = 46
         '
@@ -1136,7 +1114,6 @@ Partial Class MainForm
         Me.Label184.Location = New System.Drawing.Point(894, 418)
         Me.Label184.Size = New System.Drawing.Size(90, 13)
         Me.Label184.Text = "Label184"
-        Me.Label184.AutoSize = True
         Me.Label184.Name = "Label184"
         Me.Label184.TabIndex = 47
         '
@@ -1145,7 +1122,6 @@ Partial Class MainForm
         Me.Label177.Location = New System.Drawing.Point(698, 418)
         Me.Label177.Size = New System.Drawing.Size(90, 13)
         Me.Label177.Text = "Label177"
-        Me.Label177.AutoSize = True
         Me.Label177.Name = "Label177"
         Me.Label177.TabIndex = 48
         '
@@ -1154,7 +1130,6 @@ Partial Class MainForm
         Me.Label174.Location = New System.Drawing.Point(502, 418)
         Me.Label174.Size = New System.Drawing.Size(90, 13)
         Me.Label174.Text = "Label174"
-        Me.Label174.AutoSize = True
         Me.Label174.Name = "Label174"
         Me.Label174.TabIndex = 49
         '
@@ -1206,7 +1181,6 @@ Partial Class MainForm
         Me.Label188.Location = New System.Drawing.Point(306, 437)
         Me.Label188.Size = New System.Drawing.Size(90, 13)
         Me.Label188.Text = "Label188"
-        Me.Label188.AutoSize = True
         Me.Label188.Name = "Label188"
         Me.Label188.TabIndex = 53
         '
@@ -1215,7 +1189,6 @@ Partial Class MainForm
         Me.Label187.Location = New System.Drawing.Point(208, 437)
         Me.Label187.Size = New System.Drawing.Size(90, 13)
         Me.Label187.Text = "Label187"
-        Me.Label187.AutoSize = True
         Me.Label187.Name = "Label187"
         Me.Label187.TabIndex = 54
         '
@@ -1224,7 +1197,6 @@ Partial Class MainForm
         Me.Label186.Location = New System.Drawing.Point(110, 437)
         Me.Label186.Size = New System.Drawing.Size(90, 13)
         Me.Label186.Text = "Label186"
-        Me.Label186.AutoSize = True
         Me.Label186.Name = "Label186"
         Me.Label186.TabIndex = 55
         '
@@ -1233,7 +1205,6 @@ Partial Class MainForm
         Me.Label185.Location = New System.Drawing.Point(12, 437)
         Me.Label185.Size = New System.Drawing.Size(90, 13)
         Me.Label185.Text = "Label185"
-        Me.Label185.AutoSize = True
         Me.Label185.Name = "Label185"
         Me.Label185.TabIndex = 56
         '
@@ -1242,7 +1213,6 @@ Partial Class MainForm
         Me.Label183.Location = New System.Drawing.Point(796, 418)
         Me.Label183.Size = New System.Drawing.Size(90, 13)
         Me.Label183.Text = "Label183"
-        Me.Label183.AutoSize = True
         Me.Label183.Name = "Label183"
         Me.Label183.TabIndex = 57
         '
@@ -1251,7 +1221,6 @@ Partial Class MainForm
         Me.Label176.Location = New System.Drawing.Point(600, 418)
         Me.Label176.Size = New System.Drawing.Size(90, 13)
         Me.Label176.Text = "Label176"
-        Me.Label176.AutoSize = True
         Me.Label176.Name = "Label176"
         Me.Label176.TabIndex = 58
         '
@@ -1269,7 +1238,6 @@ Partial Class MainForm
         Me.Label189.Location = New System.Drawing.Point(404, 437)
         Me.Label189.Size = New System.Drawing.Size(90, 13)
         Me.Label189.Text = "Label189"
-        Me.Label189.AutoSize = True
         Me.Label189.Name = "Label189"
         Me.Label189.TabIndex = 60
         '
@@ -1285,7 +1253,6 @@ Partial Class MainForm
         Me.Label138.Location = New System.Drawing.Point(894, 380)
         Me.Label138.Size = New System.Drawing.Size(90, 13)
         Me.Label138.Text = "Label138"
-        Me.Label138.AutoSize = True
         Me.Label138.Name = "Label138"
         Me.Label138.TabIndex = 61
         '
@@ -1294,7 +1261,6 @@ Partial Class MainForm
         Me.Label158.Location = New System.Drawing.Point(110, 399)
         Me.Label158.Size = New System.Drawing.Size(90, 13)
         Me.Label158.Text = "Label158"
-        Me.Label158.AutoSize = True
         Me.Label158.Name = "Label158"
         Me.Label158.TabIndex = 62
         '
@@ -1303,7 +1269,6 @@ Partial Class MainForm
         Me.Label54.Location = New System.Drawing.Point(306, 380)
         Me.Label54.Size = New System.Drawing.Size(90, 13)
         Me.Label54.Text = "Label54"
-        Me.Label54.AutoSize = True
         Me.Label54.Name = "Label54"
         Me.Label54.TabIndex = 63
         '
@@ -1328,7 +1293,6 @@ Partial Class MainForm
         Me.Label133.Location = New System.Drawing.Point(796, 380)
         Me.Label133.Size = New System.Drawing.Size(90, 13)
         Me.Label133.Text = "Label133"
-        Me.Label133.AutoSize = True
         Me.Label133.Name = "Label133"
         Me.Label133.TabIndex = 66
         '
@@ -1337,7 +1301,6 @@ Partial Class MainForm
         Me.Label40.Location = New System.Drawing.Point(110, 380)
         Me.Label40.Size = New System.Drawing.Size(90, 13)
         Me.Label40.Text = "Label40"
-        Me.Label40.AutoSize = True
         Me.Label40.Name = "Label40"
         Me.Label40.TabIndex = 67
         '
@@ -1369,7 +1332,6 @@ Partial Class MainForm
         Me.Label53.Location = New System.Drawing.Point(208, 380)
         Me.Label53.Size = New System.Drawing.Size(90, 13)
         Me.Label53.Text = "Label53"
-        Me.Label53.AutoSize = True
         Me.Label53.Name = "Label53"
         Me.Label53.TabIndex = 71
         '
@@ -1413,7 +1375,6 @@ Partial Class MainForm
         Me.Label148.Location = New System.Drawing.Point(12, 399)
         Me.Label148.Size = New System.Drawing.Size(90, 13)
         Me.Label148.Text = "Label148"
-        Me.Label148.AutoSize = True
         Me.Label148.Name = "Label148"
         Me.Label148.TabIndex = 76
         '
@@ -1923,7 +1884,6 @@ Partial Class MainForm
         Me.Label3.Location = New System.Drawing.Point(12, 380)
         Me.Label3.Size = New System.Drawing.Size(90, 13)
         Me.Label3.Text = "Label3"
-        Me.Label3.AutoSize = True
         Me.Label3.Name = "Label3"
         Me.Label3.TabIndex = 113
         '
@@ -2229,7 +2189,6 @@ Partial Class MainForm
         Me.Label127.Location = New System.Drawing.Point(502, 380)
         Me.Label127.Size = New System.Drawing.Size(90, 13)
         Me.Label127.Text = "Label127"
-        Me.Label127.AutoSize = True
         Me.Label127.Name = "Label127"
         Me.Label127.TabIndex = 147
         '
@@ -2242,7 +2201,6 @@ Partial Class MainForm
         Me.Label128.Location = New System.Drawing.Point(600, 380)
         Me.Label128.Size = New System.Drawing.Size(90, 13)
         Me.Label128.Text = "Label128"
-        Me.Label128.AutoSize = True
         Me.Label128.Name = "Label128"
         Me.Label128.TabIndex = 148
         '
@@ -2251,7 +2209,6 @@ Partial Class MainForm
         Me.Label129.Location = New System.Drawing.Point(698, 380)
         Me.Label129.Size = New System.Drawing.Size(90, 13)
         Me.Label129.Text = "Label129"
-        Me.Label129.AutoSize = True
         Me.Label129.Name = "Label129"
         Me.Label129.TabIndex = 149
         '
@@ -2338,7 +2295,6 @@ Partial Class MainForm
         Me.Label160.Location = New System.Drawing.Point(306, 399)
         Me.Label160.Size = New System.Drawing.Size(90, 13)
         Me.Label160.Text = "Label160"
-        Me.Label160.AutoSize = True
         Me.Label160.Name = "Label160"
         Me.Label160.TabIndex = 160
         '
@@ -2347,7 +2303,6 @@ Partial Class MainForm
         Me.Label161.Location = New System.Drawing.Point(404, 399)
         Me.Label161.Size = New System.Drawing.Size(90, 13)
         Me.Label161.Text = "Label161"
-        Me.Label161.AutoSize = True
         Me.Label161.Name = "Label161"
         Me.Label161.TabIndex = 161
         '
@@ -2356,7 +2311,6 @@ Partial Class MainForm
         Me.Label166.Location = New System.Drawing.Point(894, 399)
         Me.Label166.Size = New System.Drawing.Size(90, 13)
         Me.Label166.Text = "Label166"
-        Me.Label166.AutoSize = True
         Me.Label166.Name = "Label166"
         Me.Label166.TabIndex = 162
         '
@@ -2365,7 +2319,6 @@ Partial Class MainForm
         Me.Label165.Location = New System.Drawing.Point(796, 399)
         Me.Label165.Size = New System.Drawing.Size(90, 13)
         Me.Label165.Text = "Label165"
-        Me.Label165.AutoSize = True
         Me.Label165.Name = "Label165"
         Me.Label165.TabIndex = 163
         '
@@ -2374,7 +2327,6 @@ Partial Class MainForm
         Me.Label164.Location = New System.Drawing.Point(698, 399)
         Me.Label164.Size = New System.Drawing.Size(90, 13)
         Me.Label164.Text = "Label164"
-        Me.Label164.AutoSize = True
         Me.Label164.Name = "Label164"
         Me.Label164.TabIndex = 164
         '
@@ -2383,7 +2335,6 @@ Partial Class MainForm
         Me.Label163.Location = New System.Drawing.Point(600, 399)
         Me.Label163.Size = New System.Drawing.Size(90, 13)
         Me.Label163.Text = "Label163"
-        Me.Label163.AutoSize = True
         Me.Label163.Name = "Label163"
         Me.Label163.TabIndex = 165
         '
@@ -2392,7 +2343,6 @@ Partial Class MainForm
         Me.Label162.Location = New System.Drawing.Point(502, 399)
         Me.Label162.Size = New System.Drawing.Size(90, 13)
         Me.Label162.Text = "Label162"
-        Me.Label162.AutoSize = True
         Me.Label162.Name = "Label162"
         Me.Label162.TabIndex = 166
         '
@@ -2544,7 +2494,6 @@ Partial Class MainForm
         Me.Label159.Location = New System.Drawing.Point(208, 399)
         Me.Label159.Size = New System.Drawing.Size(90, 13)
         Me.Label159.Text = "Label159"
-        Me.Label159.AutoSize = True
         Me.Label159.Name = "Label159"
         Me.Label159.TabIndex = 177
         '
