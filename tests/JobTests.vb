@@ -62,6 +62,7 @@ Public Class JobTests
                    Assert.All(shown, Sub(c) Assert.True(c.Visible, c.Name))
                    Assert.True(shipped.AutoScroll)
                    Assert.False(shipped.Panel2.Visible)
+                   Assert.Empty(Ui.Messages)
                    shipped.Dispose()
 
                    For Each flag As String In {"sp_nrtest_enable", "FumexHMI_Test_enable", "XZB_Test_enable", "HMI_Test_enable", "PraxisPC_ID", "Show_PraxisPC_ID", "ProgramNotes", "Main_Programm"}
