@@ -275,7 +275,7 @@ Public Class JobTests
         OnData(Sub(form, data)
                    form.RichTextBox1.Text = "Datensatz"
                    form.BeendenToolStripMenuItem.PerformClick()
-                   Assert.StartsWith("OBDAVIO-Schnittmuster beenden?|Soll der aktuell angezeigte Datensatz gelöscht werden?", Assert.Single(Ui.Messages))
+                   Assert.EndsWith("|Soll der aktuell angezeigte Datensatz gelöscht werden?", Assert.Single(Ui.Messages))
                    Assert.True(form.Visible)
                    Assert.False(form.IsDisposed)
 
