@@ -21,7 +21,7 @@ Partial Public Class MainForm
                 e.Handled = True
         End Select
     End Sub
-    Private Sub ClearGroupOne(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClearGroupOne(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button10.Click
         Try
             Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, MsgBoxStyle), StringLookup.GetText(""))
             If (result = MsgBoxResult.Yes) Then
@@ -46,7 +46,7 @@ Partial Public Class MainForm
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText(""))
         End Try
     End Sub
-    Private Sub ClearGroupTwo(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClearGroupTwo(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button11.Click
         Try
             Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, MsgBoxStyle), StringLookup.GetText(""))
             If (result = MsgBoxResult.Yes) Then
@@ -81,7 +81,7 @@ Partial Public Class MainForm
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText(""))
         End Try
     End Sub
-    Private Sub ClearGroupThree(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClearGroupThree(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button12.Click
         Try
             Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, MsgBoxStyle), StringLookup.GetText(""))
             If (result = MsgBoxResult.Yes) Then
@@ -116,7 +116,7 @@ Partial Public Class MainForm
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText(""))
         End Try
     End Sub
-    Private Sub ClearGroupFour(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClearGroupFour(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button13.Click
         Try
             Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, MsgBoxStyle), StringLookup.GetText(""))
             If (result = MsgBoxResult.Yes) Then
@@ -151,7 +151,7 @@ Partial Public Class MainForm
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText(""))
         End Try
     End Sub
-    Private Sub ClearGroupFive(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClearGroupFive(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button14.Click
         Try
             Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, MsgBoxStyle), StringLookup.GetText(""))
             If (result = MsgBoxResult.Yes) Then

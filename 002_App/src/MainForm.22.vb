@@ -84,7 +84,7 @@ Partial Public Class MainForm
         End Select
 
     End Sub
-    Private Sub OnDecimalKeyPress(sender As Object, e As Windows.Forms.KeyPressEventArgs)
+    Private Sub OnDecimalKeyPress(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles TextBox46.KeyPress
         Dim key = Asc(e.KeyChar)
         Select Case key = 8
             Case False
@@ -94,7 +94,7 @@ Partial Public Class MainForm
                 End Select
         End Select
     End Sub
-    Private Sub ValidatePrimaryIp(sender As Object, e As EventArgs)
+    Private Sub ValidatePrimaryIp(sender As Object, e As EventArgs) Handles TextBox46.Leave
         Try
             If TextBox46.TextLength > 0 Then
                 Dim addr As Net.IPAddress = Nothing
@@ -117,14 +117,14 @@ Partial Public Class MainForm
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub OnPrimaryIpLoad(sender As Object, e As EventArgs)
+    Private Sub OnPrimaryIpLoad(sender As Object, e As EventArgs) Handles TextBox46.TextChanged
         TextBox46.MaxLength = 15
         Select Case Button16.Enabled = True
             Case False
                 Button16.Enabled = True
         End Select
     End Sub
-    Private Sub OnIpDigitKeyPress(sender As Object, e As Windows.Forms.KeyPressEventArgs)
+    Private Sub OnIpDigitKeyPress(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles TextBox47.KeyPress
         Dim key = Asc(e.KeyChar)
         Select Case key = 8
             Case False
@@ -134,7 +134,7 @@ Partial Public Class MainForm
                 End Select
         End Select
     End Sub
-    Private Sub ValidateSecondaryIp(sender As Object, e As EventArgs)
+    Private Sub ValidateSecondaryIp(sender As Object, e As EventArgs) Handles TextBox47.Leave
         Try
             If TextBox47.TextLength > 0 Then
                 Dim addr As Net.IPAddress = Nothing
@@ -146,17 +146,17 @@ Partial Public Class MainForm
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub OnSecondaryIpLoad(sender As Object, e As EventArgs)
+    Private Sub OnSecondaryIpLoad(sender As Object, e As EventArgs) Handles TextBox47.TextChanged
         TextBox47.MaxLength = 15
         Select Case Button16.Enabled = True
             Case False
                 Button16.Enabled = True
         End Select
     End Sub
-    Private Sub OnBackupClick(sender As Object, e As EventArgs)
+    Private Sub OnBackupClick(sender As Object, e As EventArgs) Handles Button7.Click
         LoadEntry()
     End Sub
-    Private Sub OnRefreshClick2(sender As Object, e As EventArgs)
+    Private Sub OnRefreshClick2(sender As Object, e As EventArgs) Handles Button16.Click
         SaveEntry()
     End Sub
     Private Sub ApplyProfileChanges(sender As Object, e As EventArgs) Handles Button9.Click
@@ -209,7 +209,7 @@ Partial Public Class MainForm
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub RenameProfile(sender As Object, e As EventArgs)
+    Private Sub RenameProfile(sender As Object, e As EventArgs) Handles Button8.Click
         Select Case ComboBox7.SelectedIndex = 0
             Case True
                 MsgBox(StringLookup.uh(""), MsgBoxStyle.Exclamation, StringLookup.uh(""))

@@ -141,7 +141,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ConfirmOverwrite(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConfirmOverwrite(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
             Dim result As MsgBoxResult = MsgBox("Diese Einstellung im Beispiel unbedingt beibehalten! Wenn gelöscht wird, dann sollten die übrigen WebFTP-Einstellungen geleert werden. Neue Einstellungspaare können hinzugefügt werden, fest in der Düte bleibt dabei das Kennwort als Key-File [Ziffern und Buchstaben eintragen]! Dadurch gibt es keine Fremdorganisation unter den Namen der Einstellungen. Anmeldedaten gehören in ein Kennwort-Safe auch wenn es nur eine Datei ist. Möglicherweise kommen andere noch an diese Datei ran, deshalb das Safe-Programm für diese Datei verwenden [KeePass,Password Safe oder ähnliches]. FALSCHE LOGIN-Daten notieren. Quasi ein Verwirrspiel betrieben. Nicht immer alles kompicierter als nötig anstellen. Bitte seien Sie gewiss. Style und Profil, Acronis Profiles und Acronis Images auch! [GIT blabla halt]", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, "")
 
@@ -154,107 +154,107 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectColor00(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor00(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         ComboBox7.SelectedIndex = 0
     End Sub
 
-    Private Sub SelectColor01(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor01(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         ComboBox7.SelectedIndex = 1
     End Sub
 
-    Private Sub SelectColor02(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor02(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
         ComboBox7.SelectedIndex = 2
     End Sub
 
-    Private Sub SelectColor03(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor03(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
         ComboBox7.SelectedIndex = 3
     End Sub
 
-    Private Sub SelectColor04(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor04(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
         ComboBox7.SelectedIndex = 4
     End Sub
 
-    Private Sub SelectColor05(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor05(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
         ComboBox7.SelectedIndex = 5
     End Sub
 
-    Private Sub SelectColor06(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor06(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
         ComboBox7.SelectedIndex = 6
     End Sub
 
-    Private Sub SelectColor07(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor07(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.Click
         ComboBox7.SelectedIndex = 7
     End Sub
 
-    Private Sub SelectColor08(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor08(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox11.Click
         ComboBox7.SelectedIndex = 8
     End Sub
 
-    Private Sub SelectColor09(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor09(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox12.Click
         ComboBox7.SelectedIndex = 9
     End Sub
 
-    Private Sub SelectColor10(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor10(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.Click
         ComboBox7.SelectedIndex = 10
     End Sub
 
-    Private Sub SelectColor11(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor11(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
         ComboBox7.SelectedIndex = 11
     End Sub
 
-    Private Sub SelectColor12(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor12(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox15.Click
         ComboBox7.SelectedIndex = 12
     End Sub
 
-    Private Sub SelectColor13(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor13(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox16.Click
         ComboBox7.SelectedIndex = 13
     End Sub
 
-    Private Sub SelectColor14(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor14(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox17.Click
         ComboBox7.SelectedIndex = 14
     End Sub
 
-    Private Sub SelectColor15(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor15(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox18.Click
         ComboBox7.SelectedIndex = 15
     End Sub
 
-    Private Sub SelectColor16(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor16(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox19.Click
         ComboBox7.SelectedIndex = 16
     End Sub
 
-    Private Sub SelectColor17(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor17(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox20.Click
         ComboBox7.SelectedIndex = 17
     End Sub
 
-    Private Sub SelectColor18(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor18(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox21.Click
         ComboBox7.SelectedIndex = 18
     End Sub
 
-    Private Sub SelectColor19(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor19(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox22.Click
         ComboBox7.SelectedIndex = 19
     End Sub
 
-    Private Sub SelectColor20(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor20(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox23.Click
         ComboBox7.SelectedIndex = 20
     End Sub
 
-    Private Sub SelectColor21(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor21(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox24.Click
         ComboBox7.SelectedIndex = 21
     End Sub
 
-    Private Sub SelectColor22(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor22(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox25.Click
         ComboBox7.SelectedIndex = 22
     End Sub
 
-    Private Sub SelectColor23(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor23(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox26.Click
         ComboBox7.SelectedIndex = 23
     End Sub
 
-    Private Sub SelectColor24(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor24(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox27.Click
         ComboBox7.SelectedIndex = 24
     End Sub
 
-    Private Sub SelectColor25(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectColor25(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox28.Click
         ComboBox7.SelectedIndex = 25
     End Sub
 
@@ -410,11 +410,11 @@ Partial Public Class MainForm
         ComboBox9.SelectedIndex = 31
     End Sub
 
-    Private Sub RefreshInterface(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshInterface(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         Me.SaveSettings()
     End Sub
 
-    Private Sub ReplaceInFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReplaceInFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         Try
 
             Dim result As MsgBoxResult = MsgBox("Sind Sie sicher? Derzeitige Einstellungen überschreiben?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "Einstellungen überschreiben")

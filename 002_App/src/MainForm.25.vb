@@ -1,7 +1,7 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub LoadSettings(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox11.SelectedIndexChanged
         Try
             Dim hd As New IniFile
             hd.Pfad = UserPath + "TCS.CFG"
@@ -276,13 +276,13 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub PrimaryAddressEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrimaryAddressEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox48.Enter
         TextBox48.MaxLength = 15
         If Button25.Enabled = False Then
             Button25.Enabled = True
         End If
     End Sub
-    Private Sub PrimaryAddressKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub PrimaryAddressKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox48.KeyPress
         Select Case Asc(e.KeyChar)
             Case 48 To 57, 8, 46
             Case Else
@@ -290,7 +290,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub ValidatePrimaryAddress(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidatePrimaryAddress(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox48.Leave
         Try
             If TextBox48.TextLength > 0 Then
                 If Net.IPAddress.TryParse(TextBox48.Text, Nothing) Then
@@ -311,13 +311,13 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub SecondaryAddressEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SecondaryAddressEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox49.Enter
         TextBox49.MaxLength = 15
         If Button25.Enabled = False Then
             Button25.Enabled = True
         End If
     End Sub
-    Private Sub SecondaryAddressKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub SecondaryAddressKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox49.KeyPress
         Select Case Asc(e.KeyChar)
             Case 48 To 57, 8, 46
             Case Else
@@ -325,7 +325,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub ValidateSecondaryAddress(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateSecondaryAddress(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox49.Leave
         Try
             If TextBox49.TextLength > 0 Then
                 If Net.IPAddress.TryParse(TextBox49.Text, Nothing) Then

@@ -204,7 +204,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OpenForm21(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenForm21(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ErweiterteKonfigurationToolStripMenuItem.Click
 
         Form21.Show()
 
