@@ -330,7 +330,7 @@ Partial Public Class MainForm
             If PraxisPC_ID = "0" Then
                 TextBox47.Visible = True
                 Label40.Visible = True
-                PictureBox73.Visible = False
+                PictureBox73.Visible = True
             End If
             If Show_PraxisPC_ID = "1" Then
                 AutoScroll = False

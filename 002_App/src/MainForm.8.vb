@@ -28,10 +28,10 @@ Partial Public Class MainForm
                 Dim Dateiname As String = OpenFileDialog1.FileName
 
                 Select Case True
-                    Case Dateiname.Contains("*.conf")
+                    Case Dateiname.ToLower.EndsWith(".conf")
                         RichTextBox1.Text = File.ReadAllText(Dateiname, Encoding.GetEncoding(1252))
 
-                    Case Dateiname.Contains("*.txt")
+                    Case Dateiname.ToLower.EndsWith(".txt")
                         PasswordDialog.Show()
 
                     Case Else
