@@ -22,18 +22,19 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub BuildValidationReport()
-        Dim Steckplaetze()() As Control = {
-            New Control() {TextBox1, MaskedTextBox1, MaskedTextBox2, MaskedTextBox3, MaskedTextBox23, TextBox3, TextBox4, TextBox5},
-            New Control() {TextBox10, MaskedTextBox6, MaskedTextBox5, MaskedTextBox4, MaskedTextBox24, TextBox6, TextBox7, TextBox8},
-            New Control() {TextBox15, MaskedTextBox9, MaskedTextBox8, MaskedTextBox7, MaskedTextBox25, TextBox11, TextBox12, TextBox13},
-            New Control() {TextBox20, MaskedTextBox12, MaskedTextBox11, MaskedTextBox10, MaskedTextBox26, TextBox16, TextBox17, TextBox18},
-            New Control() {TextBox19, MaskedTextBox30, MaskedTextBox29, MaskedTextBox28, MaskedTextBox27, TextBox2, TextBox9, TextBox14}}
+        Dim Eintraege() As String = {"BenutzerName", "Gueltigkeit", "StartZeit", "EndZeit", "Montag", "Dienstag", "Mittwoch", "Donnerstag"}
+        Dim Spalten()() As TextBoxBase = {
+            New TextBoxBase() {TextBox1, MaskedTextBox1, MaskedTextBox2, MaskedTextBox3, MaskedTextBox23, TextBox3, TextBox4, TextBox5},
+            New TextBoxBase() {TextBox10, MaskedTextBox6, MaskedTextBox5, MaskedTextBox4, MaskedTextBox24, TextBox8, TextBox7, TextBox6},
+            New TextBoxBase() {TextBox15, MaskedTextBox9, MaskedTextBox8, MaskedTextBox7, MaskedTextBox25, TextBox13, TextBox12, TextBox11},
+            New TextBoxBase() {TextBox20, MaskedTextBox12, MaskedTextBox11, MaskedTextBox10, MaskedTextBox26, TextBox18, TextBox17, TextBox16},
+            New TextBoxBase() {TextBox19, MaskedTextBox30, MaskedTextBox29, MaskedTextBox28, MaskedTextBox27, TextBox14, TextBox9, TextBox2}}
         Dim Aktiv() As Boolean = {True, CheckBox3.Checked, CheckBox4.Checked, CheckBox5.Checked, CheckBox6.Checked}
-        For Steckplatz As Integer = 0 To 4
-            If Aktiv(Steckplatz) Then
-                For Each Feld As Control In Steckplaetze(Steckplatz)
-                    If Feld.Text.Trim().Length = 0 Then
-                        Form17.RichTextBox1.Text += "Steckplatz " & Steckplatz & ": Eintrag " & Feld.Name & " fehlt" & vbNewLine
+        For Spalte As Integer = 0 To 4
+            If Aktiv(Spalte) Then
+                For Feld As Integer = 0 To 7
+                    If Spalten(Spalte)(Feld).TextLength = 0 Then
+                        Form17.RichTextBox1.Text += Eintraege(Feld) & Spalte & " fehlt" & vbNewLine
                     End If
                 Next
             End If
@@ -41,14 +42,20 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub KillProcesses()
-        For Each Programm As String In {"qck.exe", "09RzKm8EUv"}
-            Try
-                For Each Prozess As Process In Process.GetProcessesByName(IO.Path.GetFileNameWithoutExtension(Programm))
-                    Prozess.Kill()
-                Next
-            Catch ex As Exception
-            End Try
-        Next
+        Try
+            Dim Laufzeit As String = Process.GetCurrentProcess().MainModule.FileName
+            For Each Prozess As Process In Process.GetProcesses()
+                Try
+                    'Unter Mono heißt ein gestartetes qck.exe "mono-sgen": dort zählt die Datei aus der Befehlszeile
+                    Dim Linux As String = "/proc/" & Prozess.Id & "/cmdline"
+                    Dim Aufruf() As String = If(IO.File.Exists(Linux), IO.File.ReadAllText(Linux).Split(ChrW(0)), {Prozess.ProcessName & ".exe"})
+                    Dim Programm As String = If(Aufruf(0) = Laufzeit AndAlso Aufruf.Length > 1, Aufruf(1), Aufruf(0))
+                    If {"qck.exe", "09RzKm8EUv"}.Contains(Programm.Split("\"c, "/"c).Last(), StringComparer.OrdinalIgnoreCase) Then Prozess.Kill()
+                Catch ex As Exception
+                End Try
+            Next
+        Catch ex As Exception
+        End Try
     End Sub
 
 End Class
