@@ -72,7 +72,11 @@ Module Kernel32
                 lines.Insert(e, lpKeyName & "=" & lpString)
             End If
         End If
-        File.WriteAllLines(lpFileName, lines, Ansi)
+        Try
+            File.WriteAllLines(lpFileName, lines, Ansi)
+        Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is UnauthorizedAccessException
+            Return 0
+        End Try
         Return 1
     End Function
 
