@@ -53,7 +53,7 @@ Public Class MainForm2
             System.IO.Directory.SetCurrentDirectory(MainForm.UserPath)
 
             Dim INI As New IniFile
-            INI.Pfad = MainForm.UserPath + "Config.ini"
+            INI.Pfad = MainForm.UserPath + "config.ini"
             Dim m = INI.ReadIniValue("Fenster", "Visible", "", 1024)
             Dim Minimum = INI.ReadIniValue("Fenster", "Chrono", "", 1024)
             Dim Tray = INI.ReadIniValue("Fenster", "Tray", "", 1024)
