@@ -212,15 +212,15 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub SingleSettingsFieldsRunToTheErrorOfTheirHiddenFile()
-        ' TextBox27–31 save into UserPath & a hidden name (MainForm.23.vb): typing ends in the code's error box.
+    Public Sub SingleSettingsFieldsFilterAndLimitWhatIsTyped()
+        ' TextBox27–31 save into UserPath & a hidden name (MainForm.23.vb): the profile API refuses that write without a box.
         OnData(Sub(form, data)
                    Dim key As New KeyPressEventArgs("g"c)
                    Raise(form.TextBox27, "OnKeyPress", key)
                    Assert.True(key.Handled)
                    form.TextBox27.Text = "AF"
                    Assert.Equal(4, form.TextBox27.MaxLength)
-                   Assert.StartsWith("|", Assert.Single(Ui.Messages))
+                   Assert.Empty(Ui.Messages)
 
                    Ui.Messages.Clear()
                    form.TextBox31.Text = "abc"
