@@ -111,7 +111,7 @@ Public Class MainFormWiringTests
                          form.MaskedTextBox13.Text = "5"
                          form.TextBox36.Text = "4"
                          form.Button16.PerformClick()
-                         Dim stations As String = File.ReadAllText(data & "$Config/@OBDAVIO@.at")
+                         Dim stations As String = File.ReadAllText(Directory.GetFiles(data & "$Config", "*.at").Single())
                          Assert.Contains("[ST_PRESSURE3]", stations)
                          Assert.Contains("Name_2=17", stations)
                          Assert.Contains("Formel_Wert=#5#", stations)
@@ -135,7 +135,7 @@ Public Class MainFormWiringTests
                          form.TextBox38.Text = "12"
                          form.TextBox22.Text = "5"
                          form.Button7.PerformClick()
-                         Dim stations As String = File.ReadAllText(data & "$Config/@OBDAVIO@.at")
+                         Dim stations As String = File.ReadAllText(Directory.GetFiles(data & "$Config", "*.at").Single())
                          Assert.Contains("[ST_PRESSURE5]", stations)
                          Assert.Contains("Name_2=12", stations)
                          Assert.Contains("V1=230", stations)
