@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Microsoft.Win32
 
 ''' <summary>The main window's jobs that the other test files leave: start, menus, timers, slots, fields, log viewer.</summary>
@@ -6,37 +5,9 @@ Public Class JobTests
 
     Private Shared ReadOnly AppDir As String = Path.GetDirectoryName(GetType(Global.App.MainForm).Assembly.Location)
 
-    ''' <summary>Raises a control's (or timer's) event through its protected On... method, as the control itself does.</summary>
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {e})
-    End Sub
-
     Private Shared Function Ini(ByVal file As String) As Global.App.IniFile
         Return New Global.App.IniFile With {.Pfad = file}
     End Function
-
-    ''' <summary>Starts the main window on a fresh Data copy and runs the job on it; UserPath, the working folder and the forms are restored after.</summary>
-    Private Shared Sub OnData(ByVal job As Action(Of Global.App.MainForm, String))
-        Ui.Run(Sub()
-                   Dim saved As String = Global.App.MainForm.UserPath
-                   Dim cwd As String = Directory.GetCurrentDirectory()
-                   Dim form = Global.App.My.MyProject.Forms.MainForm
-                   Dim data As String = Ui.NewDataFolder()
-                   Ui.Messages.Clear()
-                   Try
-                       form.Show()
-                       Global.App.MainForm.UserPath = data
-                       job(form, data)
-                   Finally
-                       Ui.Answer = DialogResult.No
-                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                           f.Dispose()
-                       Next
-                       Global.App.MainForm.UserPath = saved
-                       Directory.SetCurrentDirectory(cwd)
-                   End Try
-               End Sub)
-    End Sub
 
     ''' <summary>Starts the main window with config.cfg beside the exe naming a registry key whose Custom_Template_Path is the data folder.</summary>
     Private Shared Function StartFrom(ByVal data As String) As Global.App.MainForm
@@ -56,7 +27,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub StartAppliesEachInstallFlagGroupOfTheRegistryUserPath()
-        OnData(Sub(shipped, data)
+        Ui.WithMainForm(Sub(shipped, data)
                    Dim shown As Control() = {shipped.TextBox36, shipped.TextBox30, shipped.Label133, shipped.PictureBox91, shipped.Label138,
                                              shipped.Label53, shipped.TextBox47, shipped.Label40, shipped.Label148, shipped.TextBox49, shipped.PictureBox2}
                    Assert.All(shown, Sub(c) Assert.True(c.Visible, c.Name))
@@ -84,7 +55,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub StartOffersTheNewerStartupFileAndNoKeepsTheWindow()
-        OnData(Sub(shipped, data)
+        Ui.WithMainForm(Sub(shipped, data)
                    shipped.Dispose()
                    Dim offer As String = Path.Combine(Path.GetTempPath(), "apptest_" & Guid.NewGuid().ToString("N") & ".nr")
                    File.WriteAllText(offer, "[Device_Update_Check]" & vbCrLf & "Version=2.0.0" & vbCrLf & "File=neu.exe" & vbCrLf)
@@ -103,7 +74,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub NeuLoadsTheConfigurationAndAsksFirstWhileARecordIsShown()
-        OnData(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                    form.RichTextBox1.Text = "Datensatz"
                    form.NeuToolStripMenuItem.PerformClick()
                    Assert.Equal("Configurator Fehler|Möchten sie die Konfiguration mit Fehlern speichern?", Assert.Single(Ui.Messages))
@@ -121,11 +92,11 @@ Public Class JobTests
 
     <Fact>
     Public Sub Timer3TickShowsCountsInterlocksUsersDbAndAutoadmin()
-        OnData(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                    form.RichTextBox1.Text = "eins" & vbLf & "zwei"
                    form.TextBox7.Text = "7"
                    form.ComboBox1.SelectedIndex = 0
-                   Raise(form.Timer3, "OnTick", EventArgs.Empty)
+                   Ui.Raise(form.Timer3, "OnTick", EventArgs.Empty)
                    Assert.Equal("2", form.Label160.Text)
                    Assert.Equal("9", form.Label161.Text)
                    Assert.True(form.SpeichernUnterToolStripMenuItem.Enabled)
@@ -135,7 +106,7 @@ Public Class JobTests
                    Assert.True(form.Timer3.Enabled)
 
                    File.Delete(data & "Users.db")
-                   Raise(form.Timer3, "OnTick", EventArgs.Empty)
+                   Ui.Raise(form.Timer3, "OnTick", EventArgs.Empty)
                    Assert.False(form.Timer3.Enabled)
                    Assert.StartsWith("|", Assert.Single(Ui.Messages))
                End Sub)
@@ -143,23 +114,23 @@ Public Class JobTests
 
     <Fact>
     Public Sub Timer4RelayTickLocksThePartnerBoxAndARelayLedSelectsSlotB()
-        OnData(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                    Ini(data & "Link_R\relaisserver.ini").WriteIniValue("Relais Telegrammschnittstelle", "Relais2aktiv", "1")
                    Dim partner = Global.App.My.MyProject.Forms.PartnerForm
-                   Raise(form.Timer4, "OnTick", EventArgs.Empty)
+                   Ui.Raise(form.Timer4, "OnTick", EventArgs.Empty)
                    Assert.True(partner.CheckBox49.Enabled)
                    Assert.False(partner.CheckBox48.Enabled)
                    Assert.Empty(Ui.Messages)
                    partner.Dispose()
 
-                   Raise(form.PictureBox64, "OnClick", EventArgs.Empty)
+                   Ui.Raise(form.PictureBox64, "OnClick", EventArgs.Empty)
                    Assert.Equal(3, form.ComboBox9.SelectedIndex)
                End Sub)
     End Sub
 
     <Fact>
     Public Sub SlotModesAndSwitchesWriteTheirSettings()
-        OnData(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                    form.ComboBox1.SelectedIndex = 2
                    Assert.StartsWith("J", Ini(data & Global.App.SX.exp_datei).ReadIniValue(Global.App.SX.sa_ex, Global.App.SX.ea_ex))
 
@@ -192,21 +163,21 @@ Public Class JobTests
 
     <Fact>
     Public Sub GridFieldSavesOnLeaveAndFiltersItsKeys()
-        OnData(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                    Dim key As New KeyPressEventArgs("%"c)
-                   Raise(form.TextBox1, "OnKeyPress", key)
+                   Ui.Raise(form.TextBox1, "OnKeyPress", key)
                    Assert.True(key.Handled)
                    key = New KeyPressEventArgs("b"c)
-                   Raise(form.TextBox1, "OnKeyPress", key)
+                   Ui.Raise(form.TextBox1, "OnKeyPress", key)
                    Assert.False(key.Handled)
 
                    form.TextBox1.Text = "AB12"
-                   Raise(form.TextBox1, "OnLeave", EventArgs.Empty)
+                   Ui.Raise(form.TextBox1, "OnLeave", EventArgs.Empty)
                    Dim user = Ini(data & "User.conf")
                    Assert.Equal("#AB12#", user.ReadIniValue("EW_Netto", "Ortnr"))
                    Assert.Equal(6, form.TextBox1.MaxLength)
                    form.TextBox1.Clear()
-                   Raise(form.TextBox1, "OnLeave", EventArgs.Empty)
+                   Ui.Raise(form.TextBox1, "OnLeave", EventArgs.Empty)
                    Assert.Equal("-", user.ReadIniValue("EW_Netto", "Ortnr", "-"))
                End Sub)
     End Sub
@@ -214,9 +185,9 @@ Public Class JobTests
     <Fact>
     Public Sub SingleSettingsFieldsFilterAndLimitWhatIsTyped()
         ' TextBox27–31 save into UserPath & a hidden name (MainForm.23.vb): the profile API refuses that write without a box.
-        OnData(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                    Dim key As New KeyPressEventArgs("g"c)
-                   Raise(form.TextBox27, "OnKeyPress", key)
+                   Ui.Raise(form.TextBox27, "OnKeyPress", key)
                    Assert.True(key.Handled)
                    form.TextBox27.Text = "AF"
                    Assert.Equal(4, form.TextBox27.MaxLength)
@@ -224,7 +195,7 @@ Public Class JobTests
 
                    Ui.Messages.Clear()
                    form.TextBox31.Text = "abc"
-                   Raise(form.TextBox31, "OnLeave", EventArgs.Empty)
+                   Ui.Raise(form.TextBox31, "OnLeave", EventArgs.Empty)
                    Assert.Equal("ABC", form.TextBox31.Text)
                    Assert.Equal(35, form.TextBox31.MaxLength)
                End Sub)
@@ -232,22 +203,22 @@ Public Class JobTests
 
     <Fact>
     Public Sub LogViewerShowsThePostfixLog()
-        OnData(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                    File.WriteAllText(data & "conf\postfix\Log.txt", "Zeile 1")
-                   Raise(form.PictureBox79, "OnClick", EventArgs.Empty)
+                   Ui.Raise(form.PictureBox79, "OnClick", EventArgs.Empty)
                    Dim viewer = Global.App.My.MyProject.Forms.Form19
                    Assert.True(viewer.Visible)
                    Assert.Equal("Zeile 1", viewer.RichTextBox1.Text)
 
                    File.Delete(data & "conf\postfix\Log.txt")
-                   Raise(form.PictureBox79, "OnClick", EventArgs.Empty)
+                   Ui.Raise(form.PictureBox79, "OnClick", EventArgs.Empty)
                    Assert.StartsWith("Lesen der Postfix-Log-Datei|", Assert.Single(Ui.Messages))
                End Sub)
     End Sub
 
     <Fact>
     Public Sub ExpertViewAddsAndRemovesTabPage1()
-        OnData(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                    Assert.False(form.ExpertenAnsichtToolStripMenuItem.Enabled)
                    form.ExpertenAnsichtToolStripMenuItem.Enabled = True
                    form.ExpertenAnsichtToolStripMenuItem.PerformClick()
@@ -261,9 +232,9 @@ Public Class JobTests
     <Fact>
     Public Sub HandbookMenuF1AndRemoteSupportRunToTheirErrorBox()
         ' The handbook's name is read from a hidden file and key (MainForm.3.vb): each way ends in the code's error box.
-        OnData(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                    form.HandbuchÖffnenF1ToolStripMenuItem.PerformClick()
-                   Raise(form, "OnKeyDown", New KeyEventArgs(Keys.F1))
+                   Ui.Raise(form, "OnKeyDown", New KeyEventArgs(Keys.F1))
                    form.TASRemoteSupportStartenToolStripMenuItem.PerformClick()
                    Dim failures = Ui.Messages.Where(Function(m) m.StartsWith("|" & data & "#įȡ")).ToList()
                    Assert.Equal(3, failures.Count)
@@ -272,7 +243,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub ClosingAsksWhileARecordIsShownAndNoKeepsTheWindow()
-        OnData(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                    form.RichTextBox1.Text = "Datensatz"
                    form.BeendenToolStripMenuItem.PerformClick()
                    Assert.EndsWith("|Soll der aktuell angezeigte Datensatz gelöscht werden?", Assert.Single(Ui.Messages))
@@ -287,7 +258,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub ExtrasAndInfoOpenTheirWindows()
-        OnData(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                    form.KonfigurationsTestToolStripMenuItem.PerformClick()
                    Assert.True(Global.App.My.MyProject.Forms.MainForm2.Visible)
                    form.TCPTestToolStripMenuItem.PerformClick()
@@ -304,14 +275,14 @@ Public Class JobTests
     <Fact>
     Public Sub KonfigurationstestAndSpeichernUnterRunToTheErrorOfTheirHiddenTool()
         ' Both tools' names are hidden (MainForm.3.vb "09RzKm8EUv", MainForm.9.vb ""): each ends in the code's error box.
-        OnData(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                    form.RichTextBox1.Text = "Datensatz"
                    form.KonfigurationsTestToolStripMenuItem.PerformClick()
                    Assert.StartsWith("|", Ui.Messages.Last())
                    Assert.False(Global.App.My.MyProject.Forms.MainForm2.Visible)
 
                    Ui.Messages.Clear()
-                   Raise(form.Timer3, "OnTick", EventArgs.Empty)
+                   Ui.Raise(form.Timer3, "OnTick", EventArgs.Empty)
                    form.SpeichernUnterToolStripMenuItem.PerformClick()
                    form.Timer1.Stop()
                    Assert.StartsWith("|", Ui.Messages.Last())

@@ -3,35 +3,9 @@ Imports System.Reflection
 ''' <summary>The jobs of MainForm that its wired handlers and written methods make reachable.</summary>
 Public Class MainFormWiringTests
 
-    ''' <summary>Shows MainForm on a fresh copy of Data (as UserPath) and disposes every form afterwards.</summary>
-    Private Shared Sub WithMainForm(ByVal steps As Action(Of Global.App.MainForm, String))
-        Ui.Run(Sub()
-                   Dim saved As String = Global.App.MainForm.UserPath
-                   Dim form = Global.App.My.MyProject.Forms.MainForm
-                   Dim data As String = Nothing
-                   Try
-                       form.Show()
-                       data = Ui.NewDataFolder()
-                       Global.App.MainForm.UserPath = data
-                       steps(form, data)
-                   Finally
-                       Ui.Answer = DialogResult.No
-                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                           f.Dispose()
-                       Next
-                       Global.App.MainForm.UserPath = saved
-                       If data IsNot Nothing Then Directory.Delete(data, True)
-                   End Try
-               End Sub)
-    End Sub
-
-    Private Shared Sub Click(ByVal control As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub DatensatzSchliessenUndoesTheLoadedRecordOnYes()
-        WithMainForm(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                          form.RichTextBox1.Text = "[Interval]"
                          form.TabControl1.Visible = True
                          form.ExpertenAnsichtToolStripMenuItem.Enabled = True
@@ -51,7 +25,7 @@ Public Class MainFormWiringTests
 
     <Fact>
     Public Sub DatentransferReportsMissingEntriesOfActiveColumnsElseOpensForm3()
-        WithMainForm(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                          form.RichTextBox1.Text = "[Interval]"
                          For Each box As TextBoxBase In {form.TextBox1, form.MaskedTextBox1, form.MaskedTextBox3, form.MaskedTextBox23, form.TextBox3, form.TextBox4, form.TextBox5}
                              box.Text = "1"
@@ -77,17 +51,17 @@ Public Class MainFormWiringTests
 
     <Fact>
     Public Sub LedClickSelectsItsStationSlot()
-        WithMainForm(Sub(form, data)
-                         Click(form.PictureBox28)
+        Ui.WithMainForm(Sub(form, data)
+                         Ui.Raise(form.PictureBox28, "OnClick", EventArgs.Empty)
                          Assert.Equal(25, form.ComboBox7.SelectedIndex)
-                         Click(form.PictureBox3)
+                         Ui.Raise(form.PictureBox3, "OnClick", EventArgs.Empty)
                          Assert.Equal(0, form.ComboBox7.SelectedIndex)
                      End Sub)
     End Sub
 
     <Fact>
     Public Sub ClearGroupClearsItsColumnOnYesThenStopsAtTheHiddenFileName()
-        WithMainForm(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                          Dim column = {form.TextBox15, form.MaskedTextBox9, form.MaskedTextBox8, form.MaskedTextBox7, form.MaskedTextBox25, form.TextBox13, form.TextBox12, form.TextBox11}
                          For Each box As TextBoxBase In column
                              box.Text = "1"
@@ -104,7 +78,7 @@ Public Class MainFormWiringTests
 
     <Fact>
     Public Sub StationASavesToTheStationFileAndDeleteClearsTheEditor()
-        WithMainForm(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                          form.ComboBox7.SelectedIndex = 2
                          form.ComboBox6.SelectedIndex = 1
                          form.TextBox37.Text = "17"
@@ -129,7 +103,7 @@ Public Class MainFormWiringTests
 
     <Fact>
     Public Sub StationBSavesToTheStationFile()
-        WithMainForm(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                          form.ComboBox9.SelectedIndex = 4
                          form.ComboBox8.SelectedIndex = 1
                          form.TextBox38.Text = "12"
@@ -146,7 +120,7 @@ Public Class MainFormWiringTests
 
     <Fact>
     Public Sub TemplateEditorLoadsFromTcsCfgAndSavesToConfigIni()
-        WithMainForm(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                          File.WriteAllText(data & "TCS.CFG", "[Arena]" & vbCrLf & "HDD Ardiyesi=10.0.0.1" & vbCrLf & "HDD Zip=10.0.0.2" & vbCrLf & "HDD Select=0" & vbCrLf)
                          form.ComboBox11.SelectedIndex = 1
                          Assert.Equal("10.0.0.1", form.TextBox48.Text)
@@ -169,7 +143,7 @@ Public Class MainFormWiringTests
 
     <Fact>
     Public Sub OeffnenLoadsTheChosenConfFileIntoTheForm()
-        WithMainForm(Sub(form, data)
+        Ui.WithMainForm(Sub(form, data)
                          Dim record As String = data & "Station.conf"
                          File.WriteAllText(record, "[Remote Dynamisch]" & vbCrLf & "BenutzerName0=anna" & vbCrLf & "[Interval]" & vbCrLf & "StartZeit0=08:00" & vbCrLf)
                          ' Mono's file dialog is a form of its own: type the name and press Open, as a user does.

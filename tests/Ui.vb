@@ -79,4 +79,41 @@ Public Module Ui
         Return target
     End Function
 
+    ''' <summary>Raises a control's (or timer's) event through its protected On... method, as the control itself does.</summary>
+    Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {e})
+    End Sub
+
+    ''' <summary>Runs the test with a fresh copy of the Data folder as UserPath; UserPath, the working folder and the folder are restored after.</summary>
+    Public Sub WithDataFolder(ByVal test As Action(Of String))
+        Dim savedPath As String = Global.App.MainForm.UserPath
+        Dim savedDirectory As String = Directory.GetCurrentDirectory()
+        Dim data As String = NewDataFolder()
+        Global.App.MainForm.UserPath = data
+        Try
+            test(data)
+        Finally
+            Directory.SetCurrentDirectory(savedDirectory)
+            Global.App.MainForm.UserPath = savedPath
+            Directory.Delete(data, True)
+        End Try
+    End Sub
+
+    ''' <summary>Starts the main window, then runs the steps on the UI thread with a fresh Data copy as UserPath; every form is disposed after.</summary>
+    Public Sub WithMainForm(ByVal steps As Action(Of Global.App.MainForm, String))
+        Run(Sub()
+                Dim form = Global.App.My.MyProject.Forms.MainForm
+                Messages.Clear()
+                Try
+                    form.Show()
+                    WithDataFolder(Sub(data) steps(form, data))
+                Finally
+                    Answer = DialogResult.No
+                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        f.Dispose()
+                    Next
+                End Try
+            End Sub)
+    End Sub
+
 End Module

@@ -1,32 +1,15 @@
-Imports System.Reflection
-
 Public Class WindowsTests
 
     ''' <summary>Drops a file onto the control as Explorer does (the control's DragDrop event).</summary>
     Private Shared Sub DropFile(ByVal target As Control, ByVal file As String)
         Dim data As New DataObject(DataFormats.FileDrop, New String() {file})
         Dim args As New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
-        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {args})
-    End Sub
-
-    ''' <summary>Runs the test on a fresh copy of the Data folder as UserPath.</summary>
-    Private Shared Sub WithDataFolder(ByVal test As Action(Of String))
-        Dim savedPath As String = Global.App.MainForm.UserPath
-        Dim savedDirectory As String = Directory.GetCurrentDirectory()
-        Dim data As String = Ui.NewDataFolder()
-        Global.App.MainForm.UserPath = data
-        Try
-            test(data)
-        Finally
-            Directory.SetCurrentDirectory(savedDirectory)
-            Global.App.MainForm.UserPath = savedPath
-            Directory.Delete(data, True)
-        End Try
+        Ui.Raise(target, "OnDragDrop", args)
     End Sub
 
     <Fact>
     Public Sub ToolsDroppedBatRunsQckAndReportsExitZero()
-        WithDataFolder(Sub(data)
+        Ui.WithDataFolder(Sub(data)
                            File.WriteAllText(data & "Test.bat", "ECHO Konfigurationstest", Text.Encoding.GetEncoding(1252))
                            Dim start As Integer = Ui.Messages.Count
                            Ui.Run(Sub()
@@ -54,7 +37,7 @@ Public Class WindowsTests
 
     <Fact>
     Public Sub ToolsWithoutCommandKeepsAusfuehrenDisabled()
-        WithDataFolder(Sub(data)
+        Ui.WithDataFolder(Sub(data)
                            File.WriteAllText(data & "Befehl.txt", "ECHO kein Batch")
                            Ui.Run(Sub()
                                       Dim tools = Global.App.My.MyProject.Forms.MainForm2
@@ -94,7 +77,7 @@ Public Class WindowsTests
 
     <Fact>
     Public Sub PasswordDialogEmptyPasswordShowsMessageAndDecryptsNothing()
-        WithDataFolder(Sub(data)
+        Ui.WithDataFolder(Sub(data)
                            File.WriteAllText(data & "Export.txt", "verschlüsselt")
                            Dim start As Integer = Ui.Messages.Count
                            Ui.Run(Sub()
