@@ -1,5 +1,6 @@
 ' Stand-in for the Windows profile API of kernel32 (GetPrivateProfileString / WritePrivateProfileString),
-' which Mono does not have. IniFile's calls bind to this module. Files are read and written in code page 1252.
+' which Mono does not have. IniFile's calls bind to this module. Files are read and written in code page 1252;
+' names are matched as the Ansi marshalling hands them to the API, converted to code page 1252.
 Imports System.IO
 Imports System.Text
 
@@ -7,10 +8,14 @@ Module Kernel32
 
     Private ReadOnly Ansi As Encoding = Encoding.GetEncoding(1252)
 
+    Private Function AnsiText(ByVal text As String) As String
+        Return If(text Is Nothing, Nothing, Ansi.GetString(Ansi.GetBytes(text)))
+    End Function
+
     Private Function FindSection(ByVal lines As List(Of String), ByVal section As String) As Integer
         For i As Integer = 0 To lines.Count - 1
             Dim t As String = lines(i).Trim()
-            If t.StartsWith("[") AndAlso t.EndsWith("]") AndAlso String.Equals(t.Substring(1, t.Length - 2).Trim(), section, StringComparison.OrdinalIgnoreCase) Then Return i
+            If t.StartsWith("[") AndAlso t.EndsWith("]") AndAlso String.Equals(t.Substring(1, t.Length - 2).Trim(), AnsiText(section), StringComparison.OrdinalIgnoreCase) Then Return i
         Next
         Return -1
     End Function
@@ -26,7 +31,7 @@ Module Kernel32
     Private Function FindKey(ByVal lines As List(Of String), ByVal start As Integer, ByVal key As String) As Integer
         For i As Integer = start + 1 To SectionEnd(lines, start) - 1
             Dim eq As Integer = lines(i).IndexOf("="c)
-            If eq > 0 AndAlso String.Equals(lines(i).Substring(0, eq).Trim(), key, StringComparison.OrdinalIgnoreCase) Then Return i
+            If eq >= 0 AndAlso String.Equals(lines(i).Substring(0, eq).Trim(), AnsiText(key), StringComparison.OrdinalIgnoreCase) Then Return i
         Next
         Return -1
     End Function
@@ -51,6 +56,7 @@ Module Kernel32
 
     Public Function WritePrivateProfileString(ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
         Dim lines As List(Of String) = ReadLines(lpFileName)
+        Dim before As String() = lines.ToArray()
         Dim s As Integer = FindSection(lines, lpAppName)
         If lpKeyName Is Nothing Then
             If s >= 0 Then lines.RemoveRange(s, SectionEnd(lines, s) - s)
@@ -72,6 +78,7 @@ Module Kernel32
                 lines.Insert(e, lpKeyName & "=" & lpString)
             End If
         End If
+        If lines.SequenceEqual(before) Then Return 1
         Try
             File.WriteAllLines(lpFileName, lines, Ansi)
         Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is UnauthorizedAccessException

@@ -118,4 +118,20 @@ Public Class IniFileTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub NamesOutside1252AndTheEmptyKeyAreReplacedAndADeleteWritesNoFile()
+        WithIni(Sub(ini)
+                    ini.DeleteValue("Temp", "Wert")
+                    ini.DeleteIniKey("Temp", "Wert")
+                    Assert.False(File.Exists(ini.Pfad))
+                    For Each value As String In {"#Nr77#", "#Wert.1-xy#"}
+                        ini.WriteValue("Abschnitt", "Vαβγ", value)
+                        ini.WriteIniValue("", "", value)
+                    Next
+                    Assert.Equal("#Wert.1-xy#", ini.ReadValue("Abschnitt", "Vαβγ"))
+                    Assert.Equal("#Wert.1-xy#", ini.ReadIniValue("", ""))
+                    Assert.Equal(4, File.ReadAllLines(ini.Pfad).Length)
+                End Sub)
+    End Sub
+
 End Class
