@@ -15,7 +15,7 @@ Module Kernel32
     Private Function FindSection(ByVal lines As List(Of String), ByVal section As String) As Integer
         For i As Integer = 0 To lines.Count - 1
             Dim t As String = lines(i).Trim()
-            If t.StartsWith("[") AndAlso t.EndsWith("]") AndAlso String.Equals(t.Substring(1, t.Length - 2).Trim(), AnsiText(section), StringComparison.OrdinalIgnoreCase) Then Return i
+            If t.StartsWith("[") AndAlso t.EndsWith("]") AndAlso String.Equals(t.Substring(1, t.Length - 2).Trim(), section, StringComparison.OrdinalIgnoreCase) Then Return i
         Next
         Return -1
     End Function
@@ -31,7 +31,7 @@ Module Kernel32
     Private Function FindKey(ByVal lines As List(Of String), ByVal start As Integer, ByVal key As String) As Integer
         For i As Integer = start + 1 To SectionEnd(lines, start) - 1
             Dim eq As Integer = lines(i).IndexOf("="c)
-            If eq >= 0 AndAlso String.Equals(lines(i).Substring(0, eq).Trim(), AnsiText(key), StringComparison.OrdinalIgnoreCase) Then Return i
+            If eq >= 0 AndAlso String.Equals(lines(i).Substring(0, eq).Trim(), key, StringComparison.OrdinalIgnoreCase) Then Return i
         Next
         Return -1
     End Function
@@ -42,6 +42,7 @@ Module Kernel32
     End Function
 
     Public Function GetPrivateProfileString(ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByRef lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
+        lpAppName = AnsiText(lpAppName) : lpKeyName = AnsiText(lpKeyName)
         Dim value As String = If(lpDefault, "")
         Dim lines As List(Of String) = ReadLines(lpFileName)
         Dim s As Integer = FindSection(lines, lpAppName)
@@ -55,6 +56,7 @@ Module Kernel32
     End Function
 
     Public Function WritePrivateProfileString(ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
+        lpAppName = AnsiText(lpAppName) : lpKeyName = AnsiText(lpKeyName)
         Dim lines As List(Of String) = ReadLines(lpFileName)
         Dim before As String() = lines.ToArray()
         Dim s As Integer = FindSection(lines, lpAppName)
