@@ -37,6 +37,15 @@ Public Class IniFileTests
                     ini.CopyFileTo(ini.Pfad & ".b")
                     Assert.Equal(File.ReadAllText(ini.Pfad), File.ReadAllText(ini.Pfad & ".a"))
                     Assert.Equal(File.ReadAllText(ini.Pfad), File.ReadAllText(ini.Pfad & ".b"))
+
+                    ' a target in a missing folder is reported, not thrown
+                    Dim missing As String = Path.Combine(Path.GetDirectoryName(ini.Pfad), "fehlt", "Kopie.ini")
+                    Dim start As Integer = Ui.Messages.Count
+                    Ui.Run(Sub()
+                               ini.CopyIniFile(missing, True)
+                               ini.CopyFileTo(missing, True)
+                           End Sub)
+                    Assert.Equal({"|" & missing, "|" & missing & vbNewLine & "Der Ordner bzw. die Directory konnte nicht gefunden werden"}, Ui.Messages.Skip(start))
                 End Sub)
     End Sub
 

@@ -100,7 +100,7 @@ Partial Public Class IniFile
             End If
             Exit Sub
         End If
-        lastfolder = System.IO.Path.GetDirectoryName(Pfad)
+        lastfolder = System.IO.Path.GetDirectoryName(newpfad)
         If Not System.IO.Directory.Exists(lastfolder) Then
             If overwrite = True Then
                 MsgBox(newpfad & vbNewLine & "Der Ordner bzw. die Directory konnte nicht gefunden werden", MsgBoxStyle.Exclamation, "")

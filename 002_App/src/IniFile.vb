@@ -83,8 +83,8 @@ Partial Public Class IniFile
             Exit Sub
         End If
 
-        'Den Dateiordnerpfadteil extrahieren für die Sicherheitsprüfung
-        Dim folder = System.IO.Path.GetDirectoryName(Pfad)
+        'Den Dateiordnerpfadteil des Ziels extrahieren für die Sicherheitsprüfung
+        Dim folder = System.IO.Path.GetDirectoryName(targetPath)
 
 
         If Not System.IO.Directory.Exists(folder) Then
