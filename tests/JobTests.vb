@@ -9,12 +9,14 @@ Public Class JobTests
         Return New Global.App.IniFile With {.Pfad = file}
     End Function
 
-    ''' <summary>Starts the main window with config.cfg beside the exe naming a registry key whose Custom_Template_Path is the data folder.</summary>
-    Private Shared Function StartFrom(ByVal data As String) As Global.App.MainForm
+    ''' <summary>Starts the main window with config.cfg beside the exe naming a registry key whose Custom_Template_Path is the data folder
+    ''' (the user's key, or with <paramref name="machine"/> the machine's key while the user's key lacks the value).</summary>
+    Private Shared Function StartFrom(ByVal data As String, Optional ByVal machine As Boolean = False) As Global.App.MainForm
         Dim key As String = "Software\AppJobTests" & Guid.NewGuid().ToString("N")
         Dim cfg As String = Path.Combine(AppDir, "config.cfg")
         File.WriteAllText(cfg, "[Temp]" & vbCrLf & "Include=\" & key & vbCrLf)
-        Registry.SetValue("HKEY_CURRENT_USER\" & key, "Custom_Template_Path", data)
+        Registry.SetValue("HKEY_CURRENT_USER\" & key, If(machine, "Andere", "Custom_Template_Path"), data)
+        If machine Then Registry.SetValue("HKEY_LOCAL_MACHINE\" & key, "Custom_Template_Path", data)
         Try
             Dim form = Global.App.My.MyProject.Forms.MainForm
             form.Show()
@@ -22,6 +24,7 @@ Public Class JobTests
         Finally
             File.Delete(cfg)
             Registry.CurrentUser.DeleteSubKeyTree(key)
+            If machine Then Registry.LocalMachine.DeleteSubKeyTree(key)
         End Try
     End Function
 
@@ -40,7 +43,7 @@ Public Class JobTests
                        Ini(data & "config.ini").WriteIniValue("InstallConfig", flag, "1")
                    Next
                    File.WriteAllText(data & "work.tmp", "")
-                   Dim form = StartFrom(data)
+                   Dim form = StartFrom(data, machine:=True)
                    Assert.Equal(data, Global.App.MainForm.UserPath)
                    Assert.Equal(data, form.Label53.Text)
                    Assert.False(File.Exists(data & "work.tmp"))

@@ -50,8 +50,14 @@ Public Class MainFormWiringTests
     End Sub
 
     <Fact>
-    Public Sub LedClickSelectsItsStationSlot()
+    Public Sub RecordTimerStopsAtItsErrorAndLedClickSelectsItsStationSlot()
         Ui.WithMainForm(Sub(form, data)
+                         ' The record file's name is hidden (""): the tick's read fails, the timer stops and shows why.
+                         form.Timer1.Start()
+                         Ui.Raise(form.Timer1, "OnTick", EventArgs.Empty)
+                         Assert.False(form.Timer1.Enabled)
+                         Assert.StartsWith("|", Assert.Single(Ui.Messages))
+
                          Ui.Raise(form.PictureBox28, "OnClick", EventArgs.Empty)
                          Assert.Equal(25, form.ComboBox7.SelectedIndex)
                          Ui.Raise(form.PictureBox3, "OnClick", EventArgs.Empty)
@@ -84,8 +90,15 @@ Public Class MainFormWiringTests
                          form.TextBox37.Text = "17"
                          form.MaskedTextBox13.Text = "5"
                          form.TextBox36.Text = "4"
+                         Dim stationFile As String = Directory.GetFiles(data & "$Config", "*.at").Single()
+                         Using locked As New FileStream(stationFile, FileMode.Open, FileAccess.Read, FileShare.Read)
+                             Ui.Messages.Clear()
+                             form.Button16.PerformClick()
+                         End Using
+                         Assert.StartsWith("Configurator Fehler|", Assert.Single(Ui.Messages))
+                         Assert.True(form.Button16.Enabled)
                          form.Button16.PerformClick()
-                         Dim stations As String = File.ReadAllText(Directory.GetFiles(data & "$Config", "*.at").Single())
+                         Dim stations As String = File.ReadAllText(stationFile)
                          Assert.Contains("[ST_PRESSURE3]", stations)
                          Assert.Contains("Name_2=17", stations)
                          Assert.Contains("Formel_Wert=#5#", stations)
@@ -108,8 +121,14 @@ Public Class MainFormWiringTests
                          form.ComboBox8.SelectedIndex = 1
                          form.TextBox38.Text = "12"
                          form.TextBox22.Text = "5"
+                         Dim stationFile As String = Directory.GetFiles(data & "$Config", "*.at").Single()
+                         Using locked As New FileStream(stationFile, FileMode.Open, FileAccess.Read, FileShare.Read)
+                             form.Button7.PerformClick()
+                         End Using
+                         Assert.StartsWith("Configurator Fehler|", Assert.Single(Ui.Messages))
+                         Assert.True(form.Button7.Enabled)
                          form.Button7.PerformClick()
-                         Dim stations As String = File.ReadAllText(Directory.GetFiles(data & "$Config", "*.at").Single())
+                         Dim stations As String = File.ReadAllText(stationFile)
                          Assert.Contains("[ST_PRESSURE5]", stations)
                          Assert.Contains("Name_2=12", stations)
                          Assert.Contains("V1=230", stations)
@@ -128,9 +147,17 @@ Public Class MainFormWiringTests
                          Assert.Equal("TCS-Conf", form.ComboBox5.Text)
                          Assert.True(form.CheckBox7.Checked)
                          Assert.False(form.Button25.Enabled)
+                         form.TextBox48.Text = "10.0.0.9"
+                         Ui.Raise(form.TextBox48, "OnLeave", EventArgs.Empty)
+                         Assert.Equal("10.0.0.2", form.TextBox49.Text)
+                         form.TextBox48.Text = "10.0.0.1"
 
                          form.TextBox49.Focus() ' Enter offers Save again
                          Assert.True(form.Button25.Enabled)
+                         File.Move(data & "config.ini", data & "config.alt")
+                         form.Button25.PerformClick()
+                         Assert.StartsWith("System Hinweis|", Assert.Single(Ui.Messages))
+                         File.Move(data & "config.alt", data & "config.ini")
                          form.Button25.PerformClick()
                          Dim config As String = File.ReadAllText(data & "config.ini")
                          Assert.Contains("[Edit_Profil_2]", config)
@@ -138,6 +165,16 @@ Public Class MainFormWiringTests
                          Assert.Contains("Template_Library=10.0.0.2", config)
                          Assert.False(form.Button25.Enabled)
                          Assert.True(form.Button26.Enabled)
+
+                         ' Overwrite empties section Einstellung2 and marks its name; Einstellung20 keeps its own.
+                         Dim hosts As String = data & "conf" & Path.DirectorySeparatorChar & "shs_virtuellhost.xrfp"
+                         File.AppendAllText(hosts, vbCrLf & "[Einstellung20]" & vbCrLf & "Port=21" & vbCrLf)
+                         Ui.Answer = DialogResult.Yes
+                         form.Button26.PerformClick()
+                         Dim settings As String = File.ReadAllText(hosts)
+                         Assert.Contains("[<Einstellung2>]", settings)
+                         Assert.Contains("[Einstellung20]", settings)
+                         Assert.True(form.Button25.Enabled)
                      End Sub)
     End Sub
 
@@ -146,6 +183,7 @@ Public Class MainFormWiringTests
         Ui.WithMainForm(Sub(form, data)
                          Dim record As String = data & "Station.conf"
                          File.WriteAllText(record, "[Remote Dynamisch]" & vbCrLf & "BenutzerName0=anna" & vbCrLf & "[Interval]" & vbCrLf & "StartZeit0=08:00" & vbCrLf)
+                         File.WriteAllText(data & "work.tmp", "[Import]" & vbCrLf & "A-B=1" & vbCrLf)
                          ' Mono's file dialog is a form of its own: type the name and press Open, as a user does.
                          Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form.OpenFileDialog1)
                          Dim chooser As New Windows.Forms.Timer With {.Interval = 100}
@@ -166,6 +204,8 @@ Public Class MainFormWiringTests
                          Assert.Equal("anna", form.TextBox1.Text)
                          Assert.Equal("08:00", form.MaskedTextBox2.Text)
                          Assert.True(form.TabControl1.Visible)
+                         ' the import marks each hyphen in work.tmp, then takes the marks out again
+                         Assert.Equal("[Import]" & vbCrLf & "AB=1" & vbCrLf, File.ReadAllText(data & "work.tmp"))
                      End Sub)
     End Sub
 

@@ -36,21 +36,35 @@ Public Class WindowsTests
     End Sub
 
     <Fact>
-    Public Sub ToolsWithoutCommandKeepsAusfuehrenDisabled()
+    Public Sub ToolsWithoutCommandKeepsAusfuehrenDisabledAndRunsAPastedCommandToTheEndOfASlowTool()
         Ui.WithDataFolder(Sub(data)
                            File.WriteAllText(data & "Befehl.txt", "ECHO kein Batch")
+                           ' a tool that runs longer than a second and then ends with code 2
+                           File.WriteAllText(data & "qck.exe", "#!/bin/sh" & vbLf & "sleep 2" & vbLf & "exit 2" & vbLf)
+                           Process.Start("chmod", "+x " & data & "qck.exe").WaitForExit()
+                           Dim start As Integer = Ui.Messages.Count
                            Ui.Run(Sub()
                                       Dim tools = Global.App.My.MyProject.Forms.MainForm2
+                                      Dim main = Global.App.My.MyProject.Forms.MainForm
                                       Try
                                           tools.Show()
                                           DropFile(tools.RichTextBox1, data & "Befehl.txt")
                                           Ui.Pump(300)
                                           Assert.Equal("", tools.TextBox1.Text)
                                           Assert.False(tools.Button1.Enabled)
+
+                                          tools.RichTextBox1.Text = "ECHO eingefügt" ' as pasted with Strg+V
+                                          Ui.Pump(300)
+                                          Assert.True(tools.Button1.Enabled)
+                                          tools.Button1.PerformClick()
+                                          Assert.Equal("ECHO eingefügt", File.ReadAllText(data & "1COM.bat", Text.Encoding.GetEncoding(1252)))
+                                          Assert.Equal("2", main.Label138.Text)
                                       Finally
                                           tools.Dispose()
+                                          main.Dispose()
                                       End Try
                                   End Sub)
+                           Assert.Equal({"Error|qck ist nicht kompatibel. Das Datei Format ist nicht vortyiert"}, Ui.Messages.Skip(start))
                        End Sub)
     End Sub
 

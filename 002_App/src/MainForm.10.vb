@@ -38,9 +38,14 @@ Partial Public Class MainForm
 
     '1. Timer
     Private Sub LoadFileText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim S2align As String
-        S2align = UserPath & ""
-        RichTextBox1.Text = System.IO.File.ReadAllText(S2align, System.Text.Encoding.GetEncoding(1252))
+        Try
+            Dim S2align As String
+            S2align = UserPath & ""
+            RichTextBox1.Text = System.IO.File.ReadAllText(S2align, System.Text.Encoding.GetEncoding(1252))
+        Catch ex As System.Exception
+            Timer1.Stop()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        End Try
 
     End Sub
     '2. Timer

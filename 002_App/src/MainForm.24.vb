@@ -453,7 +453,7 @@ Partial Public Class MainForm
                         readText.Dispose()
                     End If
                 End Try
-                all = all.Replace(doc, doc1)
+                all = all.Replace("[" + doc + "]", "[" + doc1 + "]")
                 Dim writeText As StreamWriter = New StreamWriter((UserPath + "\conf\shs_virtuellhost.xrfp"), False, System.Text.Encoding.GetEncoding(1252))
                 Try
                     writeText.Write(all)

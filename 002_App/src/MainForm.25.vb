@@ -296,8 +296,6 @@ Partial Public Class MainForm
                 If Net.IPAddress.TryParse(TextBox48.Text, Nothing) Then
                     If TextBox48.Text = "" Then
                         TextBox49.Text = ""
-                    Else
-                        TextBox49.Text = ""
                     End If
                 Else
                     MsgBox("Invalid IP entered. Please try again.", MsgBoxStyle.Critical, "Error!")

@@ -87,7 +87,7 @@ Partial Public Class MainForm
 
                 End If
 
-                Prozess.WaitForExit(1000)
+                Prozess.WaitForExit()
 
                 Label138.Text = Prozess.ExitCode
 

@@ -99,6 +99,7 @@ Partial Public Class MainForm
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "System Hinweis")
         End Try
     End Sub
 
@@ -111,7 +112,7 @@ Partial Public Class MainForm
             Finally
                 If srTemp IsNot Nothing Then srTemp.Dispose()
             End Try
-            strTempData = strTempData.Replace("-", "−")
+            strTempData = strTempData.Replace("-", "–")
 
             Dim swTemp As New StreamWriter(UserPath & "\work.tmp", False, System.Text.Encoding.GetEncoding(1252))
             Try
@@ -123,7 +124,7 @@ Partial Public Class MainForm
             Dim MeineINI101 As New IniFile
             MeineINI101.Pfad = UserPath & "\work.tmp"
             Dim Del_Status As String
-            Del_Status = MeineINI101.ReadIniValue("", "−", "", 1024)
+            Del_Status = MeineINI101.ReadIniValue("", "–", "", 1024)
             TextBox30.Text = Del_Status
 
             Dim srTemp4 As New StreamReader(UserPath & "\work.tmp", System.Text.Encoding.GetEncoding(1252))
@@ -133,7 +134,7 @@ Partial Public Class MainForm
             Finally
                 If srTemp4 IsNot Nothing Then srTemp4.Dispose()
             End Try
-            strTempData4 = strTempData4.Replace("−", "")
+            strTempData4 = strTempData4.Replace("–", "")
 
             Dim swTemp4 As New StreamWriter(UserPath & "\work.tmp", False, System.Text.Encoding.GetEncoding(1252))
             Try
@@ -155,9 +156,9 @@ Partial Public Class MainForm
                 Dim Include As String
                 Include = MeineINI255.ReadIniValue("Temp", "Include", "", 1024)
 
-                UserPath = My.Computer.Registry.GetValue("HKEY_CURRENT_USER" & Include, "Custom_Template_Path", 0)
+                UserPath = My.Computer.Registry.GetValue("HKEY_CURRENT_USER" & Include, "Custom_Template_Path", "")
                 If String.IsNullOrEmpty(UserPath) Then
-                    UserPath = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE" & Include, "Custom_Template_Path", 0)
+                    UserPath = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE" & Include, "Custom_Template_Path", "")
                 End If
                 Label53.Text = UserPath
             Else

@@ -416,8 +416,8 @@ Partial Public Class MainForm
                 If s <> "" Then
                     Dim s5 As String = "-" + s + "-"
                     If s5.Contains(sx) Then
-                        Dim s6 As String = s5.Replace(sx, "")
-                        Dim s7 As String = s6.Substring(1, s6.Length - 1)
+                        Dim s6 As String = s5.Replace(sx, "-")
+                        Dim s7 As String = s6.Substring(1, Math.Max(s6.Length - 2, 0))
                         ao.WriteIniValue(s1 & s2, "", s7)
                     End If
                 End If
@@ -439,7 +439,7 @@ Partial Public Class MainForm
                 TextBox36.Text = ao.ReadIniValue(s4, "", "", 1024)
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbCritical + vbOKOnly, "")
         End Try
 
     End Sub

@@ -118,7 +118,7 @@ Partial Public Class MainForm
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Configurator Fehler")
         End Try
 
     End Sub
@@ -248,7 +248,7 @@ Partial Public Class MainForm
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Configurator Fehler")
         End Try
 
     End Sub

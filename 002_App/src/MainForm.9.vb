@@ -27,6 +27,7 @@ Partial Public Class MainForm
                             SaveFileDialog1.Reset()
                             SaveFileDialog1.Dispose()
                         Catch ex As Exception
+                            MsgBox(ex.Message, vbCritical, TextResources.GetText(""))
                         End Try
                     Case SaveFileDialog1.FilterIndex = 2
                         Form6.Show()
@@ -84,7 +85,7 @@ Partial Public Class MainForm
                     Label54.Text = TextResources.GetText("")
             End Select
 
-            KalenderExport.WaitForExit(1000)
+            KalenderExport.WaitForExit()
             Label138.Text = KalenderExport.ExitCode
             KalenderExport.Close()
 

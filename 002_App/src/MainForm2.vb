@@ -25,6 +25,10 @@ Public Class MainForm2
         End If
     End Sub
 
+    Private Sub RichTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichTextBox1.TextChanged
+        Me.TextBox1.Text = Me.RichTextBox1.Text
+    End Sub
+
     Private Sub RichTextBox1_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles RichTextBox1.DragEnter
         e.Effect = e.AllowedEffect
     End Sub
@@ -89,7 +93,7 @@ Public Class MainForm2
                 p = System.Diagnostics.Process.Start(AppPfad, apphilfeb)
             Else
                 p = System.Diagnostics.Process.Start(AppPfad, apphilfe)
-                p.WaitForExit(1000)
+                p.WaitForExit()
                 My.Forms.MainForm.Label138.Text = p.ExitCode
                 p.Close()
                 If My.Forms.MainForm.Label138.Text = "1" = True Then
