@@ -379,7 +379,7 @@ Partial Public Class MainForm
             Case 65 To 90
 
                 'allow Upper A - Z letters
-            Case 97 To 127
+            Case 97 To 122
 
                 'allow Lower a - z letters
             Case Else
@@ -434,7 +434,7 @@ Partial Public Class MainForm
             Case 65 To 90
 
                 'allow Upper A - Z letters
-            Case 97 To 127
+            Case 97 To 122
 
                 'allow Lower a - z letters
             Case Else
@@ -490,7 +490,7 @@ Partial Public Class MainForm
             Case 65 To 90
 
                 'allow Upper A - Z letters
-            Case 97 To 127
+            Case 97 To 122
 
                 'allow Lower a - z letters
             Case Else

@@ -9,7 +9,7 @@ Partial Public Class MainForm
     Private Sub TextBox20_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox20.KeyPress
         Dim ch As Integer = Asc(e.KeyChar)
         If Not ((ch >= 48 AndAlso ch <= 57) OrElse (ch >= 65 AndAlso ch <= 90) OrElse
-                    (ch >= 97 AndAlso ch <= 127) OrElse (ch = 8)) Then
+                    (ch >= 97 AndAlso ch <= 122) OrElse (ch = 8)) Then
             e.Handled = True
         End If
     End Sub
@@ -36,7 +36,7 @@ Partial Public Class MainForm
     Private Sub TextBox19_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox19.KeyPress
         Dim ch As Integer = Asc(e.KeyChar)
         If Not ((ch >= 48 AndAlso ch <= 57) OrElse (ch >= 65 AndAlso ch <= 90) OrElse
-                (ch >= 97 AndAlso ch <= 127) OrElse (ch = 8)) Then
+                (ch >= 97 AndAlso ch <= 122) OrElse (ch = 8)) Then
             e.Handled = True
         End If
     End Sub
@@ -206,6 +206,7 @@ Partial Public Class MainForm
                 Else
                     MsgBox(StringLookup.GetText(""), MsgBoxStyle.Critical, StringLookup.GetText(""))
                     MaskedTextBox2.Clear()
+                    Exit Sub
                 End If
                 Dim FD As New IniFile
                 FD.Pfad = UserPath & StringLookup.GetText("")
@@ -237,6 +238,7 @@ Partial Public Class MainForm
                 Else
                     MsgBox(StringLookup.GetText(""), MsgBoxStyle.Critical, StringLookup.GetText(""))
                     MaskedTextBox5.Clear()
+                    Exit Sub
                 End If
                 Dim FD As New IniFile
                 FD.Pfad = UserPath & StringLookup.GetText("")

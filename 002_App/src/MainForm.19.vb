@@ -10,6 +10,7 @@ Partial Public Class MainForm
                 If IPAddress.TryParse(MaskedTextBox24.Text, address) = False Then
                     MsgBox(StringLookup.GetText("LP"), MsgBoxStyle.Critical, StringLookup.GetText("LSS"))
                     MaskedTextBox24.Clear()
+                    Exit Sub
                 End If
                 Dim sPath As New IniFile
                 sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
@@ -32,6 +33,7 @@ Partial Public Class MainForm
                 If IPAddress.TryParse(MaskedTextBox25.Text, address) = False Then
                     MsgBox(StringLookup.GetText("LP"), MsgBoxStyle.Critical, StringLookup.GetText("LSS"))
                     MaskedTextBox25.Clear()
+                    Exit Sub
                 End If
                 Dim sPath As New IniFile
                 sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
@@ -54,6 +56,7 @@ Partial Public Class MainForm
                 If IPAddress.TryParse(MaskedTextBox26.Text, address) = False Then
                     MsgBox(StringLookup.GetText("LP"), MsgBoxStyle.Critical, StringLookup.GetText("LSS"))
                     MaskedTextBox26.Clear()
+                    Exit Sub
                 End If
                 Dim sPath As New IniFile
                 sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
@@ -76,6 +79,7 @@ Partial Public Class MainForm
                 If IPAddress.TryParse(MaskedTextBox27.Text, address) = False Then
                     MsgBox(StringLookup.GetText("LP"), MsgBoxStyle.Critical, StringLookup.GetText("LSS"))
                     MaskedTextBox27.Clear()
+                    Exit Sub
                 End If
                 Dim sPath As New IniFile
                 sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
@@ -116,7 +120,7 @@ Partial Public Class MainForm
         Dim ifsign As Integer = Asc(e.KeyChar)
         If Not ((ifsign >= 48 AndAlso ifsign <= 57) _
                  OrElse (ifsign >= 65 AndAlso ifsign <= 90) _
-                 OrElse (ifsign >= 97 AndAlso ifsign <= 127) _
+                 OrElse (ifsign >= 97 AndAlso ifsign <= 122) _
                  OrElse ifsign = 46 _
                  OrElse ifsign = 45 _
                  OrElse ifsign = 8) Then
@@ -149,7 +153,7 @@ Partial Public Class MainForm
         Dim ifsign As Integer = Asc(e.KeyChar)
         If Not ((ifsign >= 48 AndAlso ifsign <= 57) _
                  OrElse (ifsign >= 65 AndAlso ifsign <= 90) _
-                 OrElse (ifsign >= 97 AndAlso ifsign <= 127) _
+                 OrElse (ifsign >= 97 AndAlso ifsign <= 122) _
                  OrElse ifsign = 46 _
                  OrElse ifsign = 45 _
                  OrElse ifsign = 8) Then
@@ -182,7 +186,7 @@ Partial Public Class MainForm
         Dim ifsign As Integer = Asc(e.KeyChar)
         If Not ((ifsign >= 48 AndAlso ifsign <= 57) _
                  OrElse (ifsign >= 65 AndAlso ifsign <= 90) _
-                 OrElse (ifsign >= 97 AndAlso ifsign <= 127) _
+                 OrElse (ifsign >= 97 AndAlso ifsign <= 122) _
                  OrElse ifsign = 46 _
                  OrElse ifsign = 45 _
                  OrElse ifsign = 8) Then
@@ -215,7 +219,7 @@ Partial Public Class MainForm
         Dim ifsign As Integer = Asc(e.KeyChar)
         If Not ((ifsign >= 48 AndAlso ifsign <= 57) _
                  OrElse (ifsign >= 65 AndAlso ifsign <= 90) _
-                 OrElse (ifsign >= 97 AndAlso ifsign <= 127) _
+                 OrElse (ifsign >= 97 AndAlso ifsign <= 122) _
                  OrElse ifsign = 46 _
                  OrElse ifsign = 45 _
                  OrElse ifsign = 8) Then
@@ -248,7 +252,7 @@ Partial Public Class MainForm
         Dim ifsign As Integer = Asc(e.KeyChar)
         If Not ((ifsign >= 48 AndAlso ifsign <= 57) _
                  OrElse (ifsign >= 65 AndAlso ifsign <= 90) _
-                 OrElse (ifsign >= 97 AndAlso ifsign <= 127) _
+                 OrElse (ifsign >= 97 AndAlso ifsign <= 122) _
                  OrElse ifsign = 46 _
                  OrElse ifsign = 45 _
                  OrElse ifsign = 8) Then
@@ -281,7 +285,7 @@ Partial Public Class MainForm
         Dim ifsign As Integer = Asc(e.KeyChar)
         If Not ((ifsign >= 48 AndAlso ifsign <= 57) _
                  OrElse (ifsign >= 65 AndAlso ifsign <= 90) _
-                 OrElse (ifsign >= 97 AndAlso ifsign <= 127) _
+                 OrElse (ifsign >= 97 AndAlso ifsign <= 122) _
                  OrElse ifsign = 46 _
                  OrElse ifsign = 45 _
                  OrElse ifsign = 8) Then

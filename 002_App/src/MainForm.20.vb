@@ -13,7 +13,7 @@ Partial Public Class MainForm
                 Exit Select
             Case 65 To 90
                 Exit Select
-            Case 97 To 127
+            Case 97 To 122
                 Exit Select
             Case Asc("."), Asc("-"), 8
                 Exit Select

@@ -177,7 +177,7 @@ Partial Public Class MainForm
                         Return
                 End Select
             Next
-            Select Case (MsgBox(StringLookup.uh("󠇔ĳὺƨ󠇔ὑ󠇔ἁ󠇔Ȋ󠇔⓶󠇔Ỏ󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔Ĺ󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔؀"), MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, StringLookup.uh(""))) = MsgBoxResult.Yes
+            Select Case (MsgBox(StringLookup.uh("󠇔ĳὺƨ󠇔ὑ󠇔ἁ󠇔Ȋ󠇔⓶󠇔Ỏ󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔Ĺ󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔󠇔؀"), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, StringLookup.uh(""))) = MsgBoxResult.Yes
                 Case True
                     Button7.Enabled = True
                     Button9.Enabled = False
@@ -217,7 +217,7 @@ Partial Public Class MainForm
         End Select
 
         Try
-            Select Case MsgBox(StringLookup.uh("超ॾ$:2'˚੐௧ှీयᾔὭ‌⇒⋿➌⣿⥞⧿⪺ⰵ⸿⻹ㅿさんき㋺㎷㒹㚝㞵㦼䂡䆘䊡丳伆儘呜塱妯娸孩尰嶸弴彾恲悭戺抏捐摴攵朲樾歐沢熇燿状礙籎糏繐耘蕵蘰虼豎貆賏贚趛跂躉鄗鈒鐪鑭鬞1󠇔"), MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, StringLookup.uh(""))
+            Select Case MsgBox(StringLookup.uh("超ॾ$:2'˚੐௧ှీयᾔὭ‌⇒⋿➌⣿⥞⧿⪺ⰵ⸿⻹ㅿさんき㋺㎷㒹㚝㞵㦼䂡䆘䊡丳伆儘呜塱妯娸孩尰嶸弴彾恲悭戺抏捐摴攵朲樾歐沢熇燿状礙籎糏繐耘蕵蘰虼豎貆賏贚趛跂躉鄗鈒鐪鑭鬞1󠇔"), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, StringLookup.uh(""))
                 Case MsgBoxResult.Yes
                     Dim profileIni As New IniFile With {.Pfad = UserPath & StringLookup.uh("")}
                     Dim section As String = StringLookup.uh("") & ComboBox7.Text
@@ -250,6 +250,7 @@ Partial Public Class MainForm
                     Button8.Enabled = False
             End Select
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

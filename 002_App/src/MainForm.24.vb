@@ -417,7 +417,7 @@ Partial Public Class MainForm
     Private Sub ReplaceInFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         Try
 
-            Dim result As MsgBoxResult = MsgBox("Sind Sie sicher? Derzeitige Einstellungen überschreiben?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "Einstellungen überschreiben")
+            Dim result As MsgBoxResult = MsgBox("Sind Sie sicher? Derzeitige Einstellungen überschreiben?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Einstellungen überschreiben")
 
             If result = MsgBoxResult.Yes Then
 
@@ -468,6 +468,7 @@ Partial Public Class MainForm
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Einstellungen überschreiben")
         End Try
 
     End Sub

@@ -262,7 +262,7 @@ Partial Public Class MainForm
                 LoadConfiguration()
 
             Else
-                Dim result As Integer = MsgBox("Möchten sie die Konfiguration mit Fehlern speichern?", MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, "Configurator Fehler")
+                Dim result As Integer = MsgBox("Möchten sie die Konfiguration mit Fehlern speichern?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, "Configurator Fehler")
                 If result = MsgBoxResult.Yes Then
                     LoadConfiguration()
                 End If

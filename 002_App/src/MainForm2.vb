@@ -91,6 +91,7 @@ Public Class MainForm2
 
             If CheckBox1.Checked Then
                 p = System.Diagnostics.Process.Start(AppPfad, apphilfeb)
+                p.Close()
             Else
                 p = System.Diagnostics.Process.Start(AppPfad, apphilfe)
                 p.WaitForExit()
