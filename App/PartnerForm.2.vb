@@ -1,4 +1,0 @@
-Partial Public Class PartnerForm
-    Inherits System.Windows.Forms.Form
-
-End Class
