@@ -83,7 +83,7 @@ Public Class JobTests
                    Assert.Equal("Configurator Fehler|Möchten sie die Konfiguration mit Fehlern speichern?", Assert.Single(Ui.Messages))
                    Assert.Equal("Datensatz", form.RichTextBox1.Text)
 
-                   ' LoadConfiguration's record file name is hidden (MainForm.7.vb): it runs to its own error box.
+                   ' LoadConfiguration's record file name is hidden (MainForm.ConfigurationLoad.vb): it runs to its own error box.
                    form.RichTextBox1.Clear()
                    Ui.Messages.Clear()
                    form.NeuToolStripMenuItem.PerformClick()
@@ -187,7 +187,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub SingleSettingsFieldsFilterAndLimitWhatIsTyped()
-        ' TextBox27–31 save into UserPath & a hidden name (MainForm.23.vb): the profile API refuses that write without a box.
+        ' TextBox27–31 save into UserPath & a hidden name (MainForm.AuthFields.vb): the profile API refuses that write without a box.
         Ui.WithMainForm(Sub(form, data)
                    Dim key As New KeyPressEventArgs("g"c)
                    Ui.Raise(form.TextBox27, "OnKeyPress", key)
@@ -234,7 +234,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub HandbookMenuF1AndRemoteSupportRunToTheirErrorBox()
-        ' The handbook's name is read from a hidden file and key (MainForm.3.vb): each way ends in the code's error box.
+        ' The handbook's name is read from a hidden file and key (MainForm.ExtrasMenu.vb): each way ends in the code's error box.
         Ui.WithMainForm(Sub(form, data)
                    form.HandbuchÖffnenF1ToolStripMenuItem.PerformClick()
                    Ui.Raise(form, "OnKeyDown", New KeyEventArgs(Keys.F1))
@@ -277,7 +277,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub KonfigurationstestAndSpeichernUnterRunToTheErrorOfTheirHiddenTool()
-        ' Both tools' names are hidden (MainForm.3.vb "09RzKm8EUv", MainForm.9.vb ""): each ends in the code's error box.
+        ' Both tools' names are hidden (MainForm.ExtrasMenu.vb "09RzKm8EUv", MainForm.ExternalTool.vb ""): each ends in the code's error box.
         Ui.WithMainForm(Sub(form, data)
                    form.RichTextBox1.Text = "Datensatz"
                    form.KonfigurationsTestToolStripMenuItem.PerformClick()
