@@ -46,11 +46,11 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub ShowHelpForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+    Private Sub ShowPartnerForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         PartnerForm.Show()
     End Sub
 
-    Private Sub SaveCodeClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox27.TextChanged
+    Private Sub SaveCodeOnTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox27.TextChanged
         TextBox27.MaxLength = 4
         Try
 
@@ -84,7 +84,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SaveTitleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox28.TextChanged
+    Private Sub SaveTitleOnTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox28.TextChanged
         TextBox28.MaxLength = 33
         Try
             If TextBox28.TextLength > 0 Then
@@ -109,7 +109,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SaveNameClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox29.TextChanged
+    Private Sub SaveNameOnTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox29.TextChanged
         TextBox29.MaxLength = 23
         Try
 
@@ -144,7 +144,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub ReplaceInFileClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox30.TextChanged
+    Private Sub SaveShortCodeOnTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox30.TextChanged
         TextBox30.MaxLength = 8
         Try
             If TextBox30.TextLength > 0 Then
@@ -237,7 +237,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SaveKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox31.TextChanged
+    Private Sub SaveKeyOnTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox31.TextChanged
         TextBox31.MaxLength = 35
         Try
             If TextBox31.TextLength > 0 Then

@@ -276,7 +276,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OpenUserDocumentQuietly(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TASRemoteSupportStartenToolStripMenuItem.Click
+    Private Sub OnRemoteSupportClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TASRemoteSupportStartenToolStripMenuItem.Click
 
         Dim ACI_Handbook As String
 

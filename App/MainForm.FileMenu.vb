@@ -96,11 +96,11 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeuToolStripMenuItem.Click
+    Private Sub OnNewClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeuToolStripMenuItem.Click
         PromptSave()
     End Sub
 
-    Private Sub OnClearRecordClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖffnenToolStripMenuItem.Click
+    Private Sub OnOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖffnenToolStripMenuItem.Click
         If RichTextBox1.TextLength > 0 Then
             If MsgBox("Soll der aktuell angezeigte Datensatz gelöscht werden?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, "Neuer Datensatz") = MsgBoxResult.Yes Then
                 OpenConfigFile()
@@ -110,14 +110,14 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnTimerToggleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeichernUnterToolStripMenuItem.Click
+    Private Sub OnSaveAsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeichernUnterToolStripMenuItem.Click
         If Timer1.Enabled = False Then
             Timer1.Enabled = True
         End If
         RunExternalTool()
     End Sub
 
-    Private Sub OnRichTextClearClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatentransferToolStripMenuItem.Click
+    Private Sub OnDataTransferClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatentransferToolStripMenuItem.Click
         Form17.RichTextBox1.Clear()
 
         If RichTextBox1.TextLength > 0 And Timer1.Enabled = False Then
@@ -145,7 +145,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnPrintClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatensatzSchließenToolStripMenuItem.Click
+    Private Sub OnCloseRecordClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatensatzSchließenToolStripMenuItem.Click
         ConfirmReset()
     End Sub
 

@@ -403,7 +403,7 @@ Partial Public Class MainForm
         End Try
 
     End Sub
-    Private Sub ReplaceEntries()
+    Private Sub RemoveStationFromLists()
         Try
             Dim ao As New IniFile
             ao.Pfad = UserPath & ""

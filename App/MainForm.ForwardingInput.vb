@@ -4,7 +4,7 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
 #Region "IP-Funktion"
-    Private Sub ValidateLocalAddress(ByVal sender As System.Object, _
+    Private Sub SaveFacebookForwarding(ByVal sender As System.Object, _
                                     ByVal e As System.EventArgs) _
                                     Handles MaskedTextBox8.Leave
         Try
@@ -35,7 +35,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub FilterLocalAddressKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox8.KeyPress
+    Private Sub FilterFacebookForwardingKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox8.KeyPress
         Dim keyascii As Integer
         keyascii = Asc(e.KeyChar)
 
@@ -50,7 +50,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub ValidateBackupDnsAddress(ByVal sender As System.Object, _
+    Private Sub SaveYoutubeForwarding(ByVal sender As System.Object, _
                                     ByVal e As System.EventArgs) _
                                     Handles MaskedTextBox11.Leave
         Try
@@ -81,7 +81,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub FilterBackupDnsAddressKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox11.KeyPress
+    Private Sub FilterYoutubeForwardingKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox11.KeyPress
         Dim keyascii As Integer
         keyascii = Asc(e.KeyChar)
 
@@ -96,7 +96,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub ValidateGatewayAddress(ByVal sender As System.Object, _
+    Private Sub SaveTwitterForwarding(ByVal sender As System.Object, _
                                     ByVal e As System.EventArgs) _
                                     Handles MaskedTextBox29.Leave
         Try
@@ -131,7 +131,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub FilterGatewayAddressKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox29.KeyPress
+    Private Sub FilterTwitterForwardingKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox29.KeyPress
         Dim keyascii As Integer
         keyascii = Asc(e.KeyChar)
 
@@ -147,7 +147,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ValidateBroadcastAddress(ByVal sender As System.Object, _
+    Private Sub SaveFahrplanmetropolnrwForwarding(ByVal sender As System.Object, _
                                 ByVal e As System.EventArgs) _
                                 Handles MaskedTextBox3.Leave
         Try
@@ -180,7 +180,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub FilterBroadcastAddressKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox3.KeyPress
+    Private Sub FilterFahrplanmetropolnrwForwardingKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox3.KeyPress
         Dim keyascii As Integer
         keyascii = Asc(e.KeyChar)
 
@@ -195,7 +195,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub ValidateProxyAddress(ByVal sender As System.Object, _
+    Private Sub SaveRocketchatForwarding(ByVal sender As System.Object, _
                                 ByVal e As System.EventArgs) _
                                 Handles MaskedTextBox4.Leave
         Try
@@ -227,7 +227,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub FilterProxyAddressKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox4.KeyPress
+    Private Sub FilterRocketchatForwardingKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox4.KeyPress
         Dim keyascii As Integer
         keyascii = Asc(e.KeyChar)
 
@@ -242,7 +242,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub ValidateSubnetMask(ByVal sender As System.Object, _
+    Private Sub SaveGemeindebotenForwarding(ByVal sender As System.Object, _
                                     ByVal e As System.EventArgs) _
                                     Handles MaskedTextBox7.Leave
         Try
@@ -274,7 +274,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub FilterSubnetMaskKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox7.KeyPress
+    Private Sub FilterGemeindebotenForwardingKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox7.KeyPress
         Dim keyascii As Integer
         keyascii = Asc(e.KeyChar)
 
@@ -289,7 +289,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub ValidateDnsAddress(ByVal sender As System.Object, _
+    Private Sub SaveGipsymediaForwarding(ByVal sender As System.Object, _
                                        ByVal e As System.EventArgs) _
                                        Handles MaskedTextBox10.Leave
         Try
@@ -322,7 +322,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub FilterDnsAddressKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox10.KeyPress
+    Private Sub FilterGipsymediaForwardingKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox10.KeyPress
         Dim keyascii As Integer
         keyascii = Asc(e.KeyChar)
 
@@ -337,7 +337,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub ValidateHostAddress(ByVal sender As System.Object, _
+    Private Sub SaveFavplazaForwarding(ByVal sender As System.Object, _
                                        ByVal e As System.EventArgs) _
                                        Handles MaskedTextBox28.Leave
         Try
@@ -369,7 +369,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub FilterHostAddressKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox28.KeyPress
+    Private Sub FilterFavplazaForwardingKeys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox28.KeyPress
         Dim keyascii As Integer
         keyascii = Asc(e.KeyChar)
 
@@ -384,7 +384,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub ValidateRemoteAddress(ByVal sender As System.Object, _
+    Private Sub SaveImmoscoutForwarding(ByVal sender As System.Object, _
                                        ByVal e As System.EventArgs) _
                                        Handles MaskedTextBox23.Leave
         Try

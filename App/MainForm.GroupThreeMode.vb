@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class MainForm
     Inherits Form
 
-    Private Sub ApplySettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
+    Private Sub ApplyGroupThreeMode(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         Try
 
             If ComboBox3.SelectedIndex > 0 Then

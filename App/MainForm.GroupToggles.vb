@@ -8,7 +8,7 @@ Partial Public Class MainForm
     Friend WithEvents Button12 As System.Windows.Forms.Button
 
 
-    Private Sub ToggleProfileOne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
+    Private Sub ToggleGroupThree(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
         Try
             If CheckBox4.Checked Then
                 If Not CheckBox6.Checked Then CheckBox6.Checked = True
@@ -71,7 +71,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ToggleProfileTwo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
+    Private Sub ToggleGroupFour(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
         Try
             If CheckBox5.Checked Then
                 If Not CheckBox6.Checked Then CheckBox6.Checked = True
@@ -133,7 +133,7 @@ Partial Public Class MainForm
         Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.Critical, SX.com) : Exit Try : End Try
     End Sub
 
-    Private Sub ToggleProfileThree(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox6.CheckedChanged
+    Private Sub ToggleGroupFive(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox6.CheckedChanged
         Try
             If CheckBox6.Checked Then
                 Button14.Enabled = True

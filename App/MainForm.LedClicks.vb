@@ -6,7 +6,7 @@ Partial Public Class MainForm
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
 
-    Private Sub OpenPreview01(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPostfixLog01(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -15,7 +15,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenPreview02(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPostfixLog02(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -24,7 +24,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenPreview03(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPostfixLog03(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -33,7 +33,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenPreview04(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPostfixLog04(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -42,7 +42,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenPreview05(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPostfixLog05(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -51,7 +51,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenPreview06(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPostfixLog06(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -60,7 +60,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenPreview07(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPostfixLog07(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -69,7 +69,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenPreview08(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPostfixLog08(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -78,7 +78,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenPreview09(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPostfixLog09(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -87,7 +87,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenPreview10(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPostfixLog10(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -96,7 +96,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenPreview11(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPostfixLog11(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -105,7 +105,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenPreview12(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPostfixLog12(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -114,7 +114,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenPreview13(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPostfixLog13(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -123,7 +123,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenPreview14(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPostfixLog14(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -132,7 +132,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenPreview15(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox79.Click
+    Private Sub OpenPostfixLog15(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox79.Click
         Try
             Form19.Show()
             Form19.RichTextBox1.Text = File.ReadAllText(UserPath + "\conf\postfix\Log.txt", System.Text.Encoding.Default)
@@ -154,263 +154,263 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectColor00(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
+    Private Sub SelectLedStation00(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         ComboBox7.SelectedIndex = 0
     End Sub
 
-    Private Sub SelectColor01(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
+    Private Sub SelectLedStation01(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         ComboBox7.SelectedIndex = 1
     End Sub
 
-    Private Sub SelectColor02(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
+    Private Sub SelectLedStation02(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
         ComboBox7.SelectedIndex = 2
     End Sub
 
-    Private Sub SelectColor03(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
+    Private Sub SelectLedStation03(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
         ComboBox7.SelectedIndex = 3
     End Sub
 
-    Private Sub SelectColor04(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
+    Private Sub SelectLedStation04(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
         ComboBox7.SelectedIndex = 4
     End Sub
 
-    Private Sub SelectColor05(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
+    Private Sub SelectLedStation05(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
         ComboBox7.SelectedIndex = 5
     End Sub
 
-    Private Sub SelectColor06(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
+    Private Sub SelectLedStation06(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
         ComboBox7.SelectedIndex = 6
     End Sub
 
-    Private Sub SelectColor07(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.Click
+    Private Sub SelectLedStation07(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.Click
         ComboBox7.SelectedIndex = 7
     End Sub
 
-    Private Sub SelectColor08(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox11.Click
+    Private Sub SelectLedStation08(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox11.Click
         ComboBox7.SelectedIndex = 8
     End Sub
 
-    Private Sub SelectColor09(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox12.Click
+    Private Sub SelectLedStation09(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox12.Click
         ComboBox7.SelectedIndex = 9
     End Sub
 
-    Private Sub SelectColor10(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.Click
+    Private Sub SelectLedStation10(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.Click
         ComboBox7.SelectedIndex = 10
     End Sub
 
-    Private Sub SelectColor11(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
+    Private Sub SelectLedStation11(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
         ComboBox7.SelectedIndex = 11
     End Sub
 
-    Private Sub SelectColor12(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox15.Click
+    Private Sub SelectLedStation12(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox15.Click
         ComboBox7.SelectedIndex = 12
     End Sub
 
-    Private Sub SelectColor13(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox16.Click
+    Private Sub SelectLedStation13(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox16.Click
         ComboBox7.SelectedIndex = 13
     End Sub
 
-    Private Sub SelectColor14(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox17.Click
+    Private Sub SelectLedStation14(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox17.Click
         ComboBox7.SelectedIndex = 14
     End Sub
 
-    Private Sub SelectColor15(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox18.Click
+    Private Sub SelectLedStation15(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox18.Click
         ComboBox7.SelectedIndex = 15
     End Sub
 
-    Private Sub SelectColor16(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox19.Click
+    Private Sub SelectLedStation16(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox19.Click
         ComboBox7.SelectedIndex = 16
     End Sub
 
-    Private Sub SelectColor17(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox20.Click
+    Private Sub SelectLedStation17(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox20.Click
         ComboBox7.SelectedIndex = 17
     End Sub
 
-    Private Sub SelectColor18(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox21.Click
+    Private Sub SelectLedStation18(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox21.Click
         ComboBox7.SelectedIndex = 18
     End Sub
 
-    Private Sub SelectColor19(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox22.Click
+    Private Sub SelectLedStation19(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox22.Click
         ComboBox7.SelectedIndex = 19
     End Sub
 
-    Private Sub SelectColor20(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox23.Click
+    Private Sub SelectLedStation20(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox23.Click
         ComboBox7.SelectedIndex = 20
     End Sub
 
-    Private Sub SelectColor21(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox24.Click
+    Private Sub SelectLedStation21(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox24.Click
         ComboBox7.SelectedIndex = 21
     End Sub
 
-    Private Sub SelectColor22(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox25.Click
+    Private Sub SelectLedStation22(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox25.Click
         ComboBox7.SelectedIndex = 22
     End Sub
 
-    Private Sub SelectColor23(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox26.Click
+    Private Sub SelectLedStation23(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox26.Click
         ComboBox7.SelectedIndex = 23
     End Sub
 
-    Private Sub SelectColor24(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox27.Click
+    Private Sub SelectLedStation24(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox27.Click
         ComboBox7.SelectedIndex = 24
     End Sub
 
-    Private Sub SelectColor25(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox28.Click
+    Private Sub SelectLedStation25(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox28.Click
         ComboBox7.SelectedIndex = 25
     End Sub
 
-    Private Sub SelectColor26(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox29.Click
+    Private Sub SelectLedStation26(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox29.Click
         ComboBox7.SelectedIndex = 26
     End Sub
 
-    Private Sub SelectColor27(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox30.Click
+    Private Sub SelectLedStation27(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox30.Click
         ComboBox7.SelectedIndex = 27
     End Sub
 
-    Private Sub SelectColor28(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox31.Click
+    Private Sub SelectLedStation28(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox31.Click
         ComboBox7.SelectedIndex = 28
     End Sub
 
-    Private Sub SelectColor29(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox32.Click
+    Private Sub SelectLedStation29(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox32.Click
         ComboBox7.SelectedIndex = 29
     End Sub
 
-    Private Sub SelectColor30(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox33.Click
+    Private Sub SelectLedStation30(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox33.Click
         ComboBox7.SelectedIndex = 30
     End Sub
 
-    Private Sub SelectColor31(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox34.Click
+    Private Sub SelectLedStation31(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox34.Click
         ComboBox7.SelectedIndex = 31
     End Sub
 
-    Private Sub SelectSize00(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox67.Click
+    Private Sub SelectRelayStation00(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox67.Click
         ComboBox9.SelectedIndex = 0
     End Sub
 
-    Private Sub SelectSize01(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox66.Click
+    Private Sub SelectRelayStation01(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox66.Click
         ComboBox9.SelectedIndex = 1
     End Sub
 
-    Private Sub SelectSize02(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox65.Click
+    Private Sub SelectRelayStation02(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox65.Click
         ComboBox9.SelectedIndex = 2
     End Sub
 
-    Private Sub SelectSize03(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox64.Click
+    Private Sub SelectRelayStation03(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox64.Click
         ComboBox9.SelectedIndex = 3
     End Sub
 
-    Private Sub SelectSize04(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox63.Click
+    Private Sub SelectRelayStation04(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox63.Click
         ComboBox9.SelectedIndex = 4
     End Sub
 
-    Private Sub SelectSize05(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox62.Click
+    Private Sub SelectRelayStation05(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox62.Click
         ComboBox9.SelectedIndex = 5
     End Sub
 
-    Private Sub SelectSize06(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox61.Click
+    Private Sub SelectRelayStation06(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox61.Click
         ComboBox9.SelectedIndex = 6
     End Sub
 
-    Private Sub SelectSize07(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox60.Click
+    Private Sub SelectRelayStation07(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox60.Click
         ComboBox9.SelectedIndex = 7
     End Sub
 
-    Private Sub SelectSize08(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox59.Click
+    Private Sub SelectRelayStation08(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox59.Click
         ComboBox9.SelectedIndex = 8
     End Sub
 
-    Private Sub SelectSize09(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox58.Click
+    Private Sub SelectRelayStation09(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox58.Click
         ComboBox9.SelectedIndex = 9
     End Sub
 
-    Private Sub SelectSize10(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox57.Click
+    Private Sub SelectRelayStation10(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox57.Click
         ComboBox9.SelectedIndex = 10
     End Sub
 
-    Private Sub SelectSize11(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox56.Click
+    Private Sub SelectRelayStation11(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox56.Click
         ComboBox9.SelectedIndex = 11
     End Sub
 
-    Private Sub SelectSize12(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox55.Click
+    Private Sub SelectRelayStation12(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox55.Click
         ComboBox9.SelectedIndex = 12
     End Sub
 
-    Private Sub SelectSize13(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox54.Click
+    Private Sub SelectRelayStation13(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox54.Click
         ComboBox9.SelectedIndex = 13
     End Sub
 
-    Private Sub SelectSize14(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox53.Click
+    Private Sub SelectRelayStation14(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox53.Click
         ComboBox9.SelectedIndex = 14
     End Sub
 
-    Private Sub SelectSize15(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox52.Click
+    Private Sub SelectRelayStation15(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox52.Click
         ComboBox9.SelectedIndex = 15
     End Sub
 
-    Private Sub SelectSize16(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox51.Click
+    Private Sub SelectRelayStation16(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox51.Click
         ComboBox9.SelectedIndex = 16
     End Sub
 
-    Private Sub SelectSize17(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox50.Click
+    Private Sub SelectRelayStation17(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox50.Click
         ComboBox9.SelectedIndex = 17
     End Sub
 
-    Private Sub SelectSize18(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox49.Click
+    Private Sub SelectRelayStation18(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox49.Click
         ComboBox9.SelectedIndex = 18
     End Sub
 
-    Private Sub SelectSize19(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox48.Click
+    Private Sub SelectRelayStation19(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox48.Click
         ComboBox9.SelectedIndex = 19
     End Sub
 
-    Private Sub SelectSize20(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox47.Click
+    Private Sub SelectRelayStation20(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox47.Click
         ComboBox9.SelectedIndex = 20
     End Sub
 
-    Private Sub SelectSize21(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox46.Click
+    Private Sub SelectRelayStation21(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox46.Click
         ComboBox9.SelectedIndex = 21
     End Sub
 
-    Private Sub SelectSize22(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox45.Click
+    Private Sub SelectRelayStation22(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox45.Click
         ComboBox9.SelectedIndex = 22
     End Sub
 
-    Private Sub SelectSize23(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox44.Click
+    Private Sub SelectRelayStation23(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox44.Click
         ComboBox9.SelectedIndex = 23
     End Sub
 
-    Private Sub SelectSize24(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox43.Click
+    Private Sub SelectRelayStation24(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox43.Click
         ComboBox9.SelectedIndex = 24
     End Sub
 
-    Private Sub SelectSize25(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox42.Click
+    Private Sub SelectRelayStation25(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox42.Click
         ComboBox9.SelectedIndex = 25
     End Sub
 
-    Private Sub SelectSize26(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox41.Click
+    Private Sub SelectRelayStation26(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox41.Click
         ComboBox9.SelectedIndex = 26
     End Sub
 
-    Private Sub SelectSize27(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox40.Click
+    Private Sub SelectRelayStation27(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox40.Click
         ComboBox9.SelectedIndex = 27
     End Sub
 
-    Private Sub SelectSize28(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox39.Click
+    Private Sub SelectRelayStation28(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox39.Click
         ComboBox9.SelectedIndex = 28
     End Sub
 
-    Private Sub SelectSize29(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox38.Click
+    Private Sub SelectRelayStation29(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox38.Click
         ComboBox9.SelectedIndex = 29
     End Sub
 
-    Private Sub SelectSize30(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox37.Click
+    Private Sub SelectRelayStation30(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox37.Click
         ComboBox9.SelectedIndex = 30
     End Sub
 
-    Private Sub SelectSize31(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox36.Click
+    Private Sub SelectRelayStation31(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox36.Click
         ComboBox9.SelectedIndex = 31
     End Sub
 
-    Private Sub RefreshInterface(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
+    Private Sub OnSaveSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         Me.SaveSettings()
     End Sub
 

@@ -4,7 +4,7 @@ Partial Public Class MainForm
 
 
 
-    Private Sub ApplyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox10.SelectedIndexChanged
+    Private Sub ApplyAllocationSelection(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox10.SelectedIndexChanged
 
         Try
 

@@ -1,7 +1,7 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub UpdateLedStates(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
+    Private Sub UpdateRelayLeds(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         Try
             Dim dü As New IniFile
 

@@ -12,7 +12,7 @@ Partial Public Class MainForm
     Friend WithEvents TextBox44 As TextBox
     Friend WithEvents TextBox46 As TextBox
 
-    Private Sub LoadEntry()
+    Private Sub SaveGasTimerEntry()
 
         Dim f As New IniFile
         f.Pfad = UserPath & "\$Config\@OBDAVIO@.at"
@@ -123,7 +123,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub SaveEntry()
+    Private Sub SaveGasMeterEntry()
 
         Dim f As New IniFile
         f.Pfad = UserPath & "\$Config\@OBDAVIO@.at"

@@ -59,7 +59,7 @@ Partial Public Class MainForm
         My.Forms.Form5.Show()
         My.Forms.Form5.TextBox1.Focus()
     End Sub
-    Private Sub OnMacKeyPress(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles TextBox21.KeyPress
+    Private Sub OnHexGroupsKeyPress(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles TextBox21.KeyPress
         TextBox21.MaxLength = 35
         Dim key = Asc(e.KeyChar)
         Select Case ((key >= 48) AndAlso (key <= 57)) OrElse ((key >= 65) AndAlso (key <= 70)) OrElse ((key >= 97) AndAlso (key <= 102)) OrElse key = 22
@@ -84,7 +84,7 @@ Partial Public Class MainForm
         End Select
 
     End Sub
-    Private Sub OnDecimalKeyPress(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles TextBox46.KeyPress
+    Private Sub OnPrimaryIpKeyPress(sender As Object, e As Windows.Forms.KeyPressEventArgs) Handles TextBox46.KeyPress
         Dim key = Asc(e.KeyChar)
         Select Case key = 8
             Case False
@@ -117,7 +117,7 @@ Partial Public Class MainForm
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub OnPrimaryIpLoad(sender As Object, e As EventArgs) Handles TextBox46.TextChanged
+    Private Sub OnPrimaryIpTextChanged(sender As Object, e As EventArgs) Handles TextBox46.TextChanged
         TextBox46.MaxLength = 15
         Select Case Button16.Enabled = True
             Case False
@@ -146,20 +146,20 @@ Partial Public Class MainForm
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub OnSecondaryIpLoad(sender As Object, e As EventArgs) Handles TextBox47.TextChanged
+    Private Sub OnSecondaryIpTextChanged(sender As Object, e As EventArgs) Handles TextBox47.TextChanged
         TextBox47.MaxLength = 15
         Select Case Button16.Enabled = True
             Case False
                 Button16.Enabled = True
         End Select
     End Sub
-    Private Sub OnBackupClick(sender As Object, e As EventArgs) Handles Button7.Click
-        LoadEntry()
+    Private Sub OnSaveGasTimerClick(sender As Object, e As EventArgs) Handles Button7.Click
+        SaveGasTimerEntry()
     End Sub
-    Private Sub OnRefreshClick2(sender As Object, e As EventArgs) Handles Button16.Click
-        SaveEntry()
+    Private Sub OnSaveGasMeterClick(sender As Object, e As EventArgs) Handles Button16.Click
+        SaveGasMeterEntry()
     End Sub
-    Private Sub ApplyProfileChanges(sender As Object, e As EventArgs) Handles Button9.Click
+    Private Sub DeleteGasTimerEntry(sender As Object, e As EventArgs) Handles Button9.Click
         Dim profileIni As New IniFile With {.Pfad = UserPath & StringLookup.uh("")}
         Select Case ComboBox9.SelectedIndex = 0
             Case True
@@ -202,14 +202,14 @@ Partial Public Class MainForm
                     Using sw As New StreamWriter(UserPath & StringLookup.uh(""), False, System.Text.Encoding.GetEncoding(1252))
                         sw.Write(content)
                     End Using
-                    ReplaceEntries()
+                    RemoveStationFromLists()
                     Return
             End Select
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub RenameProfile(sender As Object, e As EventArgs) Handles Button8.Click
+    Private Sub DeleteGasMeterEntry(sender As Object, e As EventArgs) Handles Button8.Click
         Select Case ComboBox7.SelectedIndex = 0
             Case True
                 MsgBox(StringLookup.uh(""), MsgBoxStyle.Exclamation, StringLookup.uh(""))

@@ -1,7 +1,7 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnModeChanged(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox7.SelectedIndexChanged
+    Private Sub LoadSelectedStation(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox7.SelectedIndexChanged
         Try
             MaskedTextBox13.Clear()
 

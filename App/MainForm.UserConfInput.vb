@@ -112,7 +112,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OnValueBox3Loaded(sender As Object, e As EventArgs) Handles TextBox3.TextChanged
+    Private Sub LimitValueBox3Length(sender As Object, e As EventArgs) Handles TextBox3.TextChanged
         TextBox3.MaxLength = 64
     End Sub
 
@@ -145,7 +145,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OnValueBox8Loaded(sender As Object, e As EventArgs) Handles TextBox8.TextChanged
+    Private Sub LimitValueBox8Length(sender As Object, e As EventArgs) Handles TextBox8.TextChanged
         TextBox8.MaxLength = 64
     End Sub
 
@@ -178,7 +178,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OnValueBox13Loaded(sender As Object, e As EventArgs) Handles TextBox13.TextChanged
+    Private Sub LimitValueBox13Length(sender As Object, e As EventArgs) Handles TextBox13.TextChanged
         TextBox13.MaxLength = 64
     End Sub
 
@@ -211,7 +211,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OnValueBox18Loaded(sender As Object, e As EventArgs) Handles TextBox18.TextChanged
+    Private Sub LimitValueBox18Length(sender As Object, e As EventArgs) Handles TextBox18.TextChanged
         TextBox18.MaxLength = 64
     End Sub
 
@@ -244,7 +244,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OnValueBox14Loaded(sender As Object, e As EventArgs) Handles TextBox14.TextChanged
+    Private Sub LimitValueBox14Length(sender As Object, e As EventArgs) Handles TextBox14.TextChanged
         TextBox14.MaxLength = 64
     End Sub
 
@@ -277,7 +277,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OnValueBox4Loaded(sender As Object, e As EventArgs) Handles TextBox4.TextChanged
+    Private Sub LimitValueBox4Length(sender As Object, e As EventArgs) Handles TextBox4.TextChanged
         TextBox4.MaxLength = 64
     End Sub
 

@@ -38,7 +38,7 @@ Public Class MainForm2
         Me.TextBox1.Clear()
     End Sub
 
-    Private Sub But_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
 
             Dim BatPfad As String = MainForm.UserPath + "1COM.bat"

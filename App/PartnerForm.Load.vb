@@ -1,7 +1,7 @@
 Partial Public Class PartnerForm
     Inherits Form
 
-    Private Sub ApplyPartnerFilters(ByVal [as] As System.Object, ByVal by As System.EventArgs) Handles MyBase.Load
+    Private Sub LoadPartnerSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'OBDAVIO-Conf.exe.config Einstellungen einlesen:
 
         Dim configFile As New IniFile 'OBDAVIO-Conf config-Datei auslesen
