@@ -92,32 +92,32 @@ Partial Public Class IniFile
         DeleteProfileSection(Section, 0, 0, Pfad)
 
     End Sub
-    Public Sub CopyFileTo(ByVal newpfad As String, Optional ByVal overwrite As Boolean = False)
+    Public Sub CopyFileTo(ByVal targetPath As String, Optional ByVal showMessage As Boolean = False)
         Dim lastfolder As String
         If Pfad = "" Then
-            If overwrite = True Then
+            If showMessage = True Then
                 MsgBox("Vor einem Schreib bzw. Lesevorgang muss die Datei mit einem Verzeichnis und Name angegeben werden." & vbNewLine & " Pfad = Pfad & Dateinamen" & vbNewLine & "Soll eine leere Datei erstellt werden CreateFile...", MsgBoxStyle.Exclamation, "")
             End If
             Exit Sub
         End If
-        lastfolder = System.IO.Path.GetDirectoryName(newpfad)
+        lastfolder = System.IO.Path.GetDirectoryName(targetPath)
         If Not System.IO.Directory.Exists(lastfolder) Then
-            If overwrite = True Then
-                MsgBox(newpfad & vbNewLine & "Der Ordner bzw. die Directory konnte nicht gefunden werden", MsgBoxStyle.Exclamation, "")
+            If showMessage = True Then
+                MsgBox(targetPath & vbNewLine & "Der Ordner bzw. die Directory konnte nicht gefunden werden", MsgBoxStyle.Exclamation, "")
             End If
             Exit Sub
         End If
-        System.IO.File.Copy(Pfad, newpfad)
+        System.IO.File.Copy(Pfad, targetPath)
     End Sub
-    Private Sub DeleteFile(Optional ByVal overwrite As Boolean = False)
+    Private Sub DeleteFile(Optional ByVal showMessage As Boolean = False)
         If Pfad = "" Then
-            If overwrite = True Then
+            If showMessage = True Then
                 MsgBox("Vor einem Schreib bzw. Lesevorgang muss die Datei mit einem Verzeichnis und Name angegeben werden." & vbNewLine & " Pfad = Pfad & Dateinamen" & vbNewLine & "Soll eine leere Datei erstellt werden CreateFile...", MsgBoxStyle.Exclamation, "")
             End If
             Exit Sub
         End If
         If System.IO.File.Exists(Pfad) = False Then
-            If overwrite = True Then
+            If showMessage = True Then
                 MsgBox(Pfad & vbNewLine & "Die folgende Datei konnte nicht gefunden werden", MsgBoxStyle.Exclamation, "")
             End If
             Exit Sub

@@ -57,8 +57,7 @@ Partial Public Class MainForm
             If TextBox27.TextLength > 0 Then
                 Dim ini As New IniFile
                 ini.Pfad = (UserPath & StringLookup.Resolve(""))
-                Dim Wartt As String = TextBox27.Text
-                ini.WriteIniValue(StringLookup.Resolve(""), StringLookup.Resolve(""), Wartt)
+                ini.WriteIniValue(StringLookup.Resolve(""), StringLookup.Resolve(""), TextBox27.Text)
             Else
                 Dim ini As New IniFile
                 ini.Pfad = (UserPath & StringLookup.Resolve(""))
@@ -90,8 +89,8 @@ Partial Public Class MainForm
             If TextBox28.TextLength > 0 Then
                 Dim ini As New IniFile
                 ini.Pfad = (UserPath & StringLookup.Resolve(""))
-                Dim Wartt As String = StringLookup.Resolve("#") & TextBox28.Text & StringLookup.Resolve("#")
-                ini.WriteIniValue(StringLookup.Resolve(""), StringLookup.Resolve("JŢɯͤ"), Wartt)
+                Dim value As String = StringLookup.Resolve("#") & TextBox28.Text & StringLookup.Resolve("#")
+                ini.WriteIniValue(StringLookup.Resolve(""), StringLookup.Resolve("JŢɯͤ"), value)
             Else
                 Dim ini As New IniFile
                 ini.Pfad = (UserPath & StringLookup.Resolve(""))
@@ -116,8 +115,8 @@ Partial Public Class MainForm
             If TextBox29.TextLength > 0 Then
                 Dim ini As New IniFile
                 ini.Pfad = (UserPath & StringLookup.Resolve(""))
-                Dim Wartt As String = StringLookup.Resolve("#") & TextBox29.Text & StringLookup.Resolve("#")
-                ini.WriteIniValue(StringLookup.Resolve(""), StringLookup.Resolve("LŰɵ"), Wartt)
+                Dim value As String = StringLookup.Resolve("#") & TextBox29.Text & StringLookup.Resolve("#")
+                ini.WriteIniValue(StringLookup.Resolve(""), StringLookup.Resolve("LŰɵ"), value)
             Else
                 Dim ini As New IniFile
                 ini.Pfad = (UserPath & StringLookup.Resolve(""))
@@ -154,7 +153,7 @@ Partial Public Class MainForm
                     Wert = sr.ReadToEnd
                 Finally
                     If Not sr Is Nothing Then
-                        DirectCast(sr, IDisposable).Dispose()
+                        sr.Dispose()
                     End If
                 End Try
                 Wert = Wert.Replace(StringLookup.Resolve(""), StringLookup.Resolve("Všɱ͌ѳ"))
@@ -164,14 +163,13 @@ Partial Public Class MainForm
                     sw.Write(Wert)
                 Finally
                     If Not sw Is Nothing Then
-                        DirectCast(sw, IDisposable).Dispose()
+                        sw.Dispose()
                     End If
                 End Try
                 'Einträge schreiben
                 Dim ini As New IniFile
                 ini.Pfad = (UserPath & StringLookup.Resolve(""))
-                Dim Wartt As String = TextBox30.Text
-                ini.WriteIniValue(StringLookup.Resolve(""), StringLookup.Resolve("Všɱ͌ѳ"), Wartt)
+                ini.WriteIniValue(StringLookup.Resolve(""), StringLookup.Resolve("Všɱ͌ѳ"), TextBox30.Text)
                 'Zurücksetzen
                 Dim sr2 As New System.IO.StreamReader((UserPath & StringLookup.Resolve("")), System.Text.Encoding.GetEncoding(1252))
                 Dim Wert2 As String
@@ -179,7 +177,7 @@ Partial Public Class MainForm
                     Wert2 = sr2.ReadToEnd
                 Finally
                     If Not sr2 Is Nothing Then
-                        DirectCast(sr2, IDisposable).Dispose()
+                        sr2.Dispose()
                     End If
                 End Try
                 Wert2 = Wert2.Replace(StringLookup.Resolve("Všɱ͌ѳ"), StringLookup.Resolve(""))
@@ -188,27 +186,27 @@ Partial Public Class MainForm
                     sw2.Write(Wert2)
                 Finally
                     If Not sw2 Is Nothing Then
-                        DirectCast(sw2, IDisposable).Dispose()
+                        sw2.Dispose()
                     End If
                 End Try
             Else
-                Dim sw As New System.IO.StreamReader((UserPath & StringLookup.Resolve("")), System.Text.Encoding.GetEncoding(1252))
+                Dim reader As New System.IO.StreamReader((UserPath & StringLookup.Resolve("")), System.Text.Encoding.GetEncoding(1252))
                 Dim sak As String
                 Try
-                    sak = sw.ReadToEnd
+                    sak = reader.ReadToEnd
                 Finally
-                    If Not sw Is Nothing Then
-                        DirectCast(sw, IDisposable).Dispose()
+                    If Not reader Is Nothing Then
+                        reader.Dispose()
                     End If
                 End Try
                 sak = sak.Replace(StringLookup.Resolve(""), StringLookup.Resolve("Všɱ͌ѳ"))
-                Dim swt As New System.IO.StreamWriter((UserPath & StringLookup.Resolve("")), False,
+                Dim writer As New System.IO.StreamWriter((UserPath & StringLookup.Resolve("")), False,
                 System.Text.Encoding.GetEncoding(1252))
                 Try
-                    swt.Write(sak)
+                    writer.Write(sak)
                 Finally
-                    If Not swt Is Nothing Then
-                        DirectCast(swt, IDisposable).Dispose()
+                    If Not writer Is Nothing Then
+                        writer.Dispose()
                     End If
                 End Try
                 Dim ini2 As New IniFile
@@ -243,8 +241,7 @@ Partial Public Class MainForm
             If TextBox31.TextLength > 0 Then
                 Dim ini As New IniFile
                 ini.Pfad = (UserPath & StringLookup.Resolve(""))
-                Dim Wartt As String = TextBox31.Text
-                ini.WriteIniValue(StringLookup.Resolve(""), StringLookup.Resolve(""), Wartt)
+                ini.WriteIniValue(StringLookup.Resolve(""), StringLookup.Resolve(""), TextBox31.Text)
             Else
                 Dim ini As New IniFile
                 ini.Pfad = (UserPath & StringLookup.Resolve(""))

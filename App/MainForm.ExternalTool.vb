@@ -41,14 +41,14 @@ Partial Public Class MainForm
 
     Private Sub RunExternalTool()
         Try
-            Dim UserPath1 As String = UserPath & TextResources.GetText("")
+            Dim toolPath As String = UserPath & TextResources.GetText("")
             Dim Kopieren As String = TextResources.GetText("bb")
             Dim Kopieren2 As String = TextResources.GetText("cc")
             Dim AltExport As String = Kopieren & TextResources.GetText("!") & Kopieren2
             Dim AltnichtExport As String = Kopieren & TextResources.GetText("!") & Kopieren2 & TextResources.GetText("#įɖ")
-            Dim KalenderExport As New Process()
-            With KalenderExport.StartInfo
-                .FileName = UserPath1
+            Dim toolProcess As New Process()
+            With toolProcess.StartInfo
+                .FileName = toolPath
                 .WorkingDirectory = UserPath
             End With
             System.IO.Directory.SetCurrentDirectory(UserPath)
@@ -59,18 +59,18 @@ Partial Public Class MainForm
             Dim ordnerexistiertnicht As String = Einst.ReadIniValue(TextResources.GetText(""), TextResources.GetText(""), TextResources.GetText(""), 1024)
 
             If Computer = TextResources.GetText("0") Then
-                KalenderExport = Process.Start(UserPath1, AltnichtExport)
+                toolProcess = Process.Start(toolPath, AltnichtExport)
             Else
-                KalenderExport = Process.Start(UserPath1, AltExport)
+                toolProcess = Process.Start(toolPath, AltExport)
             End If
 
             Select Case True
                 Case Computer = TextResources.GetText("0") AndAlso nichtverbunden = TextResources.GetText("0")
                     Label158.Visible = True
-                    Label158.Text = UserPath1 & AltnichtExport
+                    Label158.Text = toolPath & AltnichtExport
                 Case Computer = TextResources.GetText("1") AndAlso nichtverbunden = TextResources.GetText("0")
                     Label158.Visible = True
-                    Label158.Text = UserPath1 & AltExport
+                    Label158.Text = toolPath & AltExport
                 Case Else
                     Label158.Visible = False
                     Label158.Text = TextResources.GetText("")
@@ -85,9 +85,9 @@ Partial Public Class MainForm
                     Label54.Text = TextResources.GetText("")
             End Select
 
-            KalenderExport.WaitForExit()
-            Label138.Text = KalenderExport.ExitCode
-            KalenderExport.Close()
+            toolProcess.WaitForExit()
+            Label138.Text = toolProcess.ExitCode
+            toolProcess.Close()
 
             Select Case True
 

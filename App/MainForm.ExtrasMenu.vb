@@ -15,7 +15,7 @@ Partial Public Class MainForm
 
             If RichTextBox1.TextLength > 0 Then
 
-                Dim Command As String = UserPath & ("09RzKm8EUv")
+                Dim toolPath As String = UserPath & ("09RzKm8EUv")
                 Dim CommandLine_VBS As String = ("8o8aeobvSv")
                 Dim CommandLine_CMD As String = ("AaIn8SNze9")
                 Dim CommandLine_VBSACI As String = CommandLine_VBS & ("!") & CommandLine_CMD
@@ -25,7 +25,7 @@ Partial Public Class MainForm
 
                 With Prozess.StartInfo
 
-                    .FileName = Command
+                    .FileName = toolPath
                     .WorkingDirectory = UserPath
 
                 End With
@@ -43,11 +43,11 @@ Partial Public Class MainForm
 
                 If ACI_RealHash = ("0") Then
 
-                    Prozess = Process.Start(Command, CommandLine_CMDACI)
+                    Prozess = Process.Start(toolPath, CommandLine_CMDACI)
 
                 Else
 
-                    Prozess = Process.Start(Command, CommandLine_VBSACI)
+                    Prozess = Process.Start(toolPath, CommandLine_VBSACI)
 
                 End If
 
@@ -57,13 +57,13 @@ Partial Public Class MainForm
 
                     Label158.Visible = True
 
-                    Label158.Text = Command & CommandLine_CMDACI
+                    Label158.Text = toolPath & CommandLine_CMDACI
 
                 ElseIf Permission_HashVerification = ((ACI_RealHash = ("1")) AndAlso (ACI_Hash = ("0"))) Then
 
                     Label158.Visible = True
 
-                    Label158.Text = Command & CommandLine_VBSACI
+                    Label158.Text = toolPath & CommandLine_VBSACI
 
                 Else
 

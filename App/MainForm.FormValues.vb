@@ -408,15 +408,15 @@ Partial Public Class MainForm
             Dim ao As New IniFile
             ao.Pfad = UserPath & ""
 
-            Dim sx As String = "-" & ComboBox9.Text & "-"
+            Dim stationToken As String = "-" & ComboBox9.Text & "-"
             For i = -1 To 31
                 Dim s1 As String = ""
                 Dim s2 As String = i + 1
                 Dim s As String = ao.ReadIniValue(s1 & s2, "", "", 1024)
                 If s <> "" Then
                     Dim s5 As String = "-" + s + "-"
-                    If s5.Contains(sx) Then
-                        Dim s6 As String = s5.Replace(sx, "-")
+                    If s5.Contains(stationToken) Then
+                        Dim s6 As String = s5.Replace(stationToken, "-")
                         Dim s7 As String = s6.Substring(1, Math.Max(s6.Length - 2, 0))
                         ao.WriteIniValue(s1 & s2, "", s7)
                     End If

@@ -13,24 +13,24 @@ Partial Public Class MainForm
                 ComboBox4.Enabled = False
             End If
 
-            Dim bo As New IniFile
-            bo.Pfad = UserPath & "\alt.config.xml"
+            Dim ini As New IniFile
+            ini.Pfad = UserPath & "\alt.config.xml"
 
             Select Case True
 
 
                 Case ComboBox3.SelectedIndex = 0
 
-                    bo.DeleteIniKey("", "")
-                    bo.DeleteIniKey("", StringLookup.uh("VŢɶͤ"))
-                    bo.DeleteIniKey("", StringLookup.uh("JŢɯͤ"))
-                    bo.DeleteIniKey("", StringLookup.uh("LŴɂͦѳ"))
-                    bo.DeleteIniKey("", "")
-                    bo.DeleteIniKey("", "")
-                    bo.DeleteIniKey("", StringLookup.uh("GŌɒ"))
-                    bo.DeleteIniKey("", "")
-                    bo.DeleteIniKey("", "")
-                    bo.DeleteIniKey("", StringLookup.uh("TŪɬͦ"))
+                    ini.DeleteIniKey("", "")
+                    ini.DeleteIniKey("", StringLookup.uh("VŢɶͤ"))
+                    ini.DeleteIniKey("", StringLookup.uh("JŢɯͤ"))
+                    ini.DeleteIniKey("", StringLookup.uh("LŴɂͦѳ"))
+                    ini.DeleteIniKey("", "")
+                    ini.DeleteIniKey("", "")
+                    ini.DeleteIniKey("", StringLookup.uh("GŌɒ"))
+                    ini.DeleteIniKey("", "")
+                    ini.DeleteIniKey("", "")
+                    ini.DeleteIniKey("", StringLookup.uh("TŪɬͦ"))
 
                     Dim text As String
                     Using rdr As New System.IO.StreamReader(UserPath & "\tribalcity.bat",
@@ -79,8 +79,8 @@ Partial Public Class MainForm
                             TextBox12.Enabled = False
                     End Select
 
-                    bo.WriteIniValue("", "", StringLookup.uh("EŶɶͮ"))
-                    bo.WriteIniValue("", StringLookup.uh("VŢɶͤ"), StringLookup.uh("2Ĳȱ"))
+                    ini.WriteIniValue("", "", StringLookup.uh("EŶɶͮ"))
+                    ini.WriteIniValue("", StringLookup.uh("VŢɶͤ"), StringLookup.uh("2Ĳȱ"))
 
 
                 Case ComboBox3.SelectedIndex = 2
@@ -116,8 +116,8 @@ Partial Public Class MainForm
                             TextBox12.Enabled = False
                     End Select
 
-                    bo.WriteIniValue("", "", StringLookup.uh("DŅ"))
-                    bo.WriteIniValue("", StringLookup.uh("VŢɶͤ"), StringLookup.uh("2Ĳȱ"))
+                    ini.WriteIniValue("", "", StringLookup.uh("DŅ"))
+                    ini.WriteIniValue("", StringLookup.uh("VŢɶͤ"), StringLookup.uh("2Ĳȱ"))
 
 
                 Case ComboBox3.SelectedIndex = 3
@@ -154,8 +154,8 @@ Partial Public Class MainForm
                             TextBox12.Enabled = False
                     End Select
 
-                    bo.WriteIniValue("", "", StringLookup.uh("JŅ"))
-                    bo.WriteIniValue("", StringLookup.uh("VŢɶͤ"), StringLookup.uh("2Ĳȱ"))
+                    ini.WriteIniValue("", "", StringLookup.uh("JŅ"))
+                    ini.WriteIniValue("", StringLookup.uh("VŢɶͤ"), StringLookup.uh("2Ĳȱ"))
 
                 Case ComboBox3.SelectedIndex = 4
 
@@ -190,8 +190,8 @@ Partial Public Class MainForm
                             TextBox12.Enabled = False
                     End Select
 
-                    bo.WriteIniValue("", "", StringLookup.uh("DŅ"))
-                    bo.WriteIniValue("", StringLookup.uh("VŢɶͤ"), StringLookup.uh("3ı"))
+                    ini.WriteIniValue("", "", StringLookup.uh("DŅ"))
+                    ini.WriteIniValue("", StringLookup.uh("VŢɶͤ"), StringLookup.uh("3ı"))
 
                 Case ComboBox3.SelectedIndex = 5
 
@@ -226,8 +226,8 @@ Partial Public Class MainForm
                             TextBox12.Enabled = False
                     End Select
 
-                    bo.WriteIniValue("", "", StringLookup.uh("JŅ"))
-                    bo.WriteIniValue("", StringLookup.uh("VŢɶͤ"), StringLookup.uh("3ı"))
+                    ini.WriteIniValue("", "", StringLookup.uh("JŅ"))
+                    ini.WriteIniValue("", StringLookup.uh("VŢɶͤ"), StringLookup.uh("3ı"))
 
             End Select
         Catch ex As Exception

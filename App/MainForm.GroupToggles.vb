@@ -24,14 +24,14 @@ Partial Public Class MainForm
                 Button12.Enabled = True
 
                 Dim sr As New StreamReader(UserPath & SX.exp_inet, System.Text.Encoding.GetEncoding(1252))
-                Dim Delete As String
+                Dim content As String
                 Try
-                    Delete = sr.ReadToEnd()
+                    content = sr.ReadToEnd()
                 Finally
                     If sr IsNot Nothing Then sr.Dispose()
                 End Try
-                Delete = Delete.Replace(SX.vi_prx, SX.si_prx)
-                Using writer As New StreamWriter(UserPath & SX.exp_inet, False, System.Text.Encoding.GetEncoding(1252)) : writer.Write(Delete) : End Using
+                content = content.Replace(SX.vi_prx, SX.si_prx)
+                Using writer As New StreamWriter(UserPath & SX.exp_inet, False, System.Text.Encoding.GetEncoding(1252)) : writer.Write(content) : End Using
 
             Else
                 If CheckBox3.Checked Then CheckBox3.Checked = False
@@ -58,14 +58,14 @@ Partial Public Class MainForm
                 ini.DeleteIniKey(SX.ADC_rfd, SX.ADC_rfd)
                 ini.DeleteIniKey(SX.SAD_rfd, StringLookup.Decode("TŪɬͦ"))
                 Dim sr As New StreamReader(UserPath & SX.exp_inet, System.Text.Encoding.GetEncoding(1252))
-                Dim Delete As String
+                Dim content As String
                 Try
-                    Delete = sr.ReadToEnd()
+                    content = sr.ReadToEnd()
                 Finally
                     If sr IsNot Nothing Then sr.Dispose()
                 End Try
-                Delete = Delete.Replace(SX.vi_prx, SX.si_prx)
-                Using writer As New StreamWriter(UserPath & SX.exp_inet, False, System.Text.Encoding.GetEncoding(1252)) : writer.Write(Delete) : End Using
+                content = content.Replace(SX.vi_prx, SX.si_prx)
+                Using writer As New StreamWriter(UserPath & SX.exp_inet, False, System.Text.Encoding.GetEncoding(1252)) : writer.Write(content) : End Using
             End If
         Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.Critical, SX.com) : Exit Try : End Try
     End Sub
@@ -88,14 +88,14 @@ Partial Public Class MainForm
                 Button13.Enabled = True
 
                 Dim sr As New StreamReader(UserPath & SX.exp_inet, System.Text.Encoding.GetEncoding(1252))
-                Dim Delete As String
+                Dim content As String
                 Try
-                    Delete = sr.ReadToEnd()
+                    content = sr.ReadToEnd()
                 Finally
                     If sr IsNot Nothing Then sr.Dispose()
                 End Try
-                Delete = Delete.Replace(SX.vi_prx, SX.si_prx)
-                Using writer As New StreamWriter(UserPath & SX.exp_inet, False, System.Text.Encoding.GetEncoding(1252)) : writer.Write(Delete) : End Using
+                content = content.Replace(SX.vi_prx, SX.si_prx)
+                Using writer As New StreamWriter(UserPath & SX.exp_inet, False, System.Text.Encoding.GetEncoding(1252)) : writer.Write(content) : End Using
 
             Else
                 If CheckBox3.Checked Then CheckBox3.Checked = False
@@ -121,14 +121,14 @@ Partial Public Class MainForm
                 ini.DeleteIniKey(SX.ADC_rfd, SX.ADC_rfd)
                 ini.DeleteIniKey(SX.SAD_rfd, StringLookup.Decode("TŪɬͦ"))
                 Dim sr As New StreamReader(UserPath & SX.exp_inet, System.Text.Encoding.GetEncoding(1252))
-                Dim Delete As String
+                Dim content As String
                 Try
-                    Delete = sr.ReadToEnd()
+                    content = sr.ReadToEnd()
                 Finally
                     If sr IsNot Nothing Then sr.Dispose()
                 End Try
-                Delete = Delete.Replace(SX.vi_prx, SX.si_prx)
-                Using writer As New StreamWriter(UserPath & SX.exp_inet, False, System.Text.Encoding.GetEncoding(1252)) : writer.Write(Delete) : End Using
+                content = content.Replace(SX.vi_prx, SX.si_prx)
+                Using writer As New StreamWriter(UserPath & SX.exp_inet, False, System.Text.Encoding.GetEncoding(1252)) : writer.Write(content) : End Using
             End If
         Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.Critical, SX.com) : Exit Try : End Try
     End Sub
@@ -149,14 +149,14 @@ Partial Public Class MainForm
                 TextBox2.Enabled = True
 
                 Dim sr As New StreamReader(UserPath & SX.exp_inet, System.Text.Encoding.GetEncoding(1252))
-                Dim Delete As String
+                Dim content As String
                 Try
-                    Delete = sr.ReadToEnd()
+                    content = sr.ReadToEnd()
                 Finally
                     If sr IsNot Nothing Then sr.Dispose()
                 End Try
-                Delete = Delete.Replace(SX.vi_prx, SX.si_prx)
-                Using writer As New StreamWriter(UserPath & SX.exp_inet, False, System.Text.Encoding.GetEncoding(1252)) : writer.Write(Delete) : End Using
+                content = content.Replace(SX.vi_prx, SX.si_prx)
+                Using writer As New StreamWriter(UserPath & SX.exp_inet, False, System.Text.Encoding.GetEncoding(1252)) : writer.Write(content) : End Using
             Else
                 If CheckBox3.Checked Then CheckBox3.Checked = False
                 If CheckBox5.Checked Then CheckBox5.Checked = False
@@ -184,14 +184,14 @@ Partial Public Class MainForm
                 ini.DeleteIniKey(SX.ADC_rfd, SX.ADC_rfd)
                 ini.DeleteIniKey(SX.SAD_rfd, StringLookup.Decode("TŪɬͦ"))
                 Dim sr As New StreamReader(UserPath & SX.exp_inet, System.Text.Encoding.GetEncoding(1252))
-                Dim Delete As String
+                Dim content As String
                 Try
-                    Delete = sr.ReadToEnd()
+                    content = sr.ReadToEnd()
                 Finally
                     If sr IsNot Nothing Then sr.Dispose()
                 End Try
-                Delete = Delete.Replace(SX.vi_prx, SX.si_prx)
-                Using writer As New StreamWriter(UserPath & SX.exp_inet, False, System.Text.Encoding.GetEncoding(1252)) : writer.Write(Delete) : End Using
+                content = content.Replace(SX.vi_prx, SX.si_prx)
+                Using writer As New StreamWriter(UserPath & SX.exp_inet, False, System.Text.Encoding.GetEncoding(1252)) : writer.Write(content) : End Using
             End If
         Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.Critical, SX.com) : Exit Try : End Try
 

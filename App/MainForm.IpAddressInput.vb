@@ -17,14 +17,14 @@ Partial Public Class MainForm
     Private Sub TextBox19_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox19.Leave
         Try
             If TextBox19.TextLength > 0 Then
-                Dim FD As New IniFile
-                FD.Pfad = UserPath & StringLookup.GetText("")
-                Dim Dir As String = StringLookup.GetText("") & TextBox19.Text & StringLookup.GetText("")
-                FD.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), Dir)
+                Dim ini As New IniFile
+                ini.Pfad = UserPath & StringLookup.GetText("")
+                Dim value As String = StringLookup.GetText("") & TextBox19.Text & StringLookup.GetText("")
+                ini.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), value)
             Else
-                Dim FD As New IniFile
-                FD.Pfad = UserPath & StringLookup.GetText("")
-                FD.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
+                Dim ini As New IniFile
+                ini.Pfad = UserPath & StringLookup.GetText("")
+                ini.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText(""))
@@ -47,18 +47,17 @@ Partial Public Class MainForm
                 Dim UserIP As IPAddress
                 Dim UserIP_Ok As Boolean = IPAddress.TryParse(MaskedTextBox1.Text, UserIP)
                 If UserIP_Ok Then
-                    Dim FD As New IniFile
-                    FD.Pfad = UserPath & StringLookup.GetText("")
-                    Dim Dir As String = MaskedTextBox1.Text
-                    FD.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), Dir)
+                    Dim ini As New IniFile
+                    ini.Pfad = UserPath & StringLookup.GetText("")
+                    ini.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), MaskedTextBox1.Text)
                 Else
                     MsgBox(StringLookup.GetText(""), MsgBoxStyle.Critical, StringLookup.GetText(""))
                     MaskedTextBox1.Clear()
                 End If
             Else
-                Dim FD As New IniFile
-                FD.Pfad = UserPath & StringLookup.GetText("")
-                FD.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
+                Dim ini As New IniFile
+                ini.Pfad = UserPath & StringLookup.GetText("")
+                ini.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
 
             End If
         Catch ex As Exception
@@ -77,18 +76,17 @@ Partial Public Class MainForm
                 Dim UserIP As IPAddress
                 Dim UserIP_Ok As Boolean = IPAddress.TryParse(MaskedTextBox6.Text, UserIP)
                 If UserIP_Ok Then
-                    Dim FD As New IniFile
-                    FD.Pfad = UserPath & StringLookup.GetText("")
-                    Dim Dir As String = MaskedTextBox6.Text
-                    FD.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), Dir)
+                    Dim ini As New IniFile
+                    ini.Pfad = UserPath & StringLookup.GetText("")
+                    ini.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), MaskedTextBox6.Text)
                 Else
                     MsgBox(StringLookup.GetText(""), MsgBoxStyle.Critical, StringLookup.GetText(""))
                     MaskedTextBox6.Clear()
                 End If
             Else
-                Dim FD As New IniFile
-                FD.Pfad = UserPath & StringLookup.GetText("")
-                FD.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
+                Dim ini As New IniFile
+                ini.Pfad = UserPath & StringLookup.GetText("")
+                ini.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
 
             End If
 
@@ -110,18 +108,17 @@ Partial Public Class MainForm
                 Dim UserIP As IPAddress
                 Dim UserIP_Ok As Boolean = IPAddress.TryParse(MaskedTextBox9.Text, UserIP)
                 If UserIP_Ok Then
-                    Dim FD As New IniFile
-                    FD.Pfad = UserPath & StringLookup.GetText("")
-                    Dim Dir As String = MaskedTextBox9.Text
-                    FD.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), Dir)
+                    Dim ini As New IniFile
+                    ini.Pfad = UserPath & StringLookup.GetText("")
+                    ini.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), MaskedTextBox9.Text)
                 Else
                     MsgBox(StringLookup.GetText(""), MsgBoxStyle.Critical, StringLookup.GetText(""))
                     MaskedTextBox9.Clear()
                 End If
             Else
-                Dim FD As New IniFile
-                FD.Pfad = UserPath & StringLookup.GetText("")
-                FD.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
+                Dim ini As New IniFile
+                ini.Pfad = UserPath & StringLookup.GetText("")
+                ini.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
 
             End If
 
@@ -142,18 +139,17 @@ Partial Public Class MainForm
                 Dim UserIP As IPAddress
                 Dim UserIP_Ok As Boolean = IPAddress.TryParse(MaskedTextBox12.Text, UserIP)
                 If UserIP_Ok Then
-                    Dim FD As New IniFile
-                    FD.Pfad = UserPath & StringLookup.GetText("")
-                    Dim Dir As String = MaskedTextBox12.Text
-                    FD.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), Dir)
+                    Dim ini As New IniFile
+                    ini.Pfad = UserPath & StringLookup.GetText("")
+                    ini.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), MaskedTextBox12.Text)
                 Else
                     MsgBox(StringLookup.GetText(""), MsgBoxStyle.Critical, StringLookup.GetText(""))
                     MaskedTextBox12.Clear()
                 End If
             Else
-                Dim FD As New IniFile
-                FD.Pfad = UserPath & StringLookup.GetText("")
-                FD.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
+                Dim ini As New IniFile
+                ini.Pfad = UserPath & StringLookup.GetText("")
+                ini.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
 
             End If
 
@@ -173,18 +169,17 @@ Partial Public Class MainForm
                 Dim UserIP As IPAddress
                 Dim UserIP_Ok As Boolean = IPAddress.TryParse(MaskedTextBox30.Text, UserIP)
                 If UserIP_Ok Then
-                    Dim FD As New IniFile
-                    FD.Pfad = UserPath & StringLookup.GetText("")
-                    Dim Dir As String = MaskedTextBox30.Text
-                    FD.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), Dir)
+                    Dim ini As New IniFile
+                    ini.Pfad = UserPath & StringLookup.GetText("")
+                    ini.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), MaskedTextBox30.Text)
                 Else
                     MsgBox(StringLookup.GetText(""), MsgBoxStyle.Critical, StringLookup.GetText(""))
                     MaskedTextBox30.Clear()
                 End If
             Else
-                Dim FD As New IniFile
-                FD.Pfad = UserPath & StringLookup.GetText("")
-                FD.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
+                Dim ini As New IniFile
+                ini.Pfad = UserPath & StringLookup.GetText("")
+                ini.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
 
             End If
         Catch ex As Exception
@@ -208,15 +203,14 @@ Partial Public Class MainForm
                     MaskedTextBox2.Clear()
                     Exit Sub
                 End If
-                Dim FD As New IniFile
-                FD.Pfad = UserPath & StringLookup.GetText("")
-                Dim Dir As String = MaskedTextBox2.Text
-                FD.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), Dir)
+                Dim ini As New IniFile
+                ini.Pfad = UserPath & StringLookup.GetText("")
+                ini.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), MaskedTextBox2.Text)
 
             Else
-                Dim FD As New IniFile
-                FD.Pfad = UserPath & StringLookup.GetText("")
-                FD.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
+                Dim ini As New IniFile
+                ini.Pfad = UserPath & StringLookup.GetText("")
+                ini.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
 
             End If
         Catch ex As Exception
@@ -240,16 +234,15 @@ Partial Public Class MainForm
                     MaskedTextBox5.Clear()
                     Exit Sub
                 End If
-                Dim FD As New IniFile
-                FD.Pfad = UserPath & StringLookup.GetText("")
-                Dim Dir As String = MaskedTextBox5.Text
-                FD.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), Dir)
+                Dim ini As New IniFile
+                ini.Pfad = UserPath & StringLookup.GetText("")
+                ini.WriteIniValue(StringLookup.GetText(""), StringLookup.GetText(""), MaskedTextBox5.Text)
 
 
             Else
-                Dim FD As New IniFile
-                FD.Pfad = UserPath & StringLookup.GetText("")
-                FD.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
+                Dim ini As New IniFile
+                ini.Pfad = UserPath & StringLookup.GetText("")
+                ini.DeleteIniKey(StringLookup.GetText(""), StringLookup.GetText(""))
 
             End If
         Catch ex As Exception

@@ -424,7 +424,7 @@ Partial Public Class MainForm
                 Dim Conf As New IniFile
 
                 Conf.Pfad = UserPath + "\conf\shs_virtuellhost.xrfp"
-                Dim XMLBlatt As String = "Einstellung" + ComboBox11.Text
+                Dim section As String = "Einstellung" + ComboBox11.Text
 
                 TextBox48.Clear()
                 TextBox49.Clear()
@@ -433,16 +433,16 @@ Partial Public Class MainForm
                 CheckBox8.Checked = False
                 CheckBox9.Checked = False
 
-                Conf.DeleteIniKey(XMLBlatt, "Webftp_Server")
-                Conf.DeleteIniKey(XMLBlatt, "Passwort")
-                Conf.DeleteIniKey(XMLBlatt, "Benutzername")
-                Conf.DeleteIniKey(XMLBlatt, "Port")
-                Conf.DeleteIniKey(XMLBlatt, "Verzeichnis")
-                Conf.DeleteIniKey(XMLBlatt, "Passiv_Active_Mode")
-                Conf.DeleteIniKey(XMLBlatt, "Akzeptiere_SSL-Zertifikate")
-                Conf.DeleteIniKey(XMLBlatt, "Upload-Deny_Komma_oder_Leerzeichen_getr")
+                Conf.DeleteIniKey(section, "Webftp_Server")
+                Conf.DeleteIniKey(section, "Passwort")
+                Conf.DeleteIniKey(section, "Benutzername")
+                Conf.DeleteIniKey(section, "Port")
+                Conf.DeleteIniKey(section, "Verzeichnis")
+                Conf.DeleteIniKey(section, "Passiv_Active_Mode")
+                Conf.DeleteIniKey(section, "Akzeptiere_SSL-Zertifikate")
+                Conf.DeleteIniKey(section, "Upload-Deny_Komma_oder_Leerzeichen_getr")
 
-                Dim doc As String = XMLBlatt
+                Dim doc As String = section
                 Dim doc1 As String = "<Einstellung" + ComboBox11.Text + ">"
                 Dim readText As StreamReader = New StreamReader((UserPath + "\conf\shs_virtuellhost.xrfp"), System.Text.Encoding.GetEncoding(1252))
                 Dim all As String

@@ -15,33 +15,33 @@ Partial Public Class MainForm
                 ComboBox3.Enabled = False
             End If
 
-            Dim ACCDB As New IniFile
-            ACCDB.Pfad = UserPath & MainForm.UserName
+            Dim userConf As New IniFile
+            userConf.Pfad = UserPath & MainForm.UserName
 
             Select Case True
 
                 Case ComboBox10.SelectedIndex = 0
 
-                    ACCDB.DeleteIniKey("EW_Netto", "Zuteilung_2009")
-                    ACCDB.DeleteIniKey("EW_Netto", "Ortn")
-                    ACCDB.DeleteIniKey("EW_Netto", "Ortnr")
-                    ACCDB.DeleteIniKey("EW_Netto", "Flagge")
-                    ACCDB.DeleteIniKey("EW_Netto", "Listen_Nr")
-                    ACCDB.DeleteIniKey("EW_Netto", "Stimmnummer")
-                    ACCDB.DeleteIniKey("EW_Netto", "geh_Ort")
-                    ACCDB.DeleteIniKey("EW_Netto", "Wahllokal")
-                    ACCDB.DeleteIniKey("EW_Netto", "Ortskennzahl")
-                    ACCDB.DeleteIniKey("EW_Netto", "Ausgezaehlt")
+                    userConf.DeleteIniKey("EW_Netto", "Zuteilung_2009")
+                    userConf.DeleteIniKey("EW_Netto", "Ortn")
+                    userConf.DeleteIniKey("EW_Netto", "Ortnr")
+                    userConf.DeleteIniKey("EW_Netto", "Flagge")
+                    userConf.DeleteIniKey("EW_Netto", "Listen_Nr")
+                    userConf.DeleteIniKey("EW_Netto", "Stimmnummer")
+                    userConf.DeleteIniKey("EW_Netto", "geh_Ort")
+                    userConf.DeleteIniKey("EW_Netto", "Wahllokal")
+                    userConf.DeleteIniKey("EW_Netto", "Ortskennzahl")
+                    userConf.DeleteIniKey("EW_Netto", "Ausgezaehlt")
 
-                    Dim Lha As String
+                    Dim fileText As String
                     Using dateiR As New IO.StreamReader(UserPath & MainForm.UserName, System.Text.Encoding.GetEncoding(1252))
-                        Lha = dateiR.ReadToEnd()
+                        fileText = dateiR.ReadToEnd()
                     End Using
-                    Lha = Lha.Replace("@ö47", "#")
+                    fileText = fileText.Replace("@ö47", "#")
 
                     Dim dateiW As New IO.StreamWriter(UserPath & MainForm.UserName, False, System.Text.Encoding.GetEncoding(1252))
                     Using dateiW
-                        dateiW.Write(Lha)
+                        dateiW.Write(fileText)
                     End Using
 
                     CheckBox6.Enabled = False
@@ -50,15 +50,15 @@ Partial Public Class MainForm
 
                 Case ComboBox10.SelectedIndex = 1
 
-                    Dim ha As String
+                    Dim fileText As String
                     Using dateiR As New IO.StreamReader(UserPath & MainForm.UserName, System.Text.Encoding.GetEncoding(1252))
-                        ha = dateiR.ReadToEnd()
+                        fileText = dateiR.ReadToEnd()
                     End Using
-                    ha = ha.Replace("@ö47", "#")
+                    fileText = fileText.Replace("@ö47", "#")
 
                     Dim datei As New IO.StreamWriter(UserPath & MainForm.UserName, False, System.Text.Encoding.GetEncoding(1252))
                     Using datei
-                        datei.Write(ha)
+                        datei.Write(fileText)
                     End Using
 
                     CheckBox6.Enabled = True
@@ -99,21 +99,21 @@ Partial Public Class MainForm
 
                     End Select
 
-                    ACCDB.WriteIniValue("EW_Netto", "Zuteilung_2009", "EW")
-                    ACCDB.WriteIniValue("EW_Netto", "Ortn", "2B2")
+                    userConf.WriteIniValue("EW_Netto", "Zuteilung_2009", "EW")
+                    userConf.WriteIniValue("EW_Netto", "Ortn", "2B2")
 
 
                 Case ComboBox10.SelectedIndex = 2
 
-                    Dim Lha As String
+                    Dim fileText As String
                     Using dateiR As New IO.StreamReader(UserPath & MainForm.UserName, System.Text.Encoding.GetEncoding(1252))
-                        Lha = dateiR.ReadToEnd()
+                        fileText = dateiR.ReadToEnd()
                     End Using
-                    Lha = Lha.Replace("@ö47", "#")
+                    fileText = fileText.Replace("@ö47", "#")
 
                     Dim dateiW As New IO.StreamWriter(UserPath & MainForm.UserName, False, System.Text.Encoding.GetEncoding(1252))
                     Using dateiW
-                        dateiW.Write(Lha)
+                        dateiW.Write(fileText)
                     End Using
 
                     CheckBox6.Enabled = True
@@ -154,21 +154,21 @@ Partial Public Class MainForm
 
                     End Select
 
-                    ACCDB.WriteIniValue("EW_Netto", "Zuteilung_2009", "E")
-                    ACCDB.WriteIniValue("EW_Netto", "Ortn", "2B2")
+                    userConf.WriteIniValue("EW_Netto", "Zuteilung_2009", "E")
+                    userConf.WriteIniValue("EW_Netto", "Ortn", "2B2")
 
 
                 Case ComboBox10.SelectedIndex = 3
 
-                    Dim ha As String
+                    Dim fileText As String
                     Using dateiR As New IO.StreamReader(UserPath & MainForm.UserName, System.Text.Encoding.GetEncoding(1252))
-                        ha = dateiR.ReadToEnd()
+                        fileText = dateiR.ReadToEnd()
                     End Using
-                    ha = ha.Replace("@ö47", "#")
+                    fileText = fileText.Replace("@ö47", "#")
 
                     Dim datei As New IO.StreamWriter(UserPath & MainForm.UserName, False, System.Text.Encoding.GetEncoding(1252))
                     Using datei
-                        datei.Write(ha)
+                        datei.Write(fileText)
                     End Using
 
                     CheckBox6.Enabled = True
@@ -209,21 +209,21 @@ Partial Public Class MainForm
 
                     End Select
 
-                    ACCDB.WriteIniValue("EW_Netto", "Zuteilung_2009", "G")
-                    ACCDB.WriteIniValue("EW_Netto", "Ortn", "2B2")
+                    userConf.WriteIniValue("EW_Netto", "Zuteilung_2009", "G")
+                    userConf.WriteIniValue("EW_Netto", "Ortn", "2B2")
 
 
                 Case ComboBox10.SelectedIndex = 4
 
-                    Dim Lha As String
+                    Dim fileText As String
                     Using dateiR As New IO.StreamReader(UserPath & MainForm.UserName, System.Text.Encoding.GetEncoding(1252))
-                        Lha = dateiR.ReadToEnd()
+                        fileText = dateiR.ReadToEnd()
                     End Using
-                    Lha = Lha.Replace("@ö47", "#")
+                    fileText = fileText.Replace("@ö47", "#")
 
                     Dim dateiW As New IO.StreamWriter(UserPath & MainForm.UserName, False, System.Text.Encoding.GetEncoding(1252))
                     Using dateiW
-                        dateiW.Write(Lha)
+                        dateiW.Write(fileText)
                     End Using
 
                     CheckBox6.Enabled = True
@@ -264,22 +264,22 @@ Partial Public Class MainForm
 
                     End Select
 
-                    ACCDB.WriteIniValue("EW_Netto", "Zuteilung_2009", "E")
-                    ACCDB.WriteIniValue("EW_Netto", "Ortn", "3B1")
+                    userConf.WriteIniValue("EW_Netto", "Zuteilung_2009", "E")
+                    userConf.WriteIniValue("EW_Netto", "Ortn", "3B1")
 
 
                 Case ComboBox10.SelectedIndex = 5
 
-                    Dim Lha As String
+                    Dim fileText As String
                     Using dateiR As New IO.StreamReader(UserPath & MainForm.UserName, System.Text.Encoding.GetEncoding(1252))
-                        Lha = dateiR.ReadToEnd()
+                        fileText = dateiR.ReadToEnd()
                     End Using
-                    Lha = Lha.Replace("@ö47", "#")
+                    fileText = fileText.Replace("@ö47", "#")
 
 
                     Dim dateiW As New IO.StreamWriter(UserPath & MainForm.UserName, False, System.Text.Encoding.GetEncoding(1252))
                     Using dateiW
-                        dateiW.Write(Lha)
+                        dateiW.Write(fileText)
                     End Using
 
                     CheckBox6.Enabled = True
@@ -320,8 +320,8 @@ Partial Public Class MainForm
 
                     End Select
 
-                    ACCDB.WriteIniValue("EW_Netto", "Zuteilung_2009", "G")
-                    ACCDB.WriteIniValue("EW_Netto", "Ortn", "3B1")
+                    userConf.WriteIniValue("EW_Netto", "Zuteilung_2009", "G")
+                    userConf.WriteIniValue("EW_Netto", "Ortn", "3B1")
 
 
             End Select
@@ -340,17 +340,17 @@ Partial Public Class MainForm
 
         Try
 
-            Dim ACCDB As IniFile
-            Dim Valueeee As String
+            Dim userConf As IniFile
+            Dim value As String
             If TextBox1.TextLength > 0 Then
-                ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & MainForm.UserName
-                Valueeee = "#" & TextBox1.Text & "#"
-                ACCDB.WriteIniValue("EW_Netto", "Ortnr", Valueeee)
+                userConf = New IniFile
+                userConf.Pfad = UserPath & MainForm.UserName
+                value = "#" & TextBox1.Text & "#"
+                userConf.WriteIniValue("EW_Netto", "Ortnr", value)
             Else
-                ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & MainForm.UserName
-                ACCDB.DeleteIniKey("EW_Netto", "Ortnr")
+                userConf = New IniFile
+                userConf.Pfad = UserPath & MainForm.UserName
+                userConf.DeleteIniKey("EW_Netto", "Ortnr")
             End If
 
         Catch ex As Exception
@@ -395,17 +395,17 @@ Partial Public Class MainForm
 
         Try
 
-            Dim ACCDB As IniFile
-            Dim Valueeee As String
+            Dim userConf As IniFile
+            Dim value As String
             If TextBox10.TextLength > 0 Then
-                ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & MainForm.UserName
-                Valueeee = "#" & TextBox10.Text & "#"
-                ACCDB.WriteIniValue("EW_Netto", "Ortnr", Valueeee)
+                userConf = New IniFile
+                userConf.Pfad = UserPath & MainForm.UserName
+                value = "#" & TextBox10.Text & "#"
+                userConf.WriteIniValue("EW_Netto", "Ortnr", value)
             Else
-                ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & MainForm.UserName
-                ACCDB.DeleteIniKey("EW_Netto", "Ortnr")
+                userConf = New IniFile
+                userConf.Pfad = UserPath & MainForm.UserName
+                userConf.DeleteIniKey("EW_Netto", "Ortnr")
             End If
 
         Catch ex As Exception
@@ -450,17 +450,17 @@ Partial Public Class MainForm
 
         Try
 
-            Dim ACCDB As IniFile
-            Dim Valueeee As String
+            Dim userConf As IniFile
+            Dim value As String
             If TextBox15.TextLength > 0 Then
-                ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & MainForm.UserName
-                Valueeee = "#" & TextBox15.Text & "#"
-                ACCDB.WriteIniValue("EW_Netto", "Ortnr", Valueeee)
+                userConf = New IniFile
+                userConf.Pfad = UserPath & MainForm.UserName
+                value = "#" & TextBox15.Text & "#"
+                userConf.WriteIniValue("EW_Netto", "Ortnr", value)
             Else
-                ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & MainForm.UserName
-                ACCDB.DeleteIniKey("EW_Netto", "Ortnr")
+                userConf = New IniFile
+                userConf.Pfad = UserPath & MainForm.UserName
+                userConf.DeleteIniKey("EW_Netto", "Ortnr")
             End If
 
         Catch ex As Exception
@@ -504,17 +504,17 @@ Partial Public Class MainForm
     Private Sub UpdateFourthKey(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox20.Leave
 
         Try
-            Dim ACCDB As IniFile
-            Dim Valueeee As String
+            Dim userConf As IniFile
+            Dim value As String
             If TextBox20.TextLength > 0 Then
-                ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & MainForm.UserName
-                Valueeee = "#" & TextBox20.Text & "#"
-                ACCDB.WriteIniValue("EW_Netto", "Ortnr", Valueeee)
+                userConf = New IniFile
+                userConf.Pfad = UserPath & MainForm.UserName
+                value = "#" & TextBox20.Text & "#"
+                userConf.WriteIniValue("EW_Netto", "Ortnr", value)
             Else
-                ACCDB = New IniFile
-                ACCDB.Pfad = UserPath & MainForm.UserName
-                ACCDB.DeleteIniKey("EW_Netto", "Ortnr")
+                userConf = New IniFile
+                userConf.Pfad = UserPath & MainForm.UserName
+                userConf.DeleteIniKey("EW_Netto", "Ortnr")
             End If
 
         Catch ex As Exception

@@ -39,9 +39,9 @@ Partial Public Class MainForm
     '1. Timer
     Private Sub LoadFileText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
-            Dim S2align As String
-            S2align = UserPath & ""
-            RichTextBox1.Text = System.IO.File.ReadAllText(S2align, System.Text.Encoding.GetEncoding(1252))
+            Dim filePath As String
+            filePath = UserPath & ""
+            RichTextBox1.Text = System.IO.File.ReadAllText(filePath, System.Text.Encoding.GetEncoding(1252))
         Catch ex As System.Exception
             Timer1.Stop()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "")
@@ -120,11 +120,11 @@ Partial Public Class MainForm
                 PictureBox6.Image = Properties.ImageResources.LED_grün
 
             End If
-            Dim textBoxText5 As Boolean = 1
+            Dim b105 As Boolean = 1
 
-            If textBoxText5 = (a105 = "") Then
+            If b105 = (a105 = "") Then
                 PictureBox7.Image = Properties.ImageResources.LED_rot
-            ElseIf textBoxText5 = (Not (a105 = "")) Then
+            ElseIf b105 = (Not (a105 = "")) Then
                 PictureBox7.Image = Properties.ImageResources.LED_grün
 
             End If

@@ -12,14 +12,13 @@ Partial Public Class MainForm
                     MaskedTextBox24.Clear()
                     Exit Sub
                 End If
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                Dim c1 As String = MaskedTextBox24.Text
-                sPath.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"), c1)
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                userConf.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"), MaskedTextBox24.Text)
             Else
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                sPath.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"))
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                userConf.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"))
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText("LSS"))
@@ -35,14 +34,13 @@ Partial Public Class MainForm
                     MaskedTextBox25.Clear()
                     Exit Sub
                 End If
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                Dim c1 As String = MaskedTextBox25.Text
-                sPath.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"), c1)
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                userConf.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"), MaskedTextBox25.Text)
             Else
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                sPath.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"))
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                userConf.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"))
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText("LSS"))
@@ -58,14 +56,13 @@ Partial Public Class MainForm
                     MaskedTextBox26.Clear()
                     Exit Sub
                 End If
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                Dim c1 As String = MaskedTextBox26.Text
-                sPath.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"), c1)
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                userConf.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"), MaskedTextBox26.Text)
             Else
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                sPath.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"))
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                userConf.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"))
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText("LSS"))
@@ -81,14 +78,13 @@ Partial Public Class MainForm
                     MaskedTextBox27.Clear()
                     Exit Sub
                 End If
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                Dim c1 As String = MaskedTextBox27.Text
-                sPath.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"), c1)
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                userConf.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"), MaskedTextBox27.Text)
             Else
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                sPath.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"))
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                userConf.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText("GŌɒ"))
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText("LSS"))
@@ -98,14 +94,14 @@ Partial Public Class MainForm
     Private Sub OnValueBox3Changed(sender As Object, e As EventArgs) Handles TextBox3.Leave
         Try
             If TextBox3.TextLength > 0 Then
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                Dim c1 As String = StringLookup.GetText("#") & TextBox3.Text & StringLookup.GetText("#")
-                sPath.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""), c1)
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                Dim value As String = StringLookup.GetText("#") & TextBox3.Text & StringLookup.GetText("#")
+                userConf.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""), value)
             Else
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                sPath.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""))
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                userConf.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""))
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText("LSS"))
@@ -117,13 +113,13 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub FilterValueBox3KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox3.KeyPress
-        Dim ifsign As Integer = Asc(e.KeyChar)
-        If Not ((ifsign >= 48 AndAlso ifsign <= 57) _
-                 OrElse (ifsign >= 65 AndAlso ifsign <= 90) _
-                 OrElse (ifsign >= 97 AndAlso ifsign <= 122) _
-                 OrElse ifsign = 46 _
-                 OrElse ifsign = 45 _
-                 OrElse ifsign = 8) Then
+        Dim keyCode As Integer = Asc(e.KeyChar)
+        If Not ((keyCode >= 48 AndAlso keyCode <= 57) _
+                 OrElse (keyCode >= 65 AndAlso keyCode <= 90) _
+                 OrElse (keyCode >= 97 AndAlso keyCode <= 122) _
+                 OrElse keyCode = 46 _
+                 OrElse keyCode = 45 _
+                 OrElse keyCode = 8) Then
             e.Handled = True
         End If
     End Sub
@@ -131,14 +127,14 @@ Partial Public Class MainForm
     Private Sub OnValueBox8Changed(sender As Object, e As EventArgs) Handles TextBox8.Leave
         Try
             If TextBox8.TextLength > 0 Then
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                Dim c1 As String = StringLookup.GetText("#") & TextBox8.Text & StringLookup.GetText("#")
-                sPath.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""), c1)
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                Dim value As String = StringLookup.GetText("#") & TextBox8.Text & StringLookup.GetText("#")
+                userConf.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""), value)
             Else
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                sPath.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""))
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                userConf.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""))
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText("LSS"))
@@ -150,13 +146,13 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub FilterValueBox8KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox8.KeyPress
-        Dim ifsign As Integer = Asc(e.KeyChar)
-        If Not ((ifsign >= 48 AndAlso ifsign <= 57) _
-                 OrElse (ifsign >= 65 AndAlso ifsign <= 90) _
-                 OrElse (ifsign >= 97 AndAlso ifsign <= 122) _
-                 OrElse ifsign = 46 _
-                 OrElse ifsign = 45 _
-                 OrElse ifsign = 8) Then
+        Dim keyCode As Integer = Asc(e.KeyChar)
+        If Not ((keyCode >= 48 AndAlso keyCode <= 57) _
+                 OrElse (keyCode >= 65 AndAlso keyCode <= 90) _
+                 OrElse (keyCode >= 97 AndAlso keyCode <= 122) _
+                 OrElse keyCode = 46 _
+                 OrElse keyCode = 45 _
+                 OrElse keyCode = 8) Then
             e.Handled = True
         End If
     End Sub
@@ -164,14 +160,14 @@ Partial Public Class MainForm
     Private Sub OnValueBox13Changed(sender As Object, e As EventArgs) Handles TextBox13.Leave
         Try
             If TextBox13.TextLength > 0 Then
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                Dim c1 As String = StringLookup.GetText("#") & TextBox13.Text & StringLookup.GetText("#")
-                sPath.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""), c1)
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                Dim value As String = StringLookup.GetText("#") & TextBox13.Text & StringLookup.GetText("#")
+                userConf.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""), value)
             Else
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                sPath.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""))
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                userConf.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""))
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText("LSS"))
@@ -183,13 +179,13 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub FilterValueBox13KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox13.KeyPress
-        Dim ifsign As Integer = Asc(e.KeyChar)
-        If Not ((ifsign >= 48 AndAlso ifsign <= 57) _
-                 OrElse (ifsign >= 65 AndAlso ifsign <= 90) _
-                 OrElse (ifsign >= 97 AndAlso ifsign <= 122) _
-                 OrElse ifsign = 46 _
-                 OrElse ifsign = 45 _
-                 OrElse ifsign = 8) Then
+        Dim keyCode As Integer = Asc(e.KeyChar)
+        If Not ((keyCode >= 48 AndAlso keyCode <= 57) _
+                 OrElse (keyCode >= 65 AndAlso keyCode <= 90) _
+                 OrElse (keyCode >= 97 AndAlso keyCode <= 122) _
+                 OrElse keyCode = 46 _
+                 OrElse keyCode = 45 _
+                 OrElse keyCode = 8) Then
             e.Handled = True
         End If
     End Sub
@@ -197,14 +193,14 @@ Partial Public Class MainForm
     Private Sub OnValueBox18Changed(sender As Object, e As EventArgs) Handles TextBox18.Leave
         Try
             If TextBox18.TextLength > 0 Then
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                Dim c1 As String = StringLookup.GetText("#") & TextBox18.Text & StringLookup.GetText("#")
-                sPath.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""), c1)
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                Dim value As String = StringLookup.GetText("#") & TextBox18.Text & StringLookup.GetText("#")
+                userConf.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""), value)
             Else
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                sPath.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""))
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                userConf.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""))
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText("LSS"))
@@ -216,13 +212,13 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub FilterValueBox18KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox18.KeyPress
-        Dim ifsign As Integer = Asc(e.KeyChar)
-        If Not ((ifsign >= 48 AndAlso ifsign <= 57) _
-                 OrElse (ifsign >= 65 AndAlso ifsign <= 90) _
-                 OrElse (ifsign >= 97 AndAlso ifsign <= 122) _
-                 OrElse ifsign = 46 _
-                 OrElse ifsign = 45 _
-                 OrElse ifsign = 8) Then
+        Dim keyCode As Integer = Asc(e.KeyChar)
+        If Not ((keyCode >= 48 AndAlso keyCode <= 57) _
+                 OrElse (keyCode >= 65 AndAlso keyCode <= 90) _
+                 OrElse (keyCode >= 97 AndAlso keyCode <= 122) _
+                 OrElse keyCode = 46 _
+                 OrElse keyCode = 45 _
+                 OrElse keyCode = 8) Then
             e.Handled = True
         End If
     End Sub
@@ -230,14 +226,14 @@ Partial Public Class MainForm
     Private Sub OnValueBox14Changed(sender As Object, e As EventArgs) Handles TextBox14.Leave
         Try
             If TextBox14.TextLength > 0 Then
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                Dim c1 As String = StringLookup.GetText("#") & TextBox14.Text & StringLookup.GetText("#")
-                sPath.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""), c1)
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                Dim value As String = StringLookup.GetText("#") & TextBox14.Text & StringLookup.GetText("#")
+                userConf.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""), value)
             Else
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                sPath.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""))
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                userConf.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""))
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText("LSS"))
@@ -249,13 +245,13 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub FilterValueBox14KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox14.KeyPress
-        Dim ifsign As Integer = Asc(e.KeyChar)
-        If Not ((ifsign >= 48 AndAlso ifsign <= 57) _
-                 OrElse (ifsign >= 65 AndAlso ifsign <= 90) _
-                 OrElse (ifsign >= 97 AndAlso ifsign <= 122) _
-                 OrElse ifsign = 46 _
-                 OrElse ifsign = 45 _
-                 OrElse ifsign = 8) Then
+        Dim keyCode As Integer = Asc(e.KeyChar)
+        If Not ((keyCode >= 48 AndAlso keyCode <= 57) _
+                 OrElse (keyCode >= 65 AndAlso keyCode <= 90) _
+                 OrElse (keyCode >= 97 AndAlso keyCode <= 122) _
+                 OrElse keyCode = 46 _
+                 OrElse keyCode = 45 _
+                 OrElse keyCode = 8) Then
             e.Handled = True
         End If
     End Sub
@@ -263,14 +259,14 @@ Partial Public Class MainForm
     Private Sub OnValueBox4Changed(sender As Object, e As EventArgs) Handles TextBox4.Leave
         Try
             If TextBox4.TextLength > 0 Then
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                Dim c1 As String = StringLookup.GetText("#") & TextBox4.Text & StringLookup.GetText("#")
-                sPath.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""), c1)
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                Dim value As String = StringLookup.GetText("#") & TextBox4.Text & StringLookup.GetText("#")
+                userConf.WriteIniValue(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""), value)
             Else
-                Dim sPath As New IniFile
-                sPath.Pfad = UserPath & StringLookup.GetText("User.conf")
-                sPath.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""))
+                Dim userConf As New IniFile
+                userConf.Pfad = UserPath & StringLookup.GetText("User.conf")
+                userConf.DeleteIniKey(StringLookup.GetText("OBDAVIO Configuration"), StringLookup.GetText(""))
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, StringLookup.GetText("LSS"))
@@ -282,13 +278,13 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub FilterValueBox4KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox4.KeyPress
-        Dim ifsign As Integer = Asc(e.KeyChar)
-        If Not ((ifsign >= 48 AndAlso ifsign <= 57) _
-                 OrElse (ifsign >= 65 AndAlso ifsign <= 90) _
-                 OrElse (ifsign >= 97 AndAlso ifsign <= 122) _
-                 OrElse ifsign = 46 _
-                 OrElse ifsign = 45 _
-                 OrElse ifsign = 8) Then
+        Dim keyCode As Integer = Asc(e.KeyChar)
+        If Not ((keyCode >= 48 AndAlso keyCode <= 57) _
+                 OrElse (keyCode >= 65 AndAlso keyCode <= 90) _
+                 OrElse (keyCode >= 97 AndAlso keyCode <= 122) _
+                 OrElse keyCode = 46 _
+                 OrElse keyCode = 45 _
+                 OrElse keyCode = 8) Then
             e.Handled = True
         End If
     End Sub

@@ -58,16 +58,16 @@ Public Class MainForm2
 
             Dim INI As New IniFile
             INI.Pfad = MainForm.UserPath + "config.ini"
-            Dim m = INI.ReadIniValue("Fenster", "Visible", "", 1024)
-            Dim Minimum = INI.ReadIniValue("Fenster", "Chrono", "", 1024)
+            Dim windowVisible = INI.ReadIniValue("Fenster", "Visible", "", 1024)
+            Dim chrono = INI.ReadIniValue("Fenster", "Chrono", "", 1024)
             Dim Tray = INI.ReadIniValue("Fenster", "Tray", "", 1024)
 
-            If m = "0" AndAlso Minimum = "0" Then
+            If windowVisible = "0" AndAlso chrono = "0" Then
 
                 My.Forms.MainForm.Label158.Visible = True
                 My.Forms.MainForm.Label158.Text = AppPfad + apphilfeb
 
-            ElseIf m = "1" AndAlso Minimum = "0" Then
+            ElseIf windowVisible = "1" AndAlso chrono = "0" Then
 
                 My.Forms.MainForm.Label158.Visible = True
                 My.Forms.MainForm.Label158.Text = AppPfad + apphilfe
