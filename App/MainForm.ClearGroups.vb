@@ -23,7 +23,7 @@ Partial Public Class MainForm
     End Sub
     Private Sub ClearGroupOne(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button10.Click
         Try
-            Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, MsgBoxStyle), StringLookup.GetText(""))
+            Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, StringLookup.GetText(""))
             If (result = MsgBoxResult.Yes) Then
                 Dim file As New IniFile
                 file.Pfad = MainForm.UserPath + StringLookup.GetText("")
@@ -48,7 +48,7 @@ Partial Public Class MainForm
     End Sub
     Private Sub ClearGroupTwo(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button11.Click
         Try
-            Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, MsgBoxStyle), StringLookup.GetText(""))
+            Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, StringLookup.GetText(""))
             If (result = MsgBoxResult.Yes) Then
                 Dim file As New IniFile
                 file.Pfad = MainForm.UserPath + StringLookup.GetText("")
@@ -83,7 +83,7 @@ Partial Public Class MainForm
     End Sub
     Private Sub ClearGroupThree(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button12.Click
         Try
-            Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, MsgBoxStyle), StringLookup.GetText(""))
+            Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, StringLookup.GetText(""))
             If (result = MsgBoxResult.Yes) Then
                 Dim file As New IniFile
                 file.Pfad = MainForm.UserPath + StringLookup.GetText("")
@@ -118,7 +118,7 @@ Partial Public Class MainForm
     End Sub
     Private Sub ClearGroupFour(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button13.Click
         Try
-            Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, MsgBoxStyle), StringLookup.GetText(""))
+            Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, StringLookup.GetText(""))
             If (result = MsgBoxResult.Yes) Then
                 Dim file As New IniFile
                 file.Pfad = MainForm.UserPath + StringLookup.GetText("")
@@ -153,7 +153,7 @@ Partial Public Class MainForm
     End Sub
     Private Sub ClearGroupFive(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button14.Click
         Try
-            Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, MsgBoxStyle), StringLookup.GetText(""))
+            Dim result As MsgBoxResult = MsgBox(StringLookup.GetText(""), MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, StringLookup.GetText(""))
             If (result = MsgBoxResult.Yes) Then
                 Dim file As New IniFile
                 file.Pfad = MainForm.UserPath + StringLookup.GetText("")

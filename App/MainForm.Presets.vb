@@ -286,7 +286,7 @@ Partial Public Class MainForm
         Select Case Asc(e.KeyChar)
             Case 48 To 57, 8, 46
             Case Else
-                e.Handled = 1
+                e.Handled = True
         End Select
     End Sub
 
@@ -319,7 +319,7 @@ Partial Public Class MainForm
         Select Case Asc(e.KeyChar)
             Case 48 To 57, 8, 46
             Case Else
-                e.Handled = 1
+                e.Handled = True
         End Select
     End Sub
 

@@ -332,7 +332,7 @@ Partial Public Class MainForm
 
         Catch ex As Exception
             Timer3.Stop()
-            MsgBox(ex.Message, 16, "")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
     '================================================================================================================
