@@ -101,67 +101,43 @@ Partial Public Class MainForm
                     SaveDocument()
 
                 Case Label138.Text = TextResources.GetText("5")
-                    Dim i5 As MsgBoxResult
-                    i5 = MsgBox(TextResources.GetText(""), vbYesNo + vbCritical, TextResources.GetText(""))
-                    If i5 = vbYes Then : SaveDocument() : Else : Exit Sub : End If
+                    If MsgBox(TextResources.GetText(""), vbYesNo + vbCritical, TextResources.GetText("")) = vbYes Then : SaveDocument() : Else : Exit Sub : End If
 
                 Case Label138.Text = TextResources.GetText("4")
                     SaveDocument()
 
                 Case Label138.Text = TextResources.GetText("7")
-                    Dim i7 As MsgBoxResult
-                    i7 = MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText(""))
-                    If i7 = vbYes Then : SaveDocument() : Else : Exit Sub : End If
+                    If MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText("")) = vbYes Then : SaveDocument() : Else : Exit Sub : End If
 
                 Case Label138.Text = TextResources.GetText("6")
-                    Dim i6 As MsgBoxResult
-                    i6 = MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText(""))
-                    If i6 = vbYes Then : SaveDocument() : Else : Exit Sub : End If
+                    If MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText("")) = vbYes Then : SaveDocument() : Else : Exit Sub : End If
 
                 Case Label138.Text = TextResources.GetText("9")
-                    Dim i9 As MsgBoxResult
-                    i9 = MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText(""))
-                    If i9 = vbYes Then : SaveDocument() : Else : Exit Sub : End If
+                    If MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText("")) = vbYes Then : SaveDocument() : Else : Exit Sub : End If
 
                 Case Label138.Text = TextResources.GetText("8")
-                    Dim i8 As MsgBoxResult
-                    i8 = MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText(""))
-                    If i8 = vbYes Then : SaveDocument() : Else : Exit Sub : End If
+                    If MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText("")) = vbYes Then : SaveDocument() : Else : Exit Sub : End If
 
                 Case Label138.Text = TextResources.GetText("3ı")
-                    Dim i31 As MsgBoxResult
-                    i31 = MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText(""))
-                    If i31 = vbYes Then : SaveDocument() : Else : Exit Sub : End If
+                    If MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText("")) = vbYes Then : SaveDocument() : Else : Exit Sub : End If
 
                 Case Label138.Text = TextResources.GetText("3İ")
-                    Dim i32 As MsgBoxResult
-                    i32 = MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText(""))
-                    If i32 = vbYes Then : SaveDocument() : Else : Exit Sub : End If
+                    If MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText("")) = vbYes Then : SaveDocument() : Else : Exit Sub : End If
 
                 Case Label138.Text = TextResources.GetText("3ĳ")
-                    Dim i33 As MsgBoxResult
-                    i33 = MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText(""))
-                    If i33 = vbYes Then : SaveDocument() : Else : Exit Sub : End If
+                    If MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText("")) = vbYes Then : SaveDocument() : Else : Exit Sub : End If
 
                 Case Label138.Text = TextResources.GetText("3Ĳ")
-                    Dim i34 As MsgBoxResult
-                    i34 = MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText(""))
-                    If i34 = vbYes Then : SaveDocument() : Else : Exit Sub : End If
+                    If MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText("")) = vbYes Then : SaveDocument() : Else : Exit Sub : End If
 
                 Case Label138.Text = TextResources.GetText("3ĵ")
-                    Dim i35 As MsgBoxResult
-                    i35 = MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText(""))
-                    If i35 = vbYes Then : SaveDocument() : Else : Exit Sub : End If
+                    If MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText("")) = vbYes Then : SaveDocument() : Else : Exit Sub : End If
 
                 Case Label138.Text = TextResources.GetText("3ķ")
-                    Dim i36 As MsgBoxResult
-                    i36 = MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText(""))
-                    If i36 = vbYes Then : SaveDocument() : Else : Exit Sub : End If
+                    If MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText("")) = vbYes Then : SaveDocument() : Else : Exit Sub : End If
 
                 Case Else
-                    Dim ib As MsgBoxResult
-                    ib = MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText(""))
-                    If ib = vbYes Then : SaveDocument() : Else : Exit Sub : End If
+                    If MsgBox(TextResources.GetText(""), vbYesNo + vbCritical + vbQuestion, TextResources.GetText("")) = vbYes Then : SaveDocument() : Else : Exit Sub : End If
 
             End Select
 

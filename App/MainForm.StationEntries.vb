@@ -262,8 +262,7 @@ Partial Public Class MainForm
                 LoadConfiguration()
 
             Else
-                Dim result As Integer = MsgBox("Möchten sie die Konfiguration mit Fehlern speichern?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, "Configurator Fehler")
-                If result = MsgBoxResult.Yes Then
+                If MsgBox("Möchten sie die Konfiguration mit Fehlern speichern?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, "Configurator Fehler") = MsgBoxResult.Yes Then
                     LoadConfiguration()
                 End If
             End If
