@@ -26,8 +26,8 @@ Partial Public Class MainForm
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
 
     Sub SaveSettings()
-        Dim MeineINI100 As New IniFile
-        MeineINI100.Pfad = UserPath & "\config.ini"
+        Dim ConfigIni As New IniFile
+        ConfigIni.Pfad = UserPath & "\config.ini"
         Try
             Form17.RichTextBox1.Clear()
 
@@ -73,26 +73,26 @@ Partial Public Class MainForm
                 Button25.Enabled = False
                 Button26.Enabled = True
 
-                MeineINI100.WriteIniValue(SearchString, "Template_Description", TextBox48.Text)
-                MeineINI100.WriteIniValue(SearchString, "Template_Library", TextBox49.Text)
-                MeineINI100.WriteIniValue(SearchString, "Template_Type", ComboBox5.Text)
+                ConfigIni.WriteIniValue(SearchString, "Template_Description", TextBox48.Text)
+                ConfigIni.WriteIniValue(SearchString, "Template_Library", TextBox49.Text)
+                ConfigIni.WriteIniValue(SearchString, "Template_Type", ComboBox5.Text)
                 If CheckBox7.Checked = True Then
-                    MeineINI100.WriteIniValue(SearchString, "SP_Test", "0")
+                    ConfigIni.WriteIniValue(SearchString, "SP_Test", "0")
                 Else
-                    MeineINI100.WriteIniValue(SearchString, "SP_Test", "1")
+                    ConfigIni.WriteIniValue(SearchString, "SP_Test", "1")
                 End If
                 If CheckBox8.Checked = True Then
-                    MeineINI100.WriteIniValue(SearchString, "PLC_FumexHMI_Test", "0")
+                    ConfigIni.WriteIniValue(SearchString, "PLC_FumexHMI_Test", "0")
                 Else
-                    MeineINI100.WriteIniValue(SearchString, "PLC_FumexHMI_Test", "1")
+                    ConfigIni.WriteIniValue(SearchString, "PLC_FumexHMI_Test", "1")
                 End If
                 If CheckBox8.Checked = True Then
-                    MeineINI100.WriteIniValue(SearchString, "PLC_FumexHMI_Test", "0")
+                    ConfigIni.WriteIniValue(SearchString, "PLC_FumexHMI_Test", "0")
                 Else
-                    MeineINI100.WriteIniValue(SearchString, "PLC_FumexHMI_Test", "1")
+                    ConfigIni.WriteIniValue(SearchString, "PLC_FumexHMI_Test", "1")
                 End If
-                MeineINI100.WriteIniValue(SearchString, "RobotProgramm", "0")
-                MeineINI100.WriteIniValue(SearchString, "PLC_ZB_Test", "0")
+                ConfigIni.WriteIniValue(SearchString, "RobotProgramm", "0")
+                ConfigIni.WriteIniValue(SearchString, "PLC_ZB_Test", "0")
             Else
                 Form17.Visible = True
                 Form17.Button2.Visible = False
@@ -121,11 +121,9 @@ Partial Public Class MainForm
                 If swTemp IsNot Nothing Then swTemp.Dispose()
             End Try
 
-            Dim MeineINI101 As New IniFile
-            MeineINI101.Pfad = UserPath & "\work.tmp"
-            Dim Del_Status As String
-            Del_Status = MeineINI101.ReadIniValue("", "–", "", 1024)
-            TextBox30.Text = Del_Status
+            Dim WorkIni As New IniFile
+            WorkIni.Pfad = UserPath & "\work.tmp"
+            TextBox30.Text = WorkIni.ReadIniValue("", "–", "", 1024)
 
             Dim srTemp4 As New StreamReader(UserPath & "\work.tmp", System.Text.Encoding.GetEncoding(1252))
             Dim strTempData4 As String
@@ -151,10 +149,10 @@ Partial Public Class MainForm
     Sub LoadUserPath()
         Try
             If File.Exists(My.Application.Info.DirectoryPath & "\config.cfg") Then
-                Dim MeineINI255 As New IniFile
-                MeineINI255.Pfad = My.Application.Info.DirectoryPath & "\config.cfg"
+                Dim CfgIni As New IniFile
+                CfgIni.Pfad = My.Application.Info.DirectoryPath & "\config.cfg"
                 Dim Include As String
-                Include = MeineINI255.ReadIniValue("Temp", "Include", "", 1024)
+                Include = CfgIni.ReadIniValue("Temp", "Include", "", 1024)
 
                 UserPath = My.Computer.Registry.GetValue("HKEY_CURRENT_USER" & Include, "Custom_Template_Path", "")
                 If String.IsNullOrEmpty(UserPath) Then
@@ -191,11 +189,11 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub CheckForUpdate()
-        Dim MeineINI As New IniFile
-        MeineINI.Pfad = UserPath & "\config.ini"
+        Dim ConfigIni As New IniFile
+        ConfigIni.Pfad = UserPath & "\config.ini"
 
         Dim sp_nrtest_enable As String
-        sp_nrtest_enable = MeineINI.ReadIniValue("InstallConfig", "sp_nrtest_enable", "", 1024)
+        sp_nrtest_enable = ConfigIni.ReadIniValue("InstallConfig", "sp_nrtest_enable", "", 1024)
 
         Try
             If sp_nrtest_enable = "1" Then
@@ -212,26 +210,26 @@ Partial Public Class MainForm
             End If
 
             Try
-                Dim MeineINI1 As New IniFile
-                MeineINI1.Pfad = UserPath & "\config.ini"
+                Dim InstallPathIni As New IniFile
+                InstallPathIni.Pfad = UserPath & "\config.ini"
                 Dim Custom_Install_Path As String
-                Custom_Install_Path = MeineINI1.ReadIniValue("Temp", "Custom_Install_Path", "", 1024)
+                Custom_Install_Path = InstallPathIni.ReadIniValue("Temp", "Custom_Install_Path", "", 1024)
 
                 My.Computer.Network.DownloadFile(Custom_Install_Path, UserPath & "\sp.nr", "", "", False, 5000, True)
 
-                Dim MeineINI44 As New IniFile
-                Dim MeineINI55 As New IniFile
-                MeineINI44.Pfad = UserPath & "\sp.vck"
-                MeineINI55.Pfad = UserPath & "\sp.nr"
+                Dim InstalledVersionIni As New IniFile
+                Dim OfferedVersionIni As New IniFile
+                InstalledVersionIni.Pfad = UserPath & "\sp.vck"
+                OfferedVersionIni.Pfad = UserPath & "\sp.nr"
 
                 Dim Version_Prüfen As String
                 Dim sp_nr_file As String
                 Dim Version_Prüfen_File As String
                 Dim sp_nr_file_File As String
-                Version_Prüfen = MeineINI44.ReadIniValue("Device_Update_Check", "Version", "", 1024)
-                sp_nr_file = MeineINI55.ReadIniValue("Device_Update_Check", "Version", "", 1024)
-                Version_Prüfen_File = MeineINI44.ReadIniValue("Device_Update_Check", "File", "", 1024)
-                sp_nr_file_File = MeineINI55.ReadIniValue("Device_Update_Check", "File", "", 1024)
+                Version_Prüfen = InstalledVersionIni.ReadIniValue("Device_Update_Check", "Version", "", 1024)
+                sp_nr_file = OfferedVersionIni.ReadIniValue("Device_Update_Check", "Version", "", 1024)
+                Version_Prüfen_File = InstalledVersionIni.ReadIniValue("Device_Update_Check", "File", "", 1024)
+                sp_nr_file_File = OfferedVersionIni.ReadIniValue("Device_Update_Check", "File", "", 1024)
 
                 If Version_Prüfen = sp_nr_file Then
                     Exit Sub
@@ -244,11 +242,11 @@ Partial Public Class MainForm
                 If Version_Prüfen < sp_nr_file Then
                     Dim Message As Microsoft.VisualBasic.MsgBoxResult = MsgBox("EIN NEUERER BETRIEBSSYSTEMSTARTUP IST VORHANDEN:" & vbCr & Version_Prüfen & " - " & Version_Prüfen_File & vbCr & "" & vbCr & sp_nr_file & " - " & sp_nr_file_File & vbCr & vbCr & "SOLL DER BETRIEBSSYSTEMSTARTUP AKTUALISIERT WERDEN?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "System Hinweis")
                     If Message = MsgBoxResult.Yes Then
-                        Dim MeineINI5 As New IniFile
-                        MeineINI5.Pfad = UserPath & "\sp.nr"
+                        Dim UpdateFileIni As New IniFile
+                        UpdateFileIni.Pfad = UserPath & "\sp.nr"
                         Dim Output_ID As String
                         Try
-                            Output_ID = MeineINI5.ReadIniValue("Device_Update_Check", "File", "", 1024)
+                            Output_ID = UpdateFileIni.ReadIniValue("Device_Update_Check", "File", "", 1024)
                             Dim StartFile As String = Path.GetFullPath(My.Application.Info.DirectoryPath & Output_ID)
                             If Not IsInsideFolder(StartFile, My.Application.Info.DirectoryPath) Then
                                 Throw New IOException(Output_ID)
@@ -274,8 +272,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ApplyControlVisibility()
-        Dim MeineINI2 As New IniFile
-        MeineINI2.Pfad = UserPath & "\config.ini"
+        Dim ConfigIni As New IniFile
+        ConfigIni.Pfad = UserPath & "\config.ini"
 
         Dim SP_Test As String
         Dim FumexHMI_Test As String
@@ -286,14 +284,14 @@ Partial Public Class MainForm
         Dim ProgramNotes As String
         Dim Main_Programm As String
         Try
-            SP_Test = MeineINI2.ReadIniValue("InstallConfig", "sp_nrtest_enable", "", 1024)
-            FumexHMI_Test = MeineINI2.ReadIniValue("InstallConfig", "FumexHMI_Test_enable", "", 1024)
-            XZB_Test = MeineINI2.ReadIniValue("InstallConfig", "XZB_Test_enable", "", 1024)
-            HMI_Test = MeineINI2.ReadIniValue("InstallConfig", "HMI_Test_enable", "", 1024)
-            PraxisPC_ID = MeineINI2.ReadIniValue("InstallConfig", "PraxisPC_ID", "", 1024)
-            Show_PraxisPC_ID = MeineINI2.ReadIniValue("InstallConfig", "Show_PraxisPC_ID", "", 1024)
-            ProgramNotes = MeineINI2.ReadIniValue("InstallConfig", "ProgramNotes", "", 1024)
-            Main_Programm = MeineINI2.ReadIniValue("InstallConfig", "Main_Programm", "", 1024)
+            SP_Test = ConfigIni.ReadIniValue("InstallConfig", "sp_nrtest_enable", "", 1024)
+            FumexHMI_Test = ConfigIni.ReadIniValue("InstallConfig", "FumexHMI_Test_enable", "", 1024)
+            XZB_Test = ConfigIni.ReadIniValue("InstallConfig", "XZB_Test_enable", "", 1024)
+            HMI_Test = ConfigIni.ReadIniValue("InstallConfig", "HMI_Test_enable", "", 1024)
+            PraxisPC_ID = ConfigIni.ReadIniValue("InstallConfig", "PraxisPC_ID", "", 1024)
+            Show_PraxisPC_ID = ConfigIni.ReadIniValue("InstallConfig", "Show_PraxisPC_ID", "", 1024)
+            ProgramNotes = ConfigIni.ReadIniValue("InstallConfig", "ProgramNotes", "", 1024)
+            Main_Programm = ConfigIni.ReadIniValue("InstallConfig", "Main_Programm", "", 1024)
 
             If SP_Test = "1" Then
                 TextBox36.Visible = False
