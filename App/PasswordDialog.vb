@@ -8,13 +8,12 @@ Public Class PasswordDialog
     End Sub
 
 
-    Private Function HashString(ByVal Str As String)
-        Dim TextBytes As Byte() = Encoding.UTF7.GetBytes(Str)
+    Private Function HashString(ByVal text As String)
+        Dim TextBytes As Byte() = Encoding.UTF7.GetBytes(text)
         Dim Hash As Byte()
         Dim sha As New SHA512Managed
         Hash = sha.ComputeHash(TextBytes)
-        Dim className As String = Convert.ToBase64String(Hash)
-        Return className
+        Return Convert.ToBase64String(Hash)
     End Function
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -24,22 +23,21 @@ Public Class PasswordDialog
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         MainForm.RichTextBox2.Clear()
-        Dim parhp As String = MainForm.OpenFileDialog1.FileName
-        MainForm.RichTextBox2.Text = System.IO.File.ReadAllText(parhp, System.Text.Encoding.GetEncoding(1252))
+        MainForm.RichTextBox2.Text = System.IO.File.ReadAllText(MainForm.OpenFileDialog1.FileName, System.Text.Encoding.GetEncoding(1252))
         If TextBox2.TextLength = 0 Then
             MsgBox("", vbCritical + vbOKOnly)
         Else
             Me.TextBox1.Text = HashString(Me.TextBox2.Text)
-            Dim p As New StringCrypto
+            Dim crypto As New StringCrypto
 
-            p.Decrypt(256, MainForm.RichTextBox2.Text, TextBox1.Text)
-            If p.DecryptedString = "" Then
+            crypto.Decrypt(256, MainForm.RichTextBox2.Text, TextBox1.Text)
+            If crypto.DecryptedString = "" Then
 
                 Me.Close()
 
                 Exit Sub
             End If
-            MainForm.RichTextBox3.Text = p.DecryptedString
+            MainForm.RichTextBox3.Text = crypto.DecryptedString
 
             My.Computer.FileSystem.WriteAllText(MainForm.UserPath & "", MainForm.RichTextBox3.Text, False, System.Text.Encoding.GetEncoding(1252))
             MainForm.RichTextBox2.Clear()
@@ -76,28 +74,28 @@ Public Class PasswordDialog
             MainForm.ComboBox1.SelectedIndex = 4
         End If
 
-        Dim Sub7 = ini.ReadIniValue("", "C", "", 1024)
-        Dim Sub7b = ini.ReadIniValue("", "Ct", "", 1024)
+        Dim Fernmodus2 = ini.ReadIniValue("", "C", "", 1024)
+        Dim Sendemodus2 = ini.ReadIniValue("", "Ct", "", 1024)
         MainForm.TextBox23.Text = ini.ReadIniValue("Dt", "", "", 1024)
         If MainForm.TextBox23.TextLength > 0 Then
             MainForm.TextBox23.Clear()
-            Dim Sub7lan = True
-            If Sub7lan = (Sub7 = "A" And Sub7b = "Dt") Then
+            Dim Fernsteuerung2 = True
+            If Fernsteuerung2 = (Fernmodus2 = "A" And Sendemodus2 = "Dt") Then
                 MainForm.ComboBox2.SelectedIndex = 1
                 MainForm.CheckBox3.Checked = True
-            ElseIf Sub7lan = (Sub7 = "A" And Sub7b = "") Then
+            ElseIf Fernsteuerung2 = (Fernmodus2 = "A" And Sendemodus2 = "") Then
                 MainForm.ComboBox2.SelectedIndex = 1
                 MainForm.CheckBox3.Checked = True
-            ElseIf Sub7lan = (Sub7 = "D" And Sub7b = "Dt") Then
+            ElseIf Fernsteuerung2 = (Fernmodus2 = "D" And Sendemodus2 = "Dt") Then
                 MainForm.ComboBox2.SelectedIndex = 2
                 MainForm.CheckBox3.Checked = True
-            ElseIf Sub7lan = (Sub7 = "J" And Sub7b = "Dt") Then
+            ElseIf Fernsteuerung2 = (Fernmodus2 = "J" And Sendemodus2 = "Dt") Then
                 MainForm.ComboBox2.SelectedIndex = 3
                 MainForm.CheckBox3.Checked = True
-            ElseIf Sub7lan = (Sub7 = "D" And Sub7b = "") Then
+            ElseIf Fernsteuerung2 = (Fernmodus2 = "D" And Sendemodus2 = "") Then
                 MainForm.ComboBox2.SelectedIndex = 4
                 MainForm.CheckBox3.Checked = True
-            ElseIf Sub7lan = (Sub7 = "J" And Sub7b = "") Then
+            ElseIf Fernsteuerung2 = (Fernmodus2 = "J" And Sendemodus2 = "") Then
                 MainForm.ComboBox2.SelectedIndex = 5
                 MainForm.CheckBox3.Checked = True
             End If
@@ -105,28 +103,28 @@ Public Class PasswordDialog
             MainForm.ComboBox2.SelectedIndex = 0
 
         End If
-        Dim Sub6 = ini.ReadIniValue("", "C", "", 1024)
-        Dim Sub6b = ini.ReadIniValue("", "Ct", "", 1024)
+        Dim Fernmodus3 = ini.ReadIniValue("", "C", "", 1024)
+        Dim Sendemodus3 = ini.ReadIniValue("", "Ct", "", 1024)
         MainForm.TextBox24.Text = ini.ReadIniValue("Dt", "", "", 1024)
         If MainForm.TextBox24.TextLength > 0 Then
             MainForm.TextBox24.Clear()
-            Dim Subvar = True
-            If Subvar = (Sub6 = "A" And Sub6b = "Dt") Then
+            Dim Fernsteuerung3 = True
+            If Fernsteuerung3 = (Fernmodus3 = "A" And Sendemodus3 = "Dt") Then
                 MainForm.ComboBox3.SelectedIndex = 1
                 MainForm.CheckBox4.Checked = True
-            ElseIf Subvar = (Sub6 = "A" And Sub6b = "") Then
+            ElseIf Fernsteuerung3 = (Fernmodus3 = "A" And Sendemodus3 = "") Then
                 MainForm.ComboBox3.SelectedIndex = 1
                 MainForm.CheckBox4.Checked = True
-            ElseIf Subvar = (Sub6 = "D" And Sub6b = "Dt") Then
+            ElseIf Fernsteuerung3 = (Fernmodus3 = "D" And Sendemodus3 = "Dt") Then
                 MainForm.ComboBox3.SelectedIndex = 2
                 MainForm.CheckBox4.Checked = True
-            ElseIf Subvar = (Sub6 = "J" And Sub6b = "Dt") Then
+            ElseIf Fernsteuerung3 = (Fernmodus3 = "J" And Sendemodus3 = "Dt") Then
                 MainForm.ComboBox3.SelectedIndex = 3
                 MainForm.CheckBox4.Checked = True
-            ElseIf Subvar = (Sub6 = "D" And Sub6b = "") Then
+            ElseIf Fernsteuerung3 = (Fernmodus3 = "D" And Sendemodus3 = "") Then
                 MainForm.ComboBox3.SelectedIndex = 4
                 MainForm.CheckBox4.Checked = True
-            ElseIf Subvar = (Sub6 = "J" And Sub6b = "") Then
+            ElseIf Fernsteuerung3 = (Fernmodus3 = "J" And Sendemodus3 = "") Then
                 MainForm.ComboBox3.SelectedIndex = 5
                 MainForm.CheckBox4.Checked = True
             End If
@@ -134,28 +132,28 @@ Public Class PasswordDialog
             MainForm.ComboBox3.SelectedIndex = 0
             MainForm.TextBox24.Clear()
         End If
-        Dim Sub5 = ini.ReadIniValue("", "C", "", 1024)
-        Dim Sub5b = ini.ReadIniValue("", "Ct", "", 1024)
+        Dim Fernmodus4 = ini.ReadIniValue("", "C", "", 1024)
+        Dim Sendemodus4 = ini.ReadIniValue("", "Ct", "", 1024)
         MainForm.TextBox25.Text = ini.ReadIniValue("Dt", "", "", 1024)
         If MainForm.TextBox25.TextLength > 0 Then
             MainForm.TextBox25.Clear()
-            Dim Sub5lan = True
-            If Sub5lan = (Sub5 = "A" And Sub5b = "Dt") Then
+            Dim Fernsteuerung4 = True
+            If Fernsteuerung4 = (Fernmodus4 = "A" And Sendemodus4 = "Dt") Then
                 MainForm.ComboBox4.SelectedIndex = 1
                 MainForm.CheckBox5.Checked = True
-            ElseIf Sub5lan = (Sub5 = "A" And Sub5b = "") Then
+            ElseIf Fernsteuerung4 = (Fernmodus4 = "A" And Sendemodus4 = "") Then
                 MainForm.ComboBox4.SelectedIndex = 1
                 MainForm.CheckBox5.Checked = True
-            ElseIf Sub5lan = (Sub5 = "D" And Sub5b = "Dt") Then
+            ElseIf Fernsteuerung4 = (Fernmodus4 = "D" And Sendemodus4 = "Dt") Then
                 MainForm.ComboBox4.SelectedIndex = 2
                 MainForm.CheckBox5.Checked = True
-            ElseIf Sub5lan = (Sub5 = "J" And Sub5b = "Dt") Then
+            ElseIf Fernsteuerung4 = (Fernmodus4 = "J" And Sendemodus4 = "Dt") Then
                 MainForm.ComboBox4.SelectedIndex = 3
                 MainForm.CheckBox5.Checked = True
-            ElseIf Sub5lan = (Sub5 = "D" And Sub5b = "") Then
+            ElseIf Fernsteuerung4 = (Fernmodus4 = "D" And Sendemodus4 = "") Then
                 MainForm.ComboBox4.SelectedIndex = 4
                 MainForm.CheckBox5.Checked = True
-            ElseIf Sub5lan = (Sub5 = "J" And Sub5b = "") Then
+            ElseIf Fernsteuerung4 = (Fernmodus4 = "J" And Sendemodus4 = "") Then
                 MainForm.ComboBox4.SelectedIndex = 5
                 MainForm.CheckBox5.Checked = True
             End If
@@ -163,28 +161,28 @@ Public Class PasswordDialog
             MainForm.ComboBox4.SelectedIndex = 0
             MainForm.TextBox25.Clear()
         End If
-        Dim SubC = ini.ReadIniValue("", "C", "", 1024)
-        Dim SubCb = ini.ReadIniValue("", "Ct", "", 1024)
+        Dim Fernmodus5 = ini.ReadIniValue("", "C", "", 1024)
+        Dim Sendemodus5 = ini.ReadIniValue("", "Ct", "", 1024)
         MainForm.TextBox26.Text = ini.ReadIniValue("Dt", "", "", 1024)
         If MainForm.TextBox26.TextLength > 0 Then
             MainForm.TextBox26.Clear()
-            Dim SubClan = True
-            If SubClan = (SubC = "A" And SubCb = "Dt") Then
+            Dim Fernsteuerung5 = True
+            If Fernsteuerung5 = (Fernmodus5 = "A" And Sendemodus5 = "Dt") Then
                 MainForm.ComboBox10.SelectedIndex = 1
                 MainForm.CheckBox6.Checked = True
-            ElseIf SubClan = (SubC = "A" And SubCb = "") Then
+            ElseIf Fernsteuerung5 = (Fernmodus5 = "A" And Sendemodus5 = "") Then
                 MainForm.ComboBox10.SelectedIndex = 1
                 MainForm.CheckBox6.Checked = True
-            ElseIf SubClan = (SubC = "D" And SubCb = "Dt") Then
+            ElseIf Fernsteuerung5 = (Fernmodus5 = "D" And Sendemodus5 = "Dt") Then
                 MainForm.ComboBox10.SelectedIndex = 2
                 MainForm.CheckBox6.Checked = True
-            ElseIf SubClan = (SubC = "J" And SubCb = "Dt") Then
+            ElseIf Fernsteuerung5 = (Fernmodus5 = "J" And Sendemodus5 = "Dt") Then
                 MainForm.ComboBox10.SelectedIndex = 3
                 MainForm.CheckBox6.Checked = True
-            ElseIf SubClan = (SubC = "D" And SubCb = "") Then
+            ElseIf Fernsteuerung5 = (Fernmodus5 = "D" And Sendemodus5 = "") Then
                 MainForm.ComboBox10.SelectedIndex = 4
                 MainForm.CheckBox6.Checked = True
-            ElseIf SubClan = (SubC = "J" And SubCb = "") Then
+            ElseIf Fernsteuerung5 = (Fernmodus5 = "J" And Sendemodus5 = "") Then
                 MainForm.ComboBox10.SelectedIndex = 5
                 MainForm.CheckBox6.Checked = True
             End If
