@@ -6,22 +6,22 @@ Partial Public Class PartnerForm
 
         Dim configFile As New IniFile 'OBDAVIO-Conf config-Datei auslesen
         configFile.Pfad = MainForm.UserPath + StringLookup.Decode("Ľϕ\ľάζlǰίψÑѲͬ͸ͰήͬѴ̀ϷÖ")
-        Dim SearchTextATQC As String = configFile.ReadIniValue(StringLookup.Decode("ţϤ"), StringLookup.Decode("LŴɂͦѳ"), StringLookup.Decode(""), 1024)
-        Dim SearchTextBEP As String = configFile.ReadIniValue(StringLookup.Decode("ţϤǎǟ"), StringLookup.Decode("LŴɂͦѳ"), StringLookup.Decode(""), 1024)
-        Dim SearchTextARC As String = configFile.ReadIniValue(StringLookup.Decode("ţϤɕɶǞ"), StringLookup.Decode("LŴɂͦѳ"), StringLookup.Decode(""), 1024)
-        Dim SearchTextCHK As String = configFile.ReadIniValue(StringLookup.Decode("ţϤɔɯǵ"), StringLookup.Decode("LŴɂͦѳ"), StringLookup.Decode(""), 1024)
-        Dim SearchTextNCS As String = configFile.ReadIniValue(StringLookup.Decode("ţϤɒɷ"), StringLookup.Decode("LŴɂͦѳ"), StringLookup.Decode(""), 1024)
+        Dim SettingATQC As String = configFile.ReadIniValue(StringLookup.Decode("ţϤ"), StringLookup.Decode("LŴɂͦѳ"), StringLookup.Decode(""), 1024)
+        Dim SettingBEP As String = configFile.ReadIniValue(StringLookup.Decode("ţϤǎǟ"), StringLookup.Decode("LŴɂͦѳ"), StringLookup.Decode(""), 1024)
+        Dim SettingARC As String = configFile.ReadIniValue(StringLookup.Decode("ţϤɕɶǞ"), StringLookup.Decode("LŴɂͦѳ"), StringLookup.Decode(""), 1024)
+        Dim SettingCHK As String = configFile.ReadIniValue(StringLookup.Decode("ţϤɔɯǵ"), StringLookup.Decode("LŴɂͦѳ"), StringLookup.Decode(""), 1024)
+        Dim SettingNCS As String = configFile.ReadIniValue(StringLookup.Decode("ţϤɒɷ"), StringLookup.Decode("LŴɂͦѳ"), StringLookup.Decode(""), 1024)
 
         'ATQC:
-        If SearchTextATQC = StringLookup.Decode("") Then TabControl1.TabPages.Remove(TabPage2)
+        If SettingATQC = StringLookup.Decode("") Then TabControl1.TabPages.Remove(TabPage2)
         'BEP:
-        If SearchTextBEP = StringLookup.Decode("") Then Me.TabControl1.TabPages.Remove(TabPage3)
+        If SettingBEP = StringLookup.Decode("") Then Me.TabControl1.TabPages.Remove(TabPage3)
         'ARC:
-        If SearchTextARC = StringLookup.Decode("") Then Me.TabControl1.TabPages.Remove(TabPage4)
+        If SettingARC = StringLookup.Decode("") Then Me.TabControl1.TabPages.Remove(TabPage4)
         'CK:
-        If SearchTextCHK = StringLookup.Decode("") Then Me.TabControl1.TabPages.Remove(TabPage5)
+        If SettingCHK = StringLookup.Decode("") Then Me.TabControl1.TabPages.Remove(TabPage5)
         'NCS:
-        If SearchTextNCS = StringLookup.Decode("") Then TabControl1.TabPages.Remove(TabPage6)
+        If SettingNCS = StringLookup.Decode("") Then TabControl1.TabPages.Remove(TabPage6)
 
         'checkboxen nach den Einstellungen aus OBDAVIO-Conf.exe.config abhaken:
         Dim OptionsText As String = StringLookup.Decode("-") & My.Forms.MainForm.TextBox36.Text & StringLookup.Decode("-")
