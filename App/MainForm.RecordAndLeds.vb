@@ -39,9 +39,7 @@ Partial Public Class MainForm
     '1. Timer
     Private Sub LoadFileText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
-            Dim filePath As String
-            filePath = UserPath & ""
-            RichTextBox1.Text = System.IO.File.ReadAllText(filePath, System.Text.Encoding.GetEncoding(1252))
+            RichTextBox1.Text = System.IO.File.ReadAllText(UserPath & "", System.Text.Encoding.GetEncoding(1252))
         Catch ex As System.Exception
             Timer1.Stop()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "")

@@ -47,8 +47,8 @@ Partial Public Class MainForm
             For Each Prozess As Process In Process.GetProcesses()
                 Try
                     'Unter Mono heißt ein gestartetes qck.exe "mono-sgen": dort zählt die Datei aus der Befehlszeile
-                    Dim Linux As String = "/proc/" & Prozess.Id & "/cmdline"
-                    Dim Aufruf() As String = If(IO.File.Exists(Linux), IO.File.ReadAllText(Linux).Split(ChrW(0)), {Prozess.ProcessName & ".exe"})
+                    Dim Befehlszeile As String = "/proc/" & Prozess.Id & "/cmdline"
+                    Dim Aufruf() As String = If(IO.File.Exists(Befehlszeile), IO.File.ReadAllText(Befehlszeile).Split(ChrW(0)), {Prozess.ProcessName & ".exe"})
                     Dim Programm As String = If(Aufruf(0) = Laufzeit AndAlso Aufruf.Length > 1, Aufruf(1), Aufruf(0))
                     If {"qck.exe", "09RzKm8EUv"}.Contains(Programm.Split("\"c, "/"c).Last(), StringComparer.OrdinalIgnoreCase) Then Prozess.Kill()
                 Catch ex As Exception
